@@ -1,0 +1,283 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmDbProperty
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
+        If Disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(Disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmDbProperty))
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.cmdSave = New System.Windows.Forms.Button
+        Me.cmdAdd = New System.Windows.Forms.Button
+        Me.cmdDelete = New System.Windows.Forms.Button
+        Me.cmdQuit = New System.Windows.Forms.Button
+        Me.cmdTake = New System.Windows.Forms.Button
+        Me.Label10 = New System.Windows.Forms.Label
+        Me.EngConstDataGridView = New System.Windows.Forms.DataGridView
+        Me.EngConstBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.BrimelinDataSet = New BRIMELIN.brimelinDataSet
+        Me.EngConstTableAdapter = New BRIMELIN.brimelinDataSetTableAdapters.EngConstTableAdapter
+        Me.TableAdapterManager = New BRIMELIN.brimelinDataSetTableAdapters.TableAdapterManager
+        Me.MaterialNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.E11MPaDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.E22MPaDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Nu12DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.G12MPaDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        CType(Me.EngConstDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EngConstBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BrimelinDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Label2
+        '
+        Me.Label2.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label2.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label2.ForeColor = System.Drawing.Color.White
+        Me.Label2.Location = New System.Drawing.Point(613, 251)
+        Me.Label2.Name = "Label2"
+        Me.Label2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label2.Size = New System.Drawing.Size(154, 40)
+        Me.Label2.TabIndex = 70
+        Me.Label2.Text = "Return to Elastic analysis"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'Label1
+        '
+        Me.Label1.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label1.ForeColor = System.Drawing.Color.White
+        Me.Label1.Location = New System.Drawing.Point(613, 82)
+        Me.Label1.Name = "Label1"
+        Me.Label1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label1.Size = New System.Drawing.Size(154, 22)
+        Me.Label1.TabIndex = 69
+        Me.Label1.Text = "Changing records"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'cmdSave
+        '
+        Me.cmdSave.Location = New System.Drawing.Point(613, 194)
+        Me.cmdSave.Name = "cmdSave"
+        Me.cmdSave.Size = New System.Drawing.Size(154, 43)
+        Me.cmdSave.TabIndex = 68
+        Me.cmdSave.Text = "Save data"
+        Me.cmdSave.UseVisualStyleBackColor = True
+        '
+        'cmdAdd
+        '
+        Me.cmdAdd.Location = New System.Drawing.Point(613, 107)
+        Me.cmdAdd.Name = "cmdAdd"
+        Me.cmdAdd.Size = New System.Drawing.Size(154, 43)
+        Me.cmdAdd.TabIndex = 67
+        Me.cmdAdd.Text = "Add record"
+        Me.cmdAdd.UseVisualStyleBackColor = True
+        '
+        'cmdDelete
+        '
+        Me.cmdDelete.Location = New System.Drawing.Point(613, 151)
+        Me.cmdDelete.Name = "cmdDelete"
+        Me.cmdDelete.Size = New System.Drawing.Size(154, 43)
+        Me.cmdDelete.TabIndex = 66
+        Me.cmdDelete.Text = "Delete record"
+        Me.cmdDelete.UseVisualStyleBackColor = True
+        '
+        'cmdQuit
+        '
+        Me.cmdQuit.Location = New System.Drawing.Point(613, 335)
+        Me.cmdQuit.Name = "cmdQuit"
+        Me.cmdQuit.Size = New System.Drawing.Size(154, 43)
+        Me.cmdQuit.TabIndex = 65
+        Me.cmdQuit.Text = "Do not take record data"
+        Me.cmdQuit.UseVisualStyleBackColor = True
+        '
+        'cmdTake
+        '
+        Me.cmdTake.Location = New System.Drawing.Point(613, 292)
+        Me.cmdTake.Name = "cmdTake"
+        Me.cmdTake.Size = New System.Drawing.Size(154, 43)
+        Me.cmdTake.TabIndex = 64
+        Me.cmdTake.Text = "Take record as input"
+        Me.cmdTake.UseVisualStyleBackColor = True
+        '
+        'Label10
+        '
+        Me.Label10.BackColor = System.Drawing.Color.White
+        Me.Label10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label10.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label10.ForeColor = System.Drawing.Color.Black
+        Me.Label10.Location = New System.Drawing.Point(38, 423)
+        Me.Label10.Name = "Label10"
+        Me.Label10.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label10.Size = New System.Drawing.Size(648, 63)
+        Me.Label10.TabIndex = 71
+        Me.Label10.Text = resources.GetString("Label10.Text")
+        Me.Label10.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'EngConstDataGridView
+        '
+        Me.EngConstDataGridView.AllowUserToAddRows = False
+        Me.EngConstDataGridView.AllowUserToResizeColumns = False
+        Me.EngConstDataGridView.AllowUserToResizeRows = False
+        Me.EngConstDataGridView.AutoGenerateColumns = False
+        Me.EngConstDataGridView.BackgroundColor = System.Drawing.Color.Silver
+        Me.EngConstDataGridView.ColumnHeadersHeight = 40
+        Me.EngConstDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Me.EngConstDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.MaterialNameDataGridViewTextBoxColumn, Me.E11MPaDataGridViewTextBoxColumn, Me.E22MPaDataGridViewTextBoxColumn, Me.Nu12DataGridViewTextBoxColumn, Me.G12MPaDataGridViewTextBoxColumn})
+        Me.EngConstDataGridView.DataSource = Me.EngConstBindingSource
+        Me.EngConstDataGridView.Location = New System.Drawing.Point(38, 82)
+        Me.EngConstDataGridView.Name = "EngConstDataGridView"
+        Me.EngConstDataGridView.RowHeadersVisible = False
+        Me.EngConstDataGridView.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
+        Me.EngConstDataGridView.RowTemplate.Height = 24
+        Me.EngConstDataGridView.RowTemplate.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.EngConstDataGridView.Size = New System.Drawing.Size(543, 300)
+        Me.EngConstDataGridView.TabIndex = 0
+        '
+        'EngConstBindingSource
+        '
+        Me.EngConstBindingSource.DataMember = "EngConst"
+        Me.EngConstBindingSource.DataSource = Me.BrimelinDataSet
+        '
+        'BrimelinDataSet
+        '
+        Me.BrimelinDataSet.DataSetName = "brimelinDataSet"
+        Me.BrimelinDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'EngConstTableAdapter
+        '
+        Me.EngConstTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.EngConstTableAdapter = Me.EngConstTableAdapter
+        Me.TableAdapterManager.StrengthTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = BRIMELIN.brimelinDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'MaterialNameDataGridViewTextBoxColumn
+        '
+        Me.MaterialNameDataGridViewTextBoxColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.MaterialNameDataGridViewTextBoxColumn.DataPropertyName = "Material Name"
+        Me.MaterialNameDataGridViewTextBoxColumn.Frozen = True
+        Me.MaterialNameDataGridViewTextBoxColumn.HeaderText = "Material Name"
+        Me.MaterialNameDataGridViewTextBoxColumn.Name = "MaterialNameDataGridViewTextBoxColumn"
+        Me.MaterialNameDataGridViewTextBoxColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.MaterialNameDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.MaterialNameDataGridViewTextBoxColumn.Width = 180
+        '
+        'E11MPaDataGridViewTextBoxColumn
+        '
+        Me.E11MPaDataGridViewTextBoxColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.E11MPaDataGridViewTextBoxColumn.DataPropertyName = "E11 (MPa)"
+        Me.E11MPaDataGridViewTextBoxColumn.Frozen = True
+        Me.E11MPaDataGridViewTextBoxColumn.HeaderText = "E11 (MPa)"
+        Me.E11MPaDataGridViewTextBoxColumn.Name = "E11MPaDataGridViewTextBoxColumn"
+        Me.E11MPaDataGridViewTextBoxColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.E11MPaDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.E11MPaDataGridViewTextBoxColumn.Width = 80
+        '
+        'E22MPaDataGridViewTextBoxColumn
+        '
+        Me.E22MPaDataGridViewTextBoxColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.E22MPaDataGridViewTextBoxColumn.DataPropertyName = "E22 (MPa)"
+        Me.E22MPaDataGridViewTextBoxColumn.Frozen = True
+        Me.E22MPaDataGridViewTextBoxColumn.HeaderText = "E22 (MPa)"
+        Me.E22MPaDataGridViewTextBoxColumn.Name = "E22MPaDataGridViewTextBoxColumn"
+        Me.E22MPaDataGridViewTextBoxColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.E22MPaDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.E22MPaDataGridViewTextBoxColumn.Width = 80
+        '
+        'Nu12DataGridViewTextBoxColumn
+        '
+        Me.Nu12DataGridViewTextBoxColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.Nu12DataGridViewTextBoxColumn.DataPropertyName = "Nu12"
+        Me.Nu12DataGridViewTextBoxColumn.Frozen = True
+        Me.Nu12DataGridViewTextBoxColumn.HeaderText = "Nu12"
+        Me.Nu12DataGridViewTextBoxColumn.Name = "Nu12DataGridViewTextBoxColumn"
+        Me.Nu12DataGridViewTextBoxColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.Nu12DataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.Nu12DataGridViewTextBoxColumn.Width = 80
+        '
+        'G12MPaDataGridViewTextBoxColumn
+        '
+        Me.G12MPaDataGridViewTextBoxColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.G12MPaDataGridViewTextBoxColumn.DataPropertyName = "G12 (MPa)"
+        Me.G12MPaDataGridViewTextBoxColumn.Frozen = True
+        Me.G12MPaDataGridViewTextBoxColumn.HeaderText = "G12 (MPa)"
+        Me.G12MPaDataGridViewTextBoxColumn.Name = "G12MPaDataGridViewTextBoxColumn"
+        Me.G12MPaDataGridViewTextBoxColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.G12MPaDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.G12MPaDataGridViewTextBoxColumn.Width = 80
+        '
+        'frmDbProperty
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(962, 612)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.EngConstDataGridView)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.cmdSave)
+        Me.Controls.Add(Me.cmdAdd)
+        Me.Controls.Add(Me.cmdDelete)
+        Me.Controls.Add(Me.cmdQuit)
+        Me.Controls.Add(Me.cmdTake)
+        Me.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Location = New System.Drawing.Point(1, 1)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmDbProperty"
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ShowIcon = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        CType(Me.EngConstDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EngConstBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BrimelinDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Public ToolTip1 As System.Windows.Forms.ToolTip
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cmdSave As System.Windows.Forms.Button
+    Friend WithEvents cmdAdd As System.Windows.Forms.Button
+    Friend WithEvents cmdDelete As System.Windows.Forms.Button
+    Friend WithEvents cmdQuit As System.Windows.Forms.Button
+    Friend WithEvents cmdTake As System.Windows.Forms.Button
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents EngConstDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents BrimelinDataSet As BRIMELIN.brimelinDataSet
+    Friend WithEvents EngConstBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents EngConstTableAdapter As BRIMELIN.brimelinDataSetTableAdapters.EngConstTableAdapter
+    Friend WithEvents TableAdapterManager As BRIMELIN.brimelinDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents MaterialNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents E11MPaDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents E22MPaDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Nu12DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents G12MPaDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
