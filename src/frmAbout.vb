@@ -1,0 +1,9 @@
+Friend Class frmAbout
+
+    Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = "About " & My.Application.Info.Title
+        lblTitle.Text = My.Application.Info.Title
+        lblVersion.Text = "Version " & My.Application.Info.Version.ToString
+    End Sub
+
+End Class
