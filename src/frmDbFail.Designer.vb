@@ -143,7 +143,7 @@ Partial Class frmDbFail
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.Connection = Nothing
         Me.TableAdapterManager.EngConstTableAdapter = Nothing
-        Me.TableAdapterManager.StrengthTableAdapter = Nothing
+        Me.TableAdapterManager.StrengthTableAdapter = Me.StrengthTableAdapter
         Me.TableAdapterManager.UpdateOrder = BRIMELIN.brimelinDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'EngConstDataGridView

@@ -34,7 +34,9 @@ Friend Class frmDbFail
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         ' Moving the current cell first ends any open edit, so that cell passes validation before
         ' the new row is added.
-        Me.EngConstDataGridView.CurrentCell = EngConstDataGridView.Rows(0).Cells(0)
+        If Me.EngConstDataGridView.Rows.Count > 0 Then
+            Me.EngConstDataGridView.CurrentCell = EngConstDataGridView.Rows(0).Cells(0)
+        End If
         Me.StrengthBindingSource.AddNew()
         Me.EngConstDataGridView.Focus()
     End Sub

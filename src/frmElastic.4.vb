@@ -166,7 +166,7 @@ Partial Friend Class frmElastic
                     'this will be done once required (at the end of PasteCut or at cmd Calculate)
                     G_StatusPlyQbar(I) = 0
                     'will be put as the same as in the pasted ply
-                    G_StatusPlyStrength(I) = G_StatusPlyStrength(I - AllPasteIndex + 1)
+                    G_StatusPlyStrength(I) = F_StatusPlyStrength(I - AllPasteIndex + 1)
 
                     'REMOVE ALL RESULTS OF THE RESPECTIVE PLIES
                     .Rows(I - 1).Cells(1).Value = ""

@@ -182,6 +182,7 @@ EventExitSub:
 
         If Index = 0 Then
             If G_NumberOfPlies <= 0 Then
+                G_OptSymmetric = 0
                 Exit Sub
             End If
             ' Held at 1 while mirrored plies are re-entered through cmdEnter_Click, and set back

@@ -112,7 +112,7 @@ Partial Friend Class frmFailure
 				MatrixShearStrength = Val(txtParameter0.Text)
 				Phibar = Val(txtParameter1.Text)
 				Beta = Val(txtParameter2.Text)
-				If MatrixShearStrength < 0 Then
+				If MatrixShearStrength <= 0 Then
 					MsgBox("The matrix shear strength is zero or negative. Please put in a positive value.")
 					GoTo UserInputDataError
 				End If

@@ -12,6 +12,8 @@ Imports BRIMELIN.My
 Module UI
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private ReadOnly Worker As Thread = StartWorker()
+    Private ReadOnly Shown As New List(Of String)
+    Private Reply As String = ""
 
     Private Function StartWorker() As Thread
         Dim T As New Thread(Sub()
@@ -35,7 +37,11 @@ Module UI
         Dim Failure As Exception = Nothing
         Using Done As New ManualResetEventSlim
             Work.Add(Sub()
+                         Dim Answer As New System.Windows.Forms.Timer With {.Interval = 20}
+                         AddHandler Answer.Tick, AddressOf AnswerBoxes
                          Try
+                             Shown.Clear()
+                             Answer.Start()
                              G_SetScalorToZero()
                              G_DataFormat = 0
                              Forms.MDICSM.Show()
@@ -44,6 +50,7 @@ Module UI
                          Catch ex As Exception
                              Failure = ex
                          Finally
+                             Answer.Dispose()
                              Forms.MDICSM.Close()
                              Forms.MDICSM = Nothing
                              Done.Set()
@@ -55,27 +62,41 @@ Module UI
     End Sub
 
     ''' <summary>
-    ''' Runs Action and answers each message box it shows by clicking Reply ("OK", "Yes" or "No");
-    ''' returns the messages in the order shown.
+    ''' Records the text of each message box or modal dialog that is open and closes it, clicking
+    ''' the button named Reply where the box has one.
     ''' </summary>
+    Private Sub AnswerBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each Box As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Box.GetType.Name = "MessageBoxForm" Then
+                Shown.Add(Box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box))
+                Dim Buttons = Box.Controls.OfType(Of Button)()
+                Dim Target As Button = If(Buttons.FirstOrDefault(Function(B) B.Text = Reply), Buttons.First())
+                Target.PerformClick()
+            ElseIf Box.Modal Then
+                Shown.Add(Box.Text)
+                Box.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Runs Action, answering its message boxes with Reply; returns the messages it showed.</summary>
     Public Function Messages(ByVal Action As Action, Optional ByVal Reply As String = "") As List(Of String)
-        Dim Shown As New List(Of String)
-        Using Answer As New System.Windows.Forms.Timer With {.Interval = 20}
-            AddHandler Answer.Tick, Sub()
-                                        For Each Box As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                            If Box.GetType.Name = "MessageBoxForm" Then
-                                                Shown.Add(Box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box))
-                                                Box.Controls.OfType(Of Button).First(Function(B) Reply = "" OrElse B.Text = Reply).PerformClick()
-                                            ElseIf Box.Modal Then
-                                                Shown.Add(Box.Text)
-                                                Box.Close()
-                                            End If
-                                        Next
-                                    End Sub
-            Answer.Start()
-            Action()
-        End Using
-        Return Shown
+        Dim First As Integer = Shown.Count
+        UI.Reply = Reply
+        Action()
+        UI.Reply = ""
+        Return Shown.GetRange(First, Shown.Count - First)
     End Function
+
+    ''' <summary>Raises KeyPress on a box as a key typed there does.</summary>
+    Public Sub Press(ByVal Box As Control, ByVal Key As Char)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Box, {New KeyPressEventArgs(Key)})
+    End Sub
+
+    ''' <summary>Clicks row Row of Grid, as a user's click on its first cell does.</summary>
+    Public Sub ClickRow(ByVal Grid As DataGridView, ByVal Row As Integer)
+        Grid.CurrentCell = Grid.Rows(Row).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(0, Row)})
+    End Sub
 
 End Module

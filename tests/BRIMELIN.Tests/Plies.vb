@@ -1,0 +1,38 @@
+''' <summary>Lays up plies on frmElastic as a user types them.</summary>
+Module Plies
+
+    ''' <summary>Types the number of plies and presses Enter; returns the messages shown.</summary>
+    Public Function SetPlies(ByVal Count As String) As List(Of String)
+        Return Messages(Sub()
+                            Forms.frmElastic.txtNumberOfPlies.Text = Count
+                            Press(Forms.frmElastic.txtNumberOfPlies, ChrW(13))
+                        End Sub)
+    End Function
+
+    ''' <summary>Fills the ply boxes and clicks Save ply data; returns the messages shown.</summary>
+    Public Function SavePly(ByVal Ply As Integer, ByVal Angle As Double, ByVal Thickness As Double, ParamArray Properties() As Double) As List(Of String)
+        With Forms.frmElastic
+            .txtplyinfo0.Text = Ply
+            .txtplyinfo1.Text = Angle
+            .txtplyinfo2.Text = Thickness
+            For I As Integer = 0 To Properties.Length - 1
+                .Controls.Find("txtPlyProperty" & I, True)(0).Text = Properties(I)
+            Next
+            Return Messages(Sub() .cmdEnter.PerformClick())
+        End With
+    End Function
+
+    ''' <summary>The [0/90]s laminate of 0.125 mm plies, E11 140, E22 10, Nu12 0.3, G12 5 GPa, calculated.</summary>
+    Public Sub CrossPly()
+        SetPlies("4")
+        SavePly(1, 0, 0.125, 140, 10, 0.3, 5)
+        SavePly(2, 90, 0.125, 140, 10, 0.3, 5)
+        Forms.frmElastic.cmdCalculate.PerformClick()
+    End Sub
+
+    ''' <summary>The angle shown in the ply grid for each ply, top down.</summary>
+    Public Function Angles() As String()
+        Return (From I In Enumerable.Range(0, G_NumberOfPlies) Select "" & Forms.frmElastic.grdPly.Rows(I).Cells(1).Value).ToArray()
+    End Function
+
+End Module
