@@ -251,7 +251,7 @@ UserInputDataError:
 	''' Each help file is read whole from G_CurrentWorkingDirectory and shown in one message box.
 	''' Long files therefore make an oversized box.
 	''' </summary>
-	Private Sub hlp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hlpFailform.Click, hlpEnterStr.Click, hlpForcePattern.Click, hlpMatrixStrength.Click, hlpKinkAngle.Click, hlpFibreWaviness.Click, hlpBFSCrit.Click, hlpEquivalentHole.Click, hlpCountersunkHole.Click, hlpFilledHole.Click, hlpStrInput.Click, hlpEnterStr1.Click, hlpFailform1.Click
+	Private Sub hlp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hlpFailform.Click, hlpEnterStr.Click, hlpForcePattern.Click, hlpKc.Click, hlpMatrixStrength.Click, hlpKinkAngle.Click, hlpFibreWaviness.Click, hlpBFSCrit.Click, hlpEquivalentHole.Click, hlpCountersunkHole.Click, hlpFilledHole.Click, hlpStrInput.Click, hlpEnterStr1.Click, hlpFailform1.Click
 		Dim File As Short
 		Dim HelpSource, txt As String
 

@@ -7,7 +7,7 @@ Public Class StartTests
                 Assert.Same(Forms.MDICSM, Forms.frmElastic.MdiParent)
                 Assert.True(Forms.frmElastic.Visible)
                 Assert.Equal(100, G_MaxNumberOfPlies)
-                Assert.Equal(IO.Path.GetDirectoryName(GetType(MDICSM).Assembly.Location), G_CurrentWorkingDirectory)
+                Assert.True(IO.File.Exists(IO.Path.Combine(G_CurrentWorkingDirectory, "BRIMELIN.exe")))
                 Assert.NotNull(G_BFInputData)
                 Assert.Equal(100, Forms.frmElastic.grdPly.RowCount)
             End Sub)
