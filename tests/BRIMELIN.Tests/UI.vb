@@ -42,8 +42,10 @@ Module UI
                          Try
                              Shown.Clear()
                              Answer.Start()
-                             G_SetScalorToZero()
-                             G_DataFormat = 0
+                             ' Each test starts as a fresh process does, with every global at its default.
+                             For Each Field In GetType(MATHS).GetFields(BindingFlags.Public Or BindingFlags.Static).Where(Function(F) Not F.IsLiteral)
+                                 Field.SetValue(Nothing, If(Field.FieldType.IsValueType, Activator.CreateInstance(Field.FieldType), Nothing))
+                             Next
                              Forms.MDICSM.Show()
                              Application.DoEvents()
                              Body()
