@@ -52,9 +52,9 @@ Module UI
                          Catch ex As Exception
                              Failure = ex
                          Finally
-                             Answer.Dispose()
                              Forms.MDICSM.Close()
                              Forms.MDICSM = Nothing
+                             Answer.Dispose()
                              Done.Set()
                          End Try
                      End Sub)
