@@ -32,7 +32,7 @@ Module Plies
 
     ''' <summary>The angle shown in the ply grid for each ply, top down.</summary>
     Public Function Angles() As String()
-        Return (From I In Enumerable.Range(0, G_NumberOfPlies) Select "" & Forms.frmElastic.grdPly.Rows(I).Cells(1).Value).ToArray()
+        Return (From I In Enumerable.Range(0, G_NumberOfPlies) Select Convert.ToString(Forms.frmElastic.grdPly.Rows(I).Cells(1).Value)).ToArray()
     End Function
 
 End Module
