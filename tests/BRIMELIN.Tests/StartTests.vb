@@ -13,4 +13,20 @@ Public Class StartTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub GoToButtonsMoveBetweenTheScreens()
+        Run(Sub()
+                CrossPly()
+                Forms.frmElastic.cmdDeform.PerformClick()
+                Assert.True(Forms.frmDeform.Visible And Not Forms.frmElastic.Visible)
+                Forms.frmDeform.cmdFailure.PerformClick()
+                Assert.True(Forms.frmFailure.Visible)
+                Forms.frmFailure.cmdDeform.PerformClick()
+                Assert.True(Forms.frmDeform.Visible And Not Forms.frmFailure.Visible)
+                Forms.frmDeform.cmdElastic.PerformClick()
+                Assert.True(Forms.frmElastic.Visible)
+                Assert.Equal("Composite Compressive Strength Modeller: Geometry and elastic analysis", Forms.MDICSM.Text)
+            End Sub)
+    End Sub
+
 End Class
