@@ -25,10 +25,15 @@ Public Class FailureTests
                     Assert.Equal(0.1895, Val(.grdOutputStresses0.Text), 4)
                     Assert.Equal("0.0", .grdOutputStresses1.Text)
                     Assert.Equal({"2", "3"}, FailedPlies())
+                    ' Under Nx = -1 MN/m the 0 deg plies reach SL- = 1200 first: Nx = -1200 / 3736.1 = -0.32119 MN/m.
+                    .txtForceResultant0.Text = "-1"
+                    .cmdCalculate.PerformClick()
+                    Assert.Equal(-0.3212, Val(.grdOutputStresses0.Text), 4)
+                    Assert.Equal({"1", "4"}, FailedPlies())
                     For Each Criterion In {.optCriterion1, .optCriterion2, .optCriterion3}
                         Criterion.Checked = True
                         .cmdCalculate.PerformClick()
-                        Assert.InRange(Val(.grdOutputStresses0.Text), 0.05, 0.5)
+                        Assert.InRange(-Val(.grdOutputStresses0.Text), 0.05, 0.5)
                         Assert.NotEmpty(FailedPlies())
                     Next
                 End With
