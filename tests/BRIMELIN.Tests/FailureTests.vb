@@ -43,12 +43,8 @@ Public Class FailureTests
     <Fact>
     Public Sub UnnotchedStrengthFromMicromechanicsOrPlyStrengths()
         Run(Sub()
-                OpenFailure()
+                BfsCrossPly()
                 With Forms.frmFailure
-                    .optCriterion4.Checked = True
-                    .txtParameter0.Text = "75" : .txtParameter1.Text = "2" : .txtParameter2.Text = "0"
-                    .cmdEnterAllPlyStrengths1.PerformClick()
-                    .txtForceResultant0.Text = "-1"
                     ' k / (phi Sigma_L) = 75 / (0.034907 * 1.8681) = 1150.18 MPa, without a notch.
                     Assert.Equal({"Data for the bridging analysis is incomplete. Only the unnotched strength will be calculated."},
                                  Messages(Sub() .cmdCalculate1.PerformClick()))

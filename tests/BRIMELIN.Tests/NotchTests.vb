@@ -6,20 +6,15 @@
 ''' </summary>
 Public Class NotchTests
 
-    ''' <summary>Opens the failure screen on the cross-ply with the BFS criterion and the micromechanics strengths.</summary>
-    Private Shared Sub BfsCrossPly()
-        CrossPly()
-        Forms.frmElastic.cmdFailure.PerformClick()
-        With Forms.frmFailure
-            .optCriterion4.Checked = True
-            .MenuFixed4.PerformClick()
-            .txtParameter0.Text = "75"
-            .txtParameter1.Text = "2"
-            .txtParameter2.Text = "0"
-            .cmdEnterAllPlyStrengths1.PerformClick()
-            .txtForceResultant0.Text = "-1"
-            .txtParameter5.Text = "30"
-        End With
+    ''' <summary>
+    ''' The open hole of R = 1 mm in a semi-width w = 10 mm: A = R/rp = 1.4699, B = (w - R)/rp = 13.229,
+    ''' xi = A/(A + 1/(2 pi)) = 0.90232 and Kt(0.1) = 2.7221 give the ligament stress 0.45894 of the
+    ''' unnotched strength, the remote stress 1150.18 * 0.45894 * B/(A+B) = 475.09 MPa and the bridging
+    ''' length rp/(2 pi) = 0.1083 mm.
+    ''' </summary>
+    Private Shared Sub AssertOpenHole()
+        Assert.InRange(Val(Forms.frmFailure.txtBFOutput2.Text), 475.09 * 0.98, 475.09 * 1.02)
+        Assert.Equal(0.1083, Val(Forms.frmFailure.txtBFOutput3.Text), 4)
     End Sub
 
     ''' <summary>Enters the two sizes and calculates; returns the messages shown.</summary>
@@ -37,12 +32,9 @@ Public Class NotchTests
                 BfsCrossPly()
                 With Forms.frmFailure
                     .InputOptionGeometry1.Checked = True
-                    ' R = 1 mm, semi-width w = 10 mm: A = R/rp = 1.4699, B = (w - R)/rp = 13.229,
-                    ' xi = A/(A + 1/(2 pi)) = 0.90232, Kt(0.1) = 2.7204, remote = 1150.2 * 0.4131 * B/(A+B).
                     Assert.Empty(Notch("1", "10"))
                     Assert.Equal(1150.18, Val(.txtBFOutput0.Text), 1)
-                    Assert.InRange(Val(.txtBFOutput2.Text), 475.09 * 0.98, 475.09 * 1.02)
-                    Assert.Equal(0.1083, Val(.txtBFOutput3.Text), 4)
+                    AssertOpenHole()
                 End With
             End Sub)
     End Sub
@@ -57,8 +49,7 @@ Public Class NotchTests
                     ' Kc = Sqrt(Gc / 1000 * E'), E' = 36564.8 MPa: Gc = 24.61385 kJ/m^2 gives Kc = 30.
                     .txtParameter5.Text = "24.61385"
                     Assert.Empty(Notch("0.1", "10"))
-                    Assert.InRange(Val(.txtBFOutput2.Text), 475.09 * 0.98, 475.09 * 1.02)
-                    Assert.Equal(0.1083, Val(.txtBFOutput3.Text), 4)
+                    AssertOpenHole()
                 End With
             End Sub)
     End Sub

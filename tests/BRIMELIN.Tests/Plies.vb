@@ -30,6 +30,25 @@ Module Plies
         Forms.frmElastic.cmdCalculate.PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Opens the failure screen on the cross-ply with the BFS criterion, the micromechanics strengths
+    ''' k = 75 MPa, phi = 2 deg and beta = 0 saved for all plies, an axial stress pattern and Kc = 30.
+    ''' </summary>
+    Public Sub BfsCrossPly()
+        CrossPly()
+        Forms.frmElastic.cmdFailure.PerformClick()
+        With Forms.frmFailure
+            .optCriterion4.Checked = True
+            .MenuFixed4.PerformClick()
+            .txtParameter0.Text = "75"
+            .txtParameter1.Text = "2"
+            .txtParameter2.Text = "0"
+            .cmdEnterAllPlyStrengths1.PerformClick()
+            .txtForceResultant0.Text = "-1"
+            .txtParameter5.Text = "30"
+        End With
+    End Sub
+
     ''' <summary>The angle shown in the ply grid for each ply, top down.</summary>
     Public Function Angles() As String()
         Return (From I In Enumerable.Range(0, G_NumberOfPlies) Select Convert.ToString(Forms.frmElastic.grdPly.Rows(I).Cells(1).Value)).ToArray()
