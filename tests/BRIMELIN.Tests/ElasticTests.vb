@@ -98,6 +98,10 @@ Public Class ElasticTests
     <Fact>
     Public Sub ChangeAllSetsEveryPly()
         Run(Sub()
+                ' Started under a culture that writes a decimal comma, as on a German system.
+                Forms.MDICSM.Close() : Forms.MDICSM = Nothing
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                Forms.MDICSM.Show()
                 CrossPly()
                 With Forms.frmElastic
                     .txtplyinfo2.Text = "0.25"

@@ -9,14 +9,15 @@ Module Plies
                         End Sub)
     End Function
 
-    ''' <summary>Fills the ply boxes and clicks Save ply data; returns the messages shown.</summary>
+    ''' <summary>Types the ply boxes, with the decimal point they take, and clicks Save ply data; returns the messages shown.</summary>
     Public Function SavePly(ByVal Ply As Integer, ByVal Angle As Double, ByVal Thickness As Double, ParamArray Properties() As Double) As List(Of String)
+        Dim Typed = Globalization.CultureInfo.InvariantCulture
         With Forms.frmElastic
             .txtplyinfo0.Text = Ply
-            .txtplyinfo1.Text = Angle
-            .txtplyinfo2.Text = Thickness
+            .txtplyinfo1.Text = Angle.ToString(Typed)
+            .txtplyinfo2.Text = Thickness.ToString(Typed)
             For I As Integer = 0 To Properties.Length - 1
-                .Controls.Find("txtPlyProperty" & I, True)(0).Text = Properties(I)
+                .Controls.Find("txtPlyProperty" & I, True)(0).Text = Properties(I).ToString(Typed)
             Next
             Return Messages(Sub() .cmdEnter.PerformClick())
         End With
