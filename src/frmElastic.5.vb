@@ -7,7 +7,8 @@ Partial Friend Class frmElastic
 
     Private Sub txtNumberOfPlies_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtNumberOfPlies.Leave
         ' Val reads empty or non-numeric text as 0, and CShort rounds fractions, so "3.6" gives 4.
-        F_LFNumberofPlies = CShort(Val(txtNumberOfPlies.Text))
+        ' Counts past the Short range are held at its top, and refused below as over the maximum.
+        F_LFNumberofPlies = CShort(Math.Min(Val(txtNumberOfPlies.Text), Short.MaxValue))
         Dim mess As String
         If txtNumberOfPlies.Text = "" Then
             mess = "Please enter the total number of plies. "

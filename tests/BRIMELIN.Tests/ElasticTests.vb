@@ -14,6 +14,7 @@ Public Class ElasticTests
         Run(Sub()
                 Assert.Equal({"Please enter the total number of plies. "}, SetPlies(""))
                 Assert.Equal({"Total number of plies > the maximum limit (=100)"}, SetPlies("101"))
+                Assert.Equal({"Total number of plies > the maximum limit (=100)"}, SetPlies("40000"))
                 Assert.Equal(0, G_NumberOfPlies)
                 Assert.Equal("", Forms.frmElastic.txtNumberOfPlies.Text)
             End Sub)
