@@ -113,7 +113,7 @@ Partial Friend Class frmFailure
 		' Moving straight between modes 0 and 2 changes what the stored ply strengths mean (k,
 		' phi, kink against SL-, SLT), so every ply strength and its status are zeroed. A move
 		' into or out of mode 1 keeps them.
-		If (G_OptUnNotch = 0 And optUnnotch2.Checked = True) Or (G_OptUnNotch = 2 And optUnnotch0.Checked = True) Then
+		If (G_OptUnNotch = 0 And optUnnotch1.Checked = True) Or (G_OptUnNotch = 2 And optUnnotch0.Checked = True) Then
 			For i = 1 To G_NumberOfPlies 'When MDI form activated (before showing this form) has set G_MaxNumberOfPlies=G_NumberOfPlies
 				G_StatusPlyStrength(i) = 0
 				For j = 1 To 5

@@ -50,8 +50,9 @@ Public Class FailureTests
                                  Messages(Sub() .cmdCalculate1.PerformClick()))
                     Assert.Equal(1150.18, Val(.txtBFOutput0.Text), 1)
                     Assert.Equal({"1", "4"}, FailedPlies())
-                    ' SL- / Sigma_L = 1200 / 1.8681 = 642.38 MPa.
+                    ' SL- / Sigma_L = 1200 / 1.8681 = 642.38 MPa; the k and phi saved before are dropped.
                     .optUnnotch1.Checked = True
+                    Assert.Equal({"", 0.0}, {.txtParameter0.Text, G_LaminaFailStrength(1, 1)})
                     .txtParameter0.Text = "1200" : .txtParameter1.Text = "70"
                     .cmdEnterAllPlyStrengths1.PerformClick()
                     Messages(Sub() .cmdCalculate1.PerformClick())
