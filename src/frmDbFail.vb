@@ -85,6 +85,10 @@ Friend Class frmDbFail
     Private Sub cmdTake_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTake.Click
 
         Dim i As Short
+        ' CurrentRow is Nothing when the grid has no rows.
+        If Me.EngConstDataGridView.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         'setting data transfer row, i, as row of current cell
         i = Me.EngConstDataGridView.CurrentRow.Index
 

@@ -42,6 +42,8 @@ Public Class DatabaseTests
         Click(Screen(), "cmdQuit")
         Open.PerformClick()
         Assert.Empty(Names(Screen()))
+        Click(Screen(), "cmdTake")
+        Assert.True(Screen().Visible)
     End Sub
 
     <Fact>
