@@ -543,8 +543,8 @@ Module MATHS
                 Exit Sub
             End If
             YMatrix(1, 1) = XMatrix(2, 2) / D
-            YMatrix(1, 2) = -XMatrix(2, 1) / D
-            YMatrix(2, 1) = -XMatrix(1, 2) / D
+            YMatrix(1, 2) = -XMatrix(1, 2) / D
+            YMatrix(2, 1) = -XMatrix(2, 1) / D
             YMatrix(2, 2) = XMatrix(1, 1) / D
         End If
 
