@@ -129,7 +129,7 @@ Friend Class frmDbFail
         End If
 
         'validating content of all other cells (column >0) in datagridview
-        If colindex <> 0 And Not Double.TryParse(e.FormattedValue.ToString(), strStrength) OrElse strStrength < 0 Then
+        If colindex <> 0 And (Not Double.TryParse(e.FormattedValue.ToString(), strStrength) OrElse strStrength < 0) Then
             MsgBox("Material property must be a non-negative  number. Please fill in the relevant cell.")
             e.Cancel = True
         End If

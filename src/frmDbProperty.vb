@@ -124,7 +124,7 @@ Friend Class frmDbProperty
         Else
             Dim num1 As Double
             ' Confirm that the textbox value in a cell is numeric.
-            If Not (theColumn = 0) And Not Double.TryParse(e.FormattedValue.ToString(), num1) OrElse num1 < 0 Then
+            If Not (theColumn = 0) And (Not Double.TryParse(e.FormattedValue.ToString(), num1) OrElse num1 < 0) Then
                 ' Retain focus in the edited cell.
                 MsgBox("Material property must be a non-negative  number. Please fill in the relevant cell.")
                 e.Cancel = True
