@@ -373,6 +373,7 @@ SkipTo2:
         End If
 
         Str1 = "Do you really want to change all the ply elastic properties to that of the current ply properties data boxes?"
+        If MsgBox(Str1, MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
         ' G_DiffPlies = True sends every entry straight to the store without the comparison with
         ' other plies. It is reset at the end.
         G_DiffPlies = True

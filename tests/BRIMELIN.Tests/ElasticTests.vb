@@ -109,7 +109,7 @@ Public Class ElasticTests
                     .cmdChangeThicknesses.PerformClick()
                     Assert.Equal("1.0", .txtTotalThickness.Text)
                     .txtPlyProperty0.Text = "70"
-                    .cmdEnterAllPlies.PerformClick()
+                    Messages(Sub() .cmdEnterAllPlies.PerformClick(), "Yes")
                     .cmdCalculate.PerformClick()
                     ' E11 = 70 GPa in every ply: Ex = 40.29 GPa, whatever the thickness.
                     Assert.Equal("40.3", .txtEngConst0.Text)
