@@ -221,7 +221,7 @@ Partial Friend Class frmElastic
         End If
         ' This is to show the current ply with the known angle.
         Dim ProviCurrent As Short = CInt(Val(txtplyinfo0.Text))          ' Current Ply value
-        If ProviCurrent >= G_NumberOfPlies + 1 Or ProviCurrent < 1 Then  _
+        If ProviCurrent >= G_NumberOfPlies + 1 Or (ProviCurrent < 1 And txtplyinfo0.Text <> "") Then  _
             MsgBox("Ply number is less than 1 or greater than the total number of plies") : Exit Sub
 
 
@@ -303,8 +303,8 @@ Partial Friend Class frmElastic
 
         ' This is to show the previous ply with the known angle.
         Dim ProviCurrent As Short = CInt((Val(txtplyinfo0.Text) - 1)) ' Current Ply value
-        ' At ply 1, or with an empty box, Prev does nothing and shows no message.
-        If ProviCurrent <= 0 Then Exit Sub
+        ' At ply 1, with an empty box or past the last ply, Prev does nothing and shows no message.
+        If ProviCurrent <= 0 Or ProviCurrent > G_NumberOfPlies Then Exit Sub
 
         ' It decreases the 'txtplyinfo0.Text' number to display the previous ply.
         txtplyinfo0.Text = ProviCurrent
