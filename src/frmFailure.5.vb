@@ -55,7 +55,7 @@ Partial Friend Class frmFailure
 			Case 1
 				Select Case G_OptGeometry
                     Case 2
-                        InputOptionGeometry0.Text = "a and w"
+                        InputOptionGeometry1.Text = "a and w"
                         lblParameter3.Text = "Notch a (mm)"
                         lblParameter4.Text = "Full width w (mm)"
                     Case 1
