@@ -220,7 +220,7 @@ Partial Friend Class frmElastic
             Exit Sub
         End If
         ' This is to show the current ply with the known angle.
-        Dim ProviCurrent As Short = CInt(Val(txtplyinfo0.Text))          ' Current Ply value
+        Dim ProviCurrent As Short = CInt(Math.Min(Val(txtplyinfo0.Text), Short.MaxValue))          ' Current Ply value
         If ProviCurrent >= G_NumberOfPlies + 1 Or (ProviCurrent < 1 And txtplyinfo0.Text <> "") Then  _
             MsgBox("Ply number is less than 1 or greater than the total number of plies") : Exit Sub
 
@@ -263,7 +263,7 @@ Partial Friend Class frmElastic
         End If
 
         ' This is to show the next ply with the known angle.
-        Dim ProviCurrent As Short = CInt((Val(txtplyinfo0.Text) + 1)) ' Current Ply value
+        Dim ProviCurrent As Short = CInt(Math.Min(Val(txtplyinfo0.Text) + 1, Short.MaxValue)) ' Current Ply value
         ' At the last ply Next does nothing and shows no message.
         If ProviCurrent >= G_NumberOfPlies + 1 Then Exit Sub
 
@@ -302,7 +302,7 @@ Partial Friend Class frmElastic
         End If
 
         ' This is to show the previous ply with the known angle.
-        Dim ProviCurrent As Short = CInt((Val(txtplyinfo0.Text) - 1)) ' Current Ply value
+        Dim ProviCurrent As Short = CInt(Math.Min(Val(txtplyinfo0.Text) - 1, Short.MaxValue)) ' Current Ply value
         ' At ply 1, with an empty box or past the last ply, Prev does nothing and shows no message.
         If ProviCurrent <= 0 Or ProviCurrent > G_NumberOfPlies Then Exit Sub
 

@@ -92,6 +92,7 @@ Public Class ElasticTests
                 SetPlies("4")
                 Dim Shown = SavePly(3, 0, 0.125, 140, 10, 0.3, 5)
                 Assert.StartsWith("You are trying to enter lamina elastic property data for a ply (3) below the centre-line", Shown.Single())
+                Assert.EndsWith("is less than 1 or greater than the total number of plies", SavePly(40000, 0, 0.125, 140, 10, 0.3, 5).Single())
                 Assert.Equal({"", "", "", ""}, Angles())
             End Sub)
     End Sub
@@ -133,6 +134,9 @@ Public Class ElasticTests
                     Assert.Equal({"2", "-45"}, {.txtplyinfo0.Text, .txtplyinfo1.Text})
                     .Current0.PerformClick()
                     Assert.Equal({"2", "0"}, {.txtplyinfo0.Text, .txtplyinfo1.Text})
+                    .txtplyinfo0.Text = "40000"
+                    .Next0.PerformClick() : .Prev0.PerformClick()
+                    Assert.Equal({"Ply number is less than 1 or greater than the total number of plies"}, Messages(Sub() .Current0.PerformClick()))
                 End With
             End Sub)
     End Sub
