@@ -392,8 +392,8 @@ Friend Class frmDeform
             If optViewOpt0.Checked And optCoordinates1.Checked Then
 
                 ' Ply angles are held in degrees and converted to radians here.
-                ConstCosInKPly = Math.Cos(G_PlyAngle(F_KPly) * 3.14159265358979 / 180)
-                ConstSinInKPly = Math.Sin(G_PlyAngle(F_KPly) * 3.14159265358979 / 180)
+                ConstCosInKPly = Math.Cos(G_PlyAngle(F_KPly) * Pi / 180)
+                ConstSinInKPly = Math.Sin(G_PlyAngle(F_KPly) * Pi / 180)
 
                 For i = 1 To 3 * 4 - 1 Step 5
                     Sigmax = G_PlyStress(1, i, F_KPly)
@@ -431,8 +431,8 @@ Friend Class frmDeform
             End If
 
             If optViewOpt1.Checked And optCoordinates1.Checked Then
-                ConstCosInKPly = Math.Cos(G_PlyAngle(F_KPly) * 3.14159265358979 / 180)
-                ConstSinInKPly = Math.Sin(G_PlyAngle(F_KPly) * 3.14159265358979 / 180)
+                ConstCosInKPly = Math.Cos(G_PlyAngle(F_KPly) * Pi / 180)
+                ConstSinInKPly = Math.Sin(G_PlyAngle(F_KPly) * Pi / 180)
 
                 For i = 1 To 3 * 4 - 1 Step 5
                     Epsilonx = G_PlyStrain(1, i, F_KPly)

@@ -192,7 +192,7 @@ SkipTo2:
         U66 = G12L
 
         'set up ply
-        PlyAng = Val(txtplyinfo1.Text) * 3.14159265358979 / 180
+        PlyAng = Val(txtplyinfo1.Text) * Pi / 180
         'Determine sin and cos of this angle
         CTH = System.Math.Cos(PlyAng)
         STH = System.Math.Sin(PlyAng)

@@ -459,19 +459,19 @@ Partial Friend Class frmFailure
             Dim coef1, coef2, sclfac As Double
             If (Wa >= 0 And Wa <= MGrdSizea And Wb >= MGrdSizeb) Then
                 ' out of the upper interpolating boundary (1D case)
-                coef1 = 0.5 * System.Math.Cos(3.14159265358979 * uu) + 0.5
+                coef1 = 0.5 * System.Math.Cos(Pi * uu) + 0.5
                 coef2 = 1 - coef1
                 sclfac = st / (MaxWb * coef1 + MaxWa * coef2)
                 My_TransfmLeng = (MaxWb * coef1 + MaxWa * coef2) * sclfac
             ElseIf (Wa <= 0 And Wb >= 0 And Wb <= MGrdSizeb) Then
                 ' out of the left interpolating boundary (1D case)
-                coef1 = 0.5 * System.Math.Cos(3.14159265358979 * dikc) + 0.5
+                coef1 = 0.5 * System.Math.Cos(Pi * dikc) + 0.5
                 coef2 = 1 - coef1
                 sclfac = st / (WbBound * coef1 + MaxWb * coef2)
                 My_TransfmLeng = (WbBound * coef1 + MaxWb * coef2) * sclfac
             ElseIf (Wa >= MGrdSizea And Wb >= 0 And Wb <= MGrdSizeb) Then
                 ' out of the right interpolating boundary (1D case)
-                coef1 = 0.5 * System.Math.Cos(3.14159265358979 * dikc) + 0.5
+                coef1 = 0.5 * System.Math.Cos(Pi * dikc) + 0.5
                 coef2 = 1 - coef1
                 sclfac = st / (WbBound * coef1 + MaxWa * coef2)
                 My_TransfmLeng = (WbBound * coef1 + MaxWa * coef2) * sclfac
@@ -541,18 +541,18 @@ Partial Friend Class frmFailure
             If (L_OptGeometry = 1) Then
                 ' 90 degree elbow, both A and W are perpendicular to connecting pipe, use same eq.
                 ' X-tic position: A/W, Y-tic position: uprght/rect, both MG and calculated
-                kclCpp = (1 - 0.025 * dum1 * dum1 + 0.06 * (dum1 ^ 4)) * System.Math.Sqrt(1 / System.Math.Cos(3.14159265358979 * dum1 / 2))
+                kclCpp = (1 - 0.025 * dum1 * dum1 + 0.06 * (dum1 ^ 4)) * System.Math.Sqrt(1 / System.Math.Cos(Pi * dum1 / 2))
                 kclApp = 1
                 kclBpp = 1
 
                 ' Interpolating Y-MG values
-                kclC = (1 - 0.025 * dum5 * dum5 + 0.06 * (dum5 ^ 4)) * System.Math.Sqrt(1 / System.Math.Cos(3.14159265358979 * dum5 / 2))
+                kclC = (1 - 0.025 * dum5 * dum5 + 0.06 * (dum5 ^ 4)) * System.Math.Sqrt(1 / System.Math.Cos(Pi * dum5 / 2))
                 kclA = 1
                 kclB = 1
 
                 ' Calculate Y-values for moment center: W.P.
-                kclWpp = b / Wbase * (kclCpp * System.Math.Sqrt(3.14159265358979 * a))
-                kclW = dum3 / dum4 * (kclC * System.Math.Sqrt(3.14159265358979 * dum2))
+                kclWpp = b / Wbase * (kclCpp * System.Math.Sqrt(Pi * a))
+                kclW = dum3 / dum4 * (kclC * System.Math.Sqrt(Pi * dum2))
 
             ElseIf (L_OptGeometry = 2) Then
                 ' T-tee
@@ -566,8 +566,8 @@ Partial Friend Class frmFailure
                 kclA = dum4 / dum3
                 kclB = 1
 
-                kclWpp = b * b / Wbase / Wbase * (kclCpp * System.Math.Sqrt(3.14159265358979 * a))
-                kclW = dum3 * dum3 / dum4 / dum4 * (kclC * System.Math.Sqrt(3.14159265358979 * dum2))
+                kclWpp = b * b / Wbase / Wbase * (kclCpp * System.Math.Sqrt(Pi * a))
+                kclW = dum3 * dum3 / dum4 / dum4 * (kclC * System.Math.Sqrt(Pi * dum2))
 
             ElseIf (L_OptGeometry >= 3) Then
                 ' 3-sided pipe or footing, or vertical-legged triangle.
@@ -602,16 +602,16 @@ Partial Friend Class frmFailure
                 ' out of the right-top interpolating corner (critical case)
                 ' maximum value of the right-top interpolating corner (critical case)
                 If (L_OptGeometry = 1) Then
-                    My_TransfmStre = Wbase / b / (kclCpp * System.Math.Sqrt(3.14159265358979 * a))
+                    My_TransfmStre = Wbase / b / (kclCpp * System.Math.Sqrt(Pi * a))
                 ElseIf (L_OptGeometry = 2) Then
-                    My_TransfmStre = Wbase * Wbase / b / b / (kclCpp * System.Math.Sqrt(3.14159265358979 * a))
+                    My_TransfmStre = Wbase * Wbase / b / b / (kclCpp * System.Math.Sqrt(Pi * a))
                 ElseIf (L_OptGeometry >= 3) Then
                     My_TransfmStre = kclWpp
                 End If
             ElseIf (Wa >= 0 And Wa <= MGrdSizea And Wb >= MGrdSizeb) Then
                 Dim coef1, coef2, sclfac, Case1 As Double
                 ' out of the upper interpolating boundary (1D case)
-                coef1 = 0.5 * System.Math.Cos(3.14159265358979 * uu) + 0.5
+                coef1 = 0.5 * System.Math.Cos(Pi * uu) + 0.5
                 coef2 = 1 - coef1
                 sclfac = st / (kclA * coef1 + kclW * coef2)
                 Case1 = (kclApp * coef1 + kclWpp * coef2) * sclfac
@@ -627,7 +627,7 @@ Partial Friend Class frmFailure
             ElseIf (Wa <= 0 And Wb >= 0 And Wb <= MGrdSizeb) Then
                 Dim coef1, coef2, sclfac As Double
                 ' out of the left interpolating boundary (1D case)
-                coef1 = 0.5 * System.Math.Cos(3.14159265358979 * dikc) + 0.5
+                coef1 = 0.5 * System.Math.Cos(Pi * dikc) + 0.5
                 coef2 = 1 - coef1
                 sclfac = st / (kclB * coef1 + kclA * coef2)
                 My_TransfmStre = (kclBpp * coef1 + kclApp * coef2) * sclfac
@@ -635,7 +635,7 @@ Partial Friend Class frmFailure
             ElseIf (Wa >= MGrdSizea And Wb >= 0 And Wb <= MGrdSizeb) Then
                 Dim coef1, coef2, sclfac, Case1 As Double
                 ' out of the right interpolating boundary (1D case)
-                coef1 = 0.5 * System.Math.Cos(3.14159265358979 * dikc) + 0.5
+                coef1 = 0.5 * System.Math.Cos(Pi * dikc) + 0.5
                 coef2 = 1 - coef1
                 sclfac = st / (kclB * coef1 + kclW * coef2)
                 Case1 = (kclBpp * coef1 + kclWpp * coef2) * sclfac

@@ -38,8 +38,8 @@ Partial Friend Class frmFailure
             ltc = L_LaminaFailureStrength(3, i)
             ttc = L_LaminaFailureStrength(4, i)
             ls = L_LaminaFailureStrength(5, i)
-            TempCos = Math.Cos((L_PlyAngle(i)) * 3.14159265358979 / 180)
-            TempSin = Math.Sin((L_PlyAngle(i)) * 3.14159265358979 / 180)
+            TempCos = Math.Cos((L_PlyAngle(i)) * Pi / 180)
+            TempSin = Math.Sin((L_PlyAngle(i)) * Pi / 180)
             exx = L_PlyStress(1, 1, i)
             eyy = L_PlyStress(2, 1, i)
             szz = L_PlyStress(3, 1, i)
@@ -130,8 +130,8 @@ Partial Friend Class frmFailure
         '************************************************************************
         For i = 1 To L_NumberOfPlies
             ts = L_LaminaFailureStrength(5, i)
-            TempCos = Math.Cos((L_PlyAngle(i)) * 3.14159265358979 / 180)
-            TempSin = Math.Sin((L_PlyAngle(i)) * 3.14159265358979 / 180)
+            TempCos = Math.Cos((L_PlyAngle(i)) * Pi / 180)
+            TempSin = Math.Sin((L_PlyAngle(i)) * Pi / 180)
             exx = L_PlyStress(1, 1, i)
             eyy = L_PlyStress(2, 1, i)
             szz = L_PlyStress(3, 1, i)
@@ -246,8 +246,8 @@ Partial Friend Class frmFailure
             F2 = 1 / ltc - 1 / ttc
             F66 = 1 / Math.Pow(ts, 2)
             SqF12F11F22 = -Math.Sqrt(F1 * F22) / 2
-            TempCos = Math.Cos((L_PlyAngle(i)) * 3.14159265358979 / 180)
-            TempSin = Math.Sin((L_PlyAngle(i)) * 3.14159265358979 / 180)
+            TempCos = Math.Cos((L_PlyAngle(i)) * Pi / 180)
+            TempSin = Math.Sin((L_PlyAngle(i)) * Pi / 180)
             exx = L_PlyStress(1, 1, i)
             eyy = L_PlyStress(2, 1, i)
             szz = L_PlyStress(3, 1, i)
@@ -656,7 +656,7 @@ Partial Friend Class frmFailure
 
             Case Is = 1
 
-                lgs1 = (1.0 - 0.025 * alpha * alpha + 0.06 * alpha ^ 4) * Math.Sqrt(1 / Math.Cos(3.14159265358979 * alpha / 2))
+                lgs1 = (1.0 - 0.025 * alpha * alpha + 0.06 * alpha ^ 4) * Math.Sqrt(1 / Math.Cos(Pi * alpha / 2))
                 RemoteStress = NewStress * borp / totrp
                 Lgmnt_SoSun = NewStress
 
