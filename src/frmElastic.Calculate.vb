@@ -244,13 +244,13 @@ Partial Friend Class frmElastic
 		If (G_NumberOfPlies <= 0) Then Exit Sub
 		'Assign MaxPlyNumberTemp
 		
-		If (G_OptSymmetric = 0) Then 'Unsymmetric laminate
-			' When G_OptSymmetric is 0, only the first half of the plies, rounded up, is changed.
+		If (G_OptSymmetric = SYMMETRIC) Then 'Symmetric laminate
+			' In a symmetric laminate only the first half of the plies, rounded up, is changed.
 			' For example, 7 plies gives 4 and 8 plies gives 4.
 			If (G_NumberOfPlies Mod 2 = 0) Then
-				'For an unsymmetric laminate of even total number of plies
+				'For a symmetric laminate of even total number of plies
 				MaxPlyNumberTemp = CShort(G_NumberOfPlies / 2)
-			Else 'For an unsymmetric laminate of ODD total number of plies
+			Else 'For a symmetric laminate of ODD total number of plies
 				MaxPlyNumberTemp = CShort((G_NumberOfPlies + 1) / 2)
 			End If
 		Else 

@@ -68,7 +68,7 @@ Partial Friend Class frmElastic
         End If
 
         ' Checks for the critical entries for asymmetric and symmetric laminates.
-        If (G_OptSymmetric = 0 And DeleteStart = 1 And DeleteEnd >= MinLowDeleteEnd) Or (G_OptSymmetric = 1 And DeleteStart = 1 And DeleteEnd >= TotalPliesBeforeDel) Then
+        If (G_OptSymmetric = SYMMETRIC And DeleteStart = 1 And DeleteEnd >= MinLowDeleteEnd) Or (G_OptSymmetric = UNSYMMETRIC And DeleteStart = 1 And DeleteEnd >= TotalPliesBeforeDel) Then
             Inform = "You are not allowed to cut/delete all the plies. "
             Inform = Inform & vbCr & "Use the new command to start a new laminate, or copy and paste to edit the laminate."
             MsgBox(Inform)
@@ -77,7 +77,7 @@ Partial Friend Class frmElastic
 
         ' No plies may be deleted twice; the same plies may not be deleted from
         ' above and from below. Check first.
-        If (G_OptSymmetric = 0 And DeleteEnd > MinLowDeleteEnd) Then
+        If (G_OptSymmetric = SYMMETRIC And DeleteEnd > MinLowDeleteEnd) Then
             Inform = "You are trying to cut or copy laminae below the centre-line in a symmetric laminate. "
             Inform = Inform & vbCr & "To cut or copy upper and lower plies in a symmetric layup, cut or copy plies in the upper half of the laminate."
             MsgBox(Inform)
@@ -87,7 +87,7 @@ Partial Friend Class frmElastic
         ' The number of plies to be deleted is NumberOfPliesDeleted.
         Dim NumberOfPliesDeleted As Short = DeleteEnd - DeleteStart + 1
 
-        If (G_OptSymmetric = 0) Then
+        If (G_OptSymmetric = SYMMETRIC) Then
             ' The input laminate is symmetric. The storage reduces by twice
             ' the number of plies to be deleted.
             NewTotal = TotalPliesBeforeDel - 2 * NumberOfPliesDeleted
@@ -114,7 +114,7 @@ Partial Friend Class frmElastic
         Dim TotalPlies As Short
         ' When symmetric this equals MinLowDeleteEnd, so only the stored upper half is shifted
         ' below.
-        If (G_OptSymmetric = 0) Then      ' if it is symmetric.
+        If (G_OptSymmetric = SYMMETRIC) Then      ' if it is symmetric.
             If TotalPliesBeforeDel Mod 2 = 0 Then
                 ' The total number of plies in the symmetric laminate is even.
                 TotalPlies = TotalPliesBeforeDel / 2       ' show two plies here.
@@ -130,7 +130,7 @@ Partial Friend Class frmElastic
 
         Dim StoredOptSymmetric As Short
         StoredOptSymmetric = G_OptSymmetric    ' temporary place to store the symmetry option.
-        G_OptSymmetric = 1          ' for now. Only one column has been deleted.
+        G_OptSymmetric = UNSYMMETRIC          ' for now. Only one column has been deleted.
         ' F_Msgs used to avoid the messages within F_CheckNumberOfPlies for both current
         ' and next laminae.
         F_Msgs = 0
@@ -183,8 +183,8 @@ Partial Friend Class frmElastic
         txtNumberOfPlies.Text = G_NumberOfPlies
 
         ' Reset to the original symmetric input, current symmetric state
-        ' got overwritten when setting G_OptSymmetric = 1 above.
-        If StoredOptSymmetric = 0 Then
+        ' got overwritten when setting G_OptSymmetric = UNSYMMETRIC above.
+        If StoredOptSymmetric = SYMMETRIC Then
             optSymmetricOption0.Checked = True
             optSymmetricOption1.Checked = False
             optSymmetricOption_Fire(0)

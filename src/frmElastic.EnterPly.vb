@@ -30,9 +30,9 @@ Partial Friend Class frmElastic
             MsgBox(" ply No." & IPly & " is less than 1 or greater than the total number of plies")
             Exit Sub
         End If
-        ' When G_OptSymmetric is False the code treats the stack as mirrored. Ply IPly is paired
+        ' In a symmetric layup the stack is mirrored. Ply IPly is paired
         ' with IPlyx = 1 + N - IPly, e.g. N = 6, ply 2 pairs with ply 5.
-        If G_OptSymmetric = False Then
+        If G_OptSymmetric = SYMMETRIC Then
             IPlyx = 1 + G_NumberOfPlies - IPly
         End If
 
@@ -46,7 +46,7 @@ Partial Friend Class frmElastic
 
         ' In a mirrored stack only upper-half plies are entered here, and each entry also writes
         ' its lower partner.
-        If (G_OptSymmetric = False And IPly > IPLY1) Then
+        If (G_OptSymmetric = SYMMETRIC And IPly > IPLY1) Then
             Str1 = "You are trying to enter lamina elastic property data for a ply (" & IPly & ") below the centre-line in a symmetric laminate. "
             Str1 = Str1 & vbCr & "To change upper and lower plies together in a symmetric layup, change the lamina data for the appropriate upper ply."
             Str1 = Str1 & vbCr & "To input an unsymmetric laminate first click the unsymmetric option."
@@ -64,7 +64,7 @@ Partial Friend Class frmElastic
         cmdDeform.Enabled = False
         cmdFailure.Enabled = False
         cmdMore.Enabled = False
-        If (G_OptSymmetric = False) Then
+        If (G_OptSymmetric = SYMMETRIC) Then
             G_StatusPlyQbar(IPlyx) = False
         End If
         If (txtplyinfo1.Text = "") Then
@@ -272,7 +272,7 @@ SkipTo2:
 
         ' The partner ply receives identical angle, thickness, properties and Qbar, so both halves
         ' always match.
-        If (G_OptSymmetric = False) Then
+        If (G_OptSymmetric = SYMMETRIC) Then
             'copy changes to bottom ply which is identical with one above.
             G_PlyAngle(IPlyx) = G_PlyAngle(IPly)
             G_PlyThickness(IPlyx) = G_PlyThickness(IPly)
@@ -334,7 +334,7 @@ SkipTo2:
         grdPly.Rows(IPly - 1).Cells(1).Value = ""
         grdPly.Rows(IPly - 1).Cells(2).Value = ""
 
-        If G_OptSymmetric = False Then
+        If G_OptSymmetric = SYMMETRIC Then
             'copy changes to bottom ply too, since this is a symmetric layup
             IPlyx = 1 + G_NumberOfPlies - IPly
             G_PlyAngle(IPlyx) = 0
@@ -362,7 +362,7 @@ SkipTo2:
 
         ' In a mirrored stack only the upper half is entered, because cmdEnter_Click rejects lower
         ' plies and writes them itself.
-        If G_OptSymmetric = False Then
+        If G_OptSymmetric = SYMMETRIC Then
             If G_NumberOfPlies Mod 2 = 0 Then
                 NumAnalysedPlies = CShort(G_NumberOfPlies / 2)
             Else

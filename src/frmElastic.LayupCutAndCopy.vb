@@ -169,26 +169,26 @@ EventExitSub:
                 If optSymmetricOption0.Checked = False Then
                     optSymmetricOption0.Checked = True
                     optSymmetricOption1.Checked = False
-                    G_OptSymmetric = 0
+                    G_OptSymmetric = SYMMETRIC
                     Exit Sub
                 End If
             Case 1
                 If optSymmetricOption1.Checked = False Then
                     optSymmetricOption1.Checked = True
                     optSymmetricOption0.Checked = False
-                    G_OptSymmetric = 1
+                    G_OptSymmetric = UNSYMMETRIC
                     Exit Sub
                 End If
         End Select
 
         If Index = 0 Then
             If G_NumberOfPlies <= 0 Then
-                G_OptSymmetric = 0
+                G_OptSymmetric = SYMMETRIC
                 Exit Sub
             End If
             ' Held at 1 while mirrored plies are re-entered through cmdEnter_Click, and set back
             ' to 0 after the loop.
-            G_OptSymmetric = 1
+            G_OptSymmetric = UNSYMMETRIC
             Dim I As Short
             Dim J As Short
             Dim CopyFromPly As Short
@@ -237,9 +237,9 @@ EventExitSub:
 
             grdPly.ClearSelection()
             grdPly_ClickKeyup()
-            G_OptSymmetric = 0
+            G_OptSymmetric = SYMMETRIC
         ElseIf Index = 1 Then
-            G_OptSymmetric = 1
+            G_OptSymmetric = UNSYMMETRIC
             G_StatusDirty = True
         End If
     End Sub
@@ -306,7 +306,7 @@ EventExitSub:
         ' Checking option 1 first leaves option 0 unchecked. optSymmetricOption_Fire(0) then
         ' re-checks it, and the mirror for the new ply count runs in the resulting CheckedChanged
         ' call.
-        If G_OptSymmetric = 0 Then
+        If G_OptSymmetric = SYMMETRIC Then
             optSymmetricOption1.Checked = True
             optSymmetricOption_Fire(0)
         End If
@@ -397,10 +397,10 @@ EventExitSub:
         End If
 
 
-        ' With G_OptSymmetric = 0, cutting from ply 1 through the mid-ply would empty the
+        ' In a symmetric layup, cutting from ply 1 through the mid-ply would empty the
         ' laminate. In a non-symmetric layup the same is true of cutting every ply.
-        If (G_OptSymmetric = 0 And StartSelect = 1 And EndSelect >= LNumberPlies) _
-            Or (G_OptSymmetric = 1 And StartSelect = 1 And EndSelect >= NumberPlies) Then
+        If (G_OptSymmetric = SYMMETRIC And StartSelect = 1 And EndSelect >= LNumberPlies) _
+            Or (G_OptSymmetric = UNSYMMETRIC And StartSelect = 1 And EndSelect >= NumberPlies) Then
             mess = "You are not allowed to cut/delete all the plies. "
             mess = mess + Chr(13) + "Use the new command to start a new laminate, or copy and paste to edit the laminate."
             MsgBox(mess)
@@ -409,7 +409,7 @@ EventExitSub:
 
         ' In a symmetric layup only upper-half plies may be picked, since the lower half follows
         ' by mirroring.
-        If G_OptSymmetric = 0 And EndSelect > LNumberPlies Then
+        If G_OptSymmetric = SYMMETRIC And EndSelect > LNumberPlies Then
             mess = "You are trying to cut or copy laminae below the centre-line in a symmetric laminate. "
             mess = mess + Chr(13) + "To cut or copy upper and lower plies in a symmetric layup, cut or copy plies in the upper half of the laminate."
             MsgBox(mess)
@@ -448,7 +448,7 @@ EventExitSub:
         'Remember for a symmetric laminate, always of the form 0,90,90,..,90,0; "0" is interpreted as the mid-ply; this could be 1 layer or 2
         ' layers (if two "0"s occur successively). 
         'txtnumberofplies is not GOT-FOCUS. Hence no prior call to change_numberofplies().
-        If G_OptSymmetric = 0 Then
+        If G_OptSymmetric = SYMMETRIC Then
             ' In a symmetric layup each cut ply also removes its mirror below the mid-line, so the
             ' count drops by twice the clip size. Example: 8 plies, cutting 2..3 leaves 8 - 2*2 =
             ' 4.
@@ -470,7 +470,7 @@ EventExitSub:
 
         ' A symmetric layup shifts only up to its mid-ply. Otherwise the shift runs through the
         ' last ply.
-        If G_OptSymmetric = 0 Then
+        If G_OptSymmetric = SYMMETRIC Then
             If NumberPlies Mod 2 = 0 Then
                 DepositAtPly = NumberPlies / 2
             Else
@@ -484,7 +484,7 @@ EventExitSub:
         LocalOptSymmetric = G_OptSymmetric
         ' G_OptSymmetric is held at 1 and F_Msgs cleared while plies are re-entered through
         ' cmdEnter_Click. Both are restored further down.
-        G_OptSymmetric = 1
+        G_OptSymmetric = UNSYMMETRIC
         F_Msgs = False
         ' Ascending order is required. Each ply moves to a lower index, RemainingPlies up, so
         ' every source is read before a later step could overwrite it. A symmetric layup shifts
@@ -522,7 +522,7 @@ EventExitSub:
         ' Option 0 is already checked here, so no CheckedChanged is raised and
         ' optSymmetricOption_Fire(0) goes straight to mirroring. It ends by setting G_OptSymmetric
         ' back to 0, undoing the forced 1 above.
-        If LocalOptSymmetric = 0 Then
+        If LocalOptSymmetric = SYMMETRIC Then
             optSymmetricOption0.Checked = True
             optSymmetricOption1.Checked = False
             optSymmetricOption_Fire(0)
@@ -602,7 +602,7 @@ EventExitSub:
 
         ' Copy leaves the laminate unchanged, so only the below-mid-line rule applies, with no
         ' check against taking every ply.
-        If G_OptSymmetric = 0 And EndSelect > LNumberPlies Then
+        If G_OptSymmetric = SYMMETRIC And EndSelect > LNumberPlies Then
             mess = "You are trying to cut or copy laminae below the centre-line in a symmetric laminate. "
             mess = mess + Chr(13) + "To cut or copy upper and lower plies in a symmetric layup, cut or copy plies in the upper half of the laminate."
             MsgBox(mess)

@@ -67,7 +67,7 @@ Partial Friend Class frmElastic
             Else
                 AllPasteIndex = 1
             End If
-            If G_OptSymmetric = 0 And AllPasteIndex > UpperHalfPly + 1 * NewPlyInd Then
+            If G_OptSymmetric = SYMMETRIC And AllPasteIndex > UpperHalfPly + 1 * NewPlyInd Then
                 Dummy = "You are trying to paste laminae below the centre-line in a symmetric laminate. "
                 Dummy = Dummy & Chr(13) & "To paste upper and lower plies together in a symmetric layup, paste the ply in the upper half of the laminate."
                 MsgBox(Dummy)
@@ -90,7 +90,7 @@ Partial Friend Class frmElastic
                 'Move from below pasteindex (to be pasted) up onto + F_NumberClipPlies
                 'Force G_OptSymmetric to be true temporarily to move the plies as in the symmetric mode,
                 'if G_OptSymmetric = False
-                If G_OptSymmetric = 0 Then
+                If G_OptSymmetric = SYMMETRIC Then
                     ' In the symmetric case only the upper half of the new stack is shifted, so J
                     ' stops at the middle ply. Example: 8 new plies gives J = 4, and 7 gives J = 4
                     ' as well.
@@ -107,7 +107,7 @@ Partial Friend Class frmElastic
                 ' replayed for each ply, and both are restored below. Any exit added between here
                 ' and there must restore them too.
                 OldOptSymmetric = G_OptSymmetric
-                G_OptSymmetric = 1
+                G_OptSymmetric = UNSYMMETRIC
                 F_Msgs = False
 
                 ' The shift runs from the bottom up so that each source ply I - F_NumberClipPlies
@@ -185,7 +185,7 @@ Partial Friend Class frmElastic
                     End If
                 Next I
                 'To reconstruct the original G_OptSymmetric value
-                If OldOptSymmetric = 0 Then
+                If OldOptSymmetric = SYMMETRIC Then
                     optSymmetricOption0.Checked = True
                     optSymmetricOption1.Checked = False
                     optSymmetricOption_Fire(0)

@@ -437,14 +437,14 @@ Partial Friend Class frmFailure
     End Sub
 
 	''' <summary>
-	''' This enters strengths ply by ply through the single-ply handler. With G_OptSymmetric = 0
+	''' This enters strengths ply by ply through the single-ply handler. In a symmetric layup
 	''' only the first half, rounded up, is visited, e.g. 4 plies for both 7 and 8.
 	''' </summary>
 	Private Sub cmdEnterAllPlyStrengths_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdEnterAllPlyStrengths.Click, cmdEnterAllPlyStrengths1.Click
 		Dim I, VUpperLimit As Short
 		F_Msgs = True
 		If G_NumberOfPlies <= 0 Then Exit Sub
-		If G_OptSymmetric = 0 Then
+		If G_OptSymmetric = SYMMETRIC Then
 			If G_NumberOfPlies Mod 2 = 0 Then
 				VUpperLimit = G_NumberOfPlies / 2
 			Else

@@ -34,9 +34,8 @@ Partial Friend Class frmFailure
 		Else
 			Z = (G_NumberOfPlies + 1) / 2
 		End If
-		' G_OptSymmetric = 0 is the symmetric layup. Plies below Z are only written through their
-		' mirrored upper ply.
-		If G_OptSymmetric = 0 And Pll > Z Then
+		' In a symmetric layup, plies below Z are only written through their mirrored upper ply.
+		If G_OptSymmetric = SYMMETRIC And Pll > Z Then
 			errormessage = "You are trying to enter lamina strength property data for a ply (" & CStr(Pll) & ") below the centre-line in a symmetric laminate. "
 			errormessage = errormessage & vbCr & "To change upper and lower plies together in a symmetric layup, change the lamina data for the appropriate upper ply."
 			errormessage = errormessage & vbCr & "For an unsymmetric laminate you must go back to the laminate elastic properties form and use the unsymmetric option."
@@ -53,7 +52,7 @@ Partial Friend Class frmFailure
 		'txtBFOutput1 can stay unchanged (does not affect local ply strength).
 		'Special: Geometry data can stay unchanged (laminate geometry not affected by ply strength data).
 
-		If G_OptSymmetric = 0 Then
+		If G_OptSymmetric = SYMMETRIC Then
 			'Set the strength flag for the reflected ply
 			dumbi = 1 + (G_NumberOfPlies - Pll)
 			' dumbi is the mirror ply, 1 + (N - Pll). With N=8, ply 2 mirrors to 7. With N=7, ply
@@ -184,7 +183,7 @@ Partial Friend Class frmFailure
 		G_StatusPlyStrength(Pll) = True
 
 		'Duplicate the data onto the reflected ply if symmetrical layup
-		If G_OptSymmetric = 0 Then
+		If G_OptSymmetric = SYMMETRIC Then
 			' All six slots are copied, so the mirror ply always matches this ply exactly,
 			' whatever the criterion wrote.
 			For J = 1 To 6
@@ -206,7 +205,7 @@ UserInputDataError:
 			G_LaminaFailStrength(J, Pll) = 0
 		Next J
 		'Duplicate the data onto the reflected ply if symmetrical layup
-		If G_OptSymmetric = 0 Then
+		If G_OptSymmetric = SYMMETRIC Then
 			dumbi = 1 + (G_NumberOfPlies - Pll)
 			For J = 1 To 6
 				G_LaminaFailStrength(J, dumbi) = 0
