@@ -56,7 +56,7 @@ Partial Friend Class frmFailure
             ' where a ply may skip them when the unnotched strength is typed in (G_OptUnNotch = 1)
             ' or when its |angle| exceeds F_MaxAngle. And binds tighter than Or here, so both
             ' exemptions apply only with option 4.
-            If G_StatusPlyStrength(I) = 0 And Not (G_OptUnNotch = 1 And G_OptLaminaFailure = 4 Or (Not G_OptUnNotch = 1 And G_OptLaminaFailure = 4 And Math.Abs(G_PlyAngle(I)) > F_MaxAngle)) Then
+            If G_StatusPlyStrength(I) = 0 And Not (G_OptUnNotch = 1 And G_OptLaminaFailure = BF_COMPRESSIVE Or (Not G_OptUnNotch = 1 And G_OptLaminaFailure = BF_COMPRESSIVE And Math.Abs(G_PlyAngle(I)) > F_MaxAngle)) Then
                 MsgBox(" Strength data for ply number " & CStr(I) & " are not complete. Please re-enter.")
                 Exit Sub
             End If
@@ -101,14 +101,14 @@ Partial Friend Class frmFailure
         grdOutputStresses4.Text = ""
         grdOutputStresses5.Text = ""
 
-        If G_OptLaminaFailure = 0 Or G_OptLaminaFailure = 1 Or G_OptLaminaFailure = 2 Or G_OptLaminaFailure = 3 Then
+        If G_OptLaminaFailure = MAXIMUM_STRESS Or G_OptLaminaFailure = MAXIMUM_STRAIN Or G_OptLaminaFailure = TSAI_HILL Or G_OptLaminaFailure = TSAI_WU Then
             iFlag = -1
         Else
             iFlag = 0
         End If
 
         ' Bridging concept is only implemented for Bazant-Fleck fracture mechanics analysis
-        If G_OptLaminaFailure = 4 Then
+        If G_OptLaminaFailure = BF_COMPRESSIVE Then
 
             If G_OptToughGivenOrPred = 0 Or G_OptToughGivenOrPred = 1 Then
                 If txtParameter3.Text = "" Or txtParameter4.Text = "" Or txtParameter5.Text = "" Then
@@ -225,7 +225,7 @@ Partial Friend Class frmFailure
             If Val(txtForceResultant4.Text) = 0 Then G_Force(5) = 0.0#
             If Val(txtForceResultant5.Text) = 0 Then G_Force(6) = 0.0#
             '   BFS failure analysis is only possible for the axial load, so Nxy, Mx, and My are disabled for BFS.
-            If G_OptLaminaFailure = 4 Then
+            If G_OptLaminaFailure = BF_COMPRESSIVE Then
                 G_Force(4) = 0.0#
                 G_Force(5) = 0.0#
                 G_Force(6) = 0.0#
@@ -282,15 +282,15 @@ Partial Friend Class frmFailure
                         Exit Sub
                     End If
                 End If
-                If G_OptLaminaFailure = 0 Then
+                If G_OptLaminaFailure = MAXIMUM_STRESS Then
                     Call FailureMaxStress(G_NumberOfPlies, G_LaminaFailStrength, G_PlyStress, G_PlyAngle, TempForce, NumberOfFailedPlies, FailedPlyNumber, F_FailForce)
-                ElseIf G_OptLaminaFailure = 1 Then
+                ElseIf G_OptLaminaFailure = MAXIMUM_STRAIN Then
                     Call FailureMaxStrain(G_NumberOfPlies, G_LaminaFailStrength, G_LaminaEngProperty, G_PlyStrain, G_PlyAngle, TempForce, NumberOfFailedPlies, FailedPlyNumber, F_FailForce)
-                ElseIf G_OptLaminaFailure = 2 Then
+                ElseIf G_OptLaminaFailure = TSAI_HILL Then
                     Call FailureTsaiHill(G_NumberOfPlies, G_LaminaFailStrength, G_PlyStress, G_PlyAngle, TempForce, NumberOfFailedPlies, FailedPlyNumber, F_FailForce)
-                ElseIf G_OptLaminaFailure = 3 Then
+                ElseIf G_OptLaminaFailure = TSAI_WU Then
                     Call FailureTsaiWu(G_NumberOfPlies, G_LaminaFailStrength, G_PlyStress, G_PlyAngle, TempForce, NumberOfFailedPlies, FailedPlyNumber, F_FailForce)
-                ElseIf G_OptLaminaFailure = 4 Then
+                ElseIf G_OptLaminaFailure = BF_COMPRESSIVE Then
                     '   BFS criterion only accepts homogeneous axial load. The following case also avoids apparently inconsistent results when Nxy=0.
                     If G_OptOutputStress = 0 Then 'time-averaged stress in matrix
                         ' Option 0 keeps the BF outputs as stresses. Otherwise the factor below
@@ -401,7 +401,7 @@ Partial Friend Class frmFailure
                     grdOutputStresses3.Text = my_Format(F_FailForce(4), G_DataFormat)
                     grdOutputStresses4.Text = my_Format(F_FailForce(5), G_DataFormat)
                     grdOutputStresses5.Text = my_Format(F_FailForce(6), G_DataFormat)
-                ElseIf G_OptLaminaFailure = 4 Then
+                ElseIf G_OptLaminaFailure = BF_COMPRESSIVE Then
                     ' Bridging length is shown only for geometries 1 to 3. For geometries 4 and 5
                     ' that box is blanked.
                     Select Case G_OptGeometry

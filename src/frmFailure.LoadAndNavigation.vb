@@ -141,7 +141,7 @@ Partial Friend Class frmFailure
 		grdPly.Rows(0).Selected = True
 		grdPly.CurrentCell = grdPly.Rows(0).Cells(0)
 		
-		If G_OptLaminaFailure = 4 Then Fill_BFInputParas_Nozeros()
+		If G_OptLaminaFailure = BF_COMPRESSIVE Then Fill_BFInputParas_Nozeros()
 		grdPly.Focus()
 		
 	End Sub

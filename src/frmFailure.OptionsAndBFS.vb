@@ -205,7 +205,7 @@ Partial Friend Class frmFailure
 		If G_OptUnNotch <> 1 And G_LaminaFailStrength(1, K) = 0 Then Exit Sub
 		' Failure option 4 shows the first three values in the parameter boxes, and the other
 		' options show all five in the strength boxes.
-		If G_OptLaminaFailure <> 4 Then
+		If G_OptLaminaFailure <> BF_COMPRESSIVE Then
 			txtStrength0.Text = my_Format(G_LaminaFailStrength(1, K), G_DataFormat)
 			txtStrength1.Text = my_Format(G_LaminaFailStrength(2, K), G_DataFormat)
 			txtStrength2.Text = my_Format(G_LaminaFailStrength(3, K), G_DataFormat)
@@ -224,7 +224,7 @@ Partial Friend Class frmFailure
 	Private Sub Fill_PlyProps(ByRef K As Short)
         If K > G_NumberOfPlies Or K < 1 Then Exit Sub
         If G_StatusPlyStrength(K) = 0 Then Exit Sub
-        If G_OptLaminaFailure <> 4 Then
+        If G_OptLaminaFailure <> BF_COMPRESSIVE Then
             txtStrength0.Text = my_Format(G_LaminaFailStrength(1, K), G_DataFormat)
             txtStrength1.Text = my_Format(G_LaminaFailStrength(2, K), G_DataFormat)
             txtStrength2.Text = my_Format(G_LaminaFailStrength(3, K), G_DataFormat)
@@ -238,7 +238,7 @@ Partial Friend Class frmFailure
     End Sub
 
 	Private Sub Fill_BFInputParas_Nozeros()
-		If G_OptLaminaFailure <> 4 Then Exit Sub
+		If G_OptLaminaFailure <> BF_COMPRESSIVE Then Exit Sub
 		' A first value of 0 means nothing is stored, and the boxes are left unchanged.
 		If G_BFInputData(1) = 0 Then Exit Sub
 		If G_OptUnNotch = 1 Then

@@ -48,7 +48,7 @@ Partial Friend Class frmFailure
 		G_StatusPlyStrength(Pll) = False
 
 		'If delaminating, kill off previous calculations
-		If G_OptLaminaFailure = 4 And G_OptUnNotch <> 1 Then txtBFOutput0.Text = ""
+		If G_OptLaminaFailure = BF_COMPRESSIVE And G_OptUnNotch <> 1 Then txtBFOutput0.Text = ""
 		'txtBFOutput1 can stay unchanged (does not affect local ply strength).
 		'Special: Geometry data can stay unchanged (laminate geometry not affected by ply strength data).
 
@@ -81,7 +81,7 @@ Partial Friend Class frmFailure
 
 		' Option 4 stores two or three delamination parameters in the same strength slots, instead
 		' of the five strengths used by the other criteria.
-		If G_OptLaminaFailure = 4 Then
+		If G_OptLaminaFailure = BF_COMPRESSIVE Then
 			'First establish delamination parameters
 			If G_OptUnNotch = 1 Then
 				'if opt for direct input to delam (no notch), do not enter data into this datagrid
@@ -159,7 +159,7 @@ Partial Friend Class frmFailure
 
 		' The checks run in order: empty, then zero, then negative. Val turns non-numeric text
 		' into 0, so the zero check also catches it.
-		If G_OptLaminaFailure <> 4 Then
+		If G_OptLaminaFailure <> BF_COMPRESSIVE Then
 			'Put strength data into the main data fields
 			If txtStrength0.Text = "" Or txtStrength1.Text = "" Or txtStrength2.Text = "" Or txtStrength3.Text = "" Or txtStrength4.Text = "" Then
 				MsgBox("Data for strength incomplete. Please Check.")
@@ -413,7 +413,7 @@ UserInputDataError:
 		' This compares the old G_OptLaminaFailure with the new choice, so it must run before the
 		' option is updated below. Stored strengths are wiped only when switching into or out of
 		' option 4, because the slot meanings differ between the two.
-		If (G_OptLaminaFailure = 4 And optCriterion4.Checked = False) Or (Not G_OptLaminaFailure = 4 And optCriterion4.Checked = True) Then
+		If (G_OptLaminaFailure = BF_COMPRESSIVE And optCriterion4.Checked = False) Or (Not G_OptLaminaFailure = BF_COMPRESSIVE And optCriterion4.Checked = True) Then
 			'Need to clear previous input/output results
 			For Pll = 1 To G_NumberOfPlies
 				G_StatusPlyStrength(Pll) = False
@@ -443,19 +443,19 @@ UserInputDataError:
 		grdOutputStresses5.Text = ""
 
 		If optCriterion0.Checked Then
-			G_OptLaminaFailure = 0
+			G_OptLaminaFailure = MAXIMUM_STRESS
 		ElseIf optCriterion1.Checked Then
-			G_OptLaminaFailure = 1
+			G_OptLaminaFailure = MAXIMUM_STRAIN
 		ElseIf optCriterion2.Checked Then
-			G_OptLaminaFailure = 2
+			G_OptLaminaFailure = TSAI_HILL
 		ElseIf optCriterion3.Checked Then
-			G_OptLaminaFailure = 3
+			G_OptLaminaFailure = TSAI_WU
 		ElseIf optCriterion4.Checked Then
-			G_OptLaminaFailure = 4
+			G_OptLaminaFailure = BF_COMPRESSIVE
 		End If
 
 
-		If G_OptLaminaFailure = 4 Then
+		If G_OptLaminaFailure = BF_COMPRESSIVE Then
 
 			lblForceResultant.Text = "Stress pattern applied to laminate. (Only the ratio of stresses is important.)"
 			lblForce0.Text = "Sigma_L"
