@@ -372,16 +372,13 @@ Partial Friend Class frmFailure
 		' These adjustments also run on the fixed results of the a = 0 and b = 0 branches. They
 		' are keyed on G_OptGeometry, while BcInt_Start receives L_OptGeometry.
 		Select Case G_OptGeometry
-			Case 3
-                ' Vertical-legged triangle:
+			Case HOLE
                 If (Remote_SroSun > 1 And Remote_SroSun < 1.1) Then
                     Remote_SroSun = 1
                 End If
-            Case 4
-                ' 90 degree 2-side elbow
+            Case COUNTERSUNKHOLE
                 Remote_SroSun = Remote_SroSun * 0.85
-            Case 5
-                ' 90 degree 3-side tee
+            Case FILLEDHOLE
                 If (Remote_SroSun * 1.21 < 1) Then
                     Remote_SroSun = Remote_SroSun * 1.21
                 Else
@@ -421,18 +418,15 @@ Partial Friend Class frmFailure
         ' And make sure uu and dikc are in the [0,1] interval.
 
         Dim MaxWa, MaxWb, WbBound, WaWbmin As Double
-        If (L_OptGeometry = 1) Then
-            ' 90 degree elbow
+        If (L_OptGeometry = CEN) Then
             MaxWa = 0.75
             MaxWb = 0.45
             WbBound = b
-        ElseIf (L_OptGeometry = 2) Then
-            ' T-Tee
+        ElseIf (L_OptGeometry = SEN) Then
             MaxWa = 0.75
             MaxWb = 0.4
             WbBound = b
-        ElseIf (L_OptGeometry >= 3) Then
-            ' 3-sided pipe or footing, or vertical-legged triangle.
+        ElseIf (L_OptGeometry >= HOLE) Then
             MaxWa = 0
             MaxWb = 0.55
             WbBound = b
@@ -538,8 +532,7 @@ Partial Friend Class frmFailure
             My_TransfmStre = st
         Else
             dum5 = dum2 / dum4
-            If (L_OptGeometry = 1) Then
-                ' 90 degree elbow, both A and W are perpendicular to connecting pipe, use same eq.
+            If (L_OptGeometry = CEN) Then
                 ' X-tic position: A/W, Y-tic position: uprght/rect, both MG and calculated
                 kclCpp = (1 - 0.025 * dum1 * dum1 + 0.06 * (dum1 ^ 4)) * System.Math.Sqrt(1 / System.Math.Cos(Pi * dum1 / 2))
                 kclApp = 1
@@ -554,8 +547,7 @@ Partial Friend Class frmFailure
                 kclWpp = b / Wbase * (kclCpp * System.Math.Sqrt(Pi * a))
                 kclW = dum3 / dum4 * (kclC * System.Math.Sqrt(Pi * dum2))
 
-            ElseIf (L_OptGeometry = 2) Then
-                ' T-tee
+            ElseIf (L_OptGeometry = SEN) Then
                 ' X-tic position: A/W, Y-tic position: uprght/rect
                 kclCpp = 0.265 * ((1 - dum1) ^ 4) + (0.857 + 0.265 * dum1) / ((1 - dum1) ^ 1.5)
                 kclApp = Wbase / b
@@ -569,8 +561,7 @@ Partial Friend Class frmFailure
                 kclWpp = b * b / Wbase / Wbase * (kclCpp * System.Math.Sqrt(Pi * a))
                 kclW = dum3 * dum3 / dum4 / dum4 * (kclC * System.Math.Sqrt(Pi * dum2))
 
-            ElseIf (L_OptGeometry >= 3) Then
-                ' 3-sided pipe or footing, or vertical-legged triangle.
+            ElseIf (L_OptGeometry >= HOLE) Then
                 kclCpp = (3 - 3.13 * dum1 + 3.66 * dum1 * dum1 - 1.53 * (dum1 ^ 3))
                 kclWpp = 1 / kclCpp
                 kclApp = 1
@@ -601,11 +592,11 @@ Partial Friend Class frmFailure
             ElseIf (Wa >= MGrdSizea And Wb >= MGrdSizeb) Then
                 ' out of the right-top interpolating corner (critical case)
                 ' maximum value of the right-top interpolating corner (critical case)
-                If (L_OptGeometry = 1) Then
+                If (L_OptGeometry = CEN) Then
                     My_TransfmStre = Wbase / b / (kclCpp * System.Math.Sqrt(Pi * a))
-                ElseIf (L_OptGeometry = 2) Then
+                ElseIf (L_OptGeometry = SEN) Then
                     My_TransfmStre = Wbase * Wbase / b / b / (kclCpp * System.Math.Sqrt(Pi * a))
-                ElseIf (L_OptGeometry >= 3) Then
+                ElseIf (L_OptGeometry >= HOLE) Then
                     My_TransfmStre = kclWpp
                 End If
             ElseIf (Wa >= 0 And Wa <= MGrdSizea And Wb >= MGrdSizeb) Then

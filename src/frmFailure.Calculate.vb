@@ -365,7 +365,7 @@ Partial Friend Class frmFailure
 
                     If Not (BridgingEstimated + ErrorEstimated > 0.0#) Then
                         MsgBox("Error in the calculations: a+b are less than 0.")
-                    ElseIf G_OptGeometry >= 3 Then
+                    ElseIf G_OptGeometry >= HOLE Then
                         ' For geometries 3 and above, Bridging + Error is taken as the width in
                         ' the R/w < 0.25 and (R + lc)/w < 0.75 reliability test. Failing the test
                         ' only warns and still shows the results.
@@ -405,13 +405,13 @@ Partial Friend Class frmFailure
                     ' Bridging length is shown only for geometries 1 to 3. For geometries 4 and 5
                     ' that box is blanked.
                     Select Case G_OptGeometry
-                        Case 1, 2, 3
+                        Case CEN, SEN, HOLE
                             txtBFOutput2.Text = my_Format(BFTensionNotchedStrainEstimated * BFMidPlaneStrainEstimated, G_DataFormat)
                             txtBFOutput3.Text = my_Format(1000.0# * BridgingLengthEstimated, G_DataFormat)
-                        Case 4
+                        Case COUNTERSUNKHOLE
                             txtBFOutput2.Text = my_Format(BFTensionNotchedStrainEstimated * BFMidPlaneStrainEstimated, G_DataFormat)
                             txtBFOutput3.Text = ""
-                        Case 5
+                        Case FILLEDHOLE
                             txtBFOutput2.Text = my_Format(BFTensionNotchedStrainEstimated * BFMidPlaneStrainEstimated, G_DataFormat)
                             txtBFOutput3.Text = ""
                     End Select

@@ -460,15 +460,15 @@ Partial Friend Class frmFailure
 
             Select Case L_OptGeometry
 
-                Case Is = 1
+                Case Is = CEN
 
                     DataFile = G_CurrentWorkingDirectory & "\CENSTRE.DAT"
 
-                Case Is = 2
+                Case Is = SEN
 
                     DataFile = G_CurrentWorkingDirectory & "\SENSTRE.DAT"
 
-                Case Is = 3, 4, 5
+                Case Is = HOLE, COUNTERSUNKHOLE, FILLEDHOLE
 
                     DataFile = G_CurrentWorkingDirectory & "\HOLESTRE.DAT"
 
@@ -479,15 +479,15 @@ Partial Friend Class frmFailure
         ElseIf CalculateWhat = 1 Then
             Select Case L_OptGeometry
 
-                Case Is = 1
+                Case Is = CEN
 
                     DataFile = G_CurrentWorkingDirectory & "\CENLENG.DAT"
 
-                Case Is = 2
+                Case Is = SEN
 
                     DataFile = G_CurrentWorkingDirectory & "\SENLENG.DAT"
 
-                Case Is = 3, 4, 5
+                Case Is = HOLE, COUNTERSUNKHOLE, FILLEDHOLE
 
                     DataFile = G_CurrentWorkingDirectory & "\HOLELENG.DAT"
 
@@ -654,19 +654,19 @@ Partial Friend Class frmFailure
 
         Select Case L_OptGeometry
 
-            Case Is = 1
+            Case Is = CEN
 
                 lgs1 = (1.0 - 0.025 * alpha * alpha + 0.06 * alpha ^ 4) * Math.Sqrt(1 / Math.Cos(Pi * alpha / 2))
                 RemoteStress = NewStress * borp / totrp
                 Lgmnt_SoSun = NewStress
 
-            Case Is = 2
+            Case Is = SEN
 
                 RemoteStress = NewStress * borp * borp / totrp / totrp
                 lgs1 = 0.265 * (1 - alpha) ^ 4 + (0.857 + 0.265 * alpha) / (1 - alpha) ^ 1.5
                 Lgmnt_SoSun = NewStress * borp / totrp
 
-            Case Is = 3, 4, 5
+            Case Is = HOLE, COUNTERSUNKHOLE, FILLEDHOLE
 
                 RemoteStress = NewStress * borp / totrp
                 Lgmnt_SoSun = NewStress

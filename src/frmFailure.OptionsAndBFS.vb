@@ -12,28 +12,28 @@ Partial Friend Class frmFailure
 		' pass per switch.
 		If Not eventSender.Checked Then Exit Sub
 		If optGeometry0.Checked = True Then
-			G_OptGeometry = 1
+			G_OptGeometry = CEN
 		ElseIf optGeometry1.Checked = True Then
-			G_OptGeometry = 2
+			G_OptGeometry = SEN
 		ElseIf optGeometry2.Checked = True Then
-			G_OptGeometry = 3
+			G_OptGeometry = HOLE
 		ElseIf optGeometry3.Checked = True Then
-			G_OptGeometry = 4
+			G_OptGeometry = COUNTERSUNKHOLE
 		ElseIf optGeometry4.Checked = True Then
-			G_OptGeometry = 5
+			G_OptGeometry = FILLEDHOLE
 		End If
 
         ' Geometries 1 and 2 are sized by a notch length a, and geometries 3 to 5 by a radius R.
         Select Case G_OptGeometry
-            Case 2
+            Case SEN
                 InputOptionGeometry0.Text = "a and b"
                 InputOptionGeometry1.Text = "a and w"
                 InputOptionGeometry2.Text = "a/w and w"
-            Case 1
+            Case CEN
                 InputOptionGeometry0.Text = "a and b"
                 InputOptionGeometry1.Text = "a and w"
                 InputOptionGeometry2.Text = "a/w and w"
-            Case 3 To 5
+            Case HOLE To FILLEDHOLE
                 InputOptionGeometry0.Text = "R and b"
                 InputOptionGeometry1.Text = "R and w"
                 InputOptionGeometry2.Text = "R/w and w"
@@ -42,39 +42,39 @@ Partial Friend Class frmFailure
 		Select Case G_OptAorBorW
 			Case 0
 				Select Case G_OptGeometry
-                    Case 2
+                    Case SEN
                         lblParameter3.Text = "Notch a (mm)"
                         lblParameter4.Text = "Ligament b (mm)"
-                    Case 1
+                    Case CEN
                         lblParameter3.Text = "Semi-notch a (mm)"
                         lblParameter4.Text = "Ligament b (mm)"
-                    Case 3 To 5
+                    Case HOLE To FILLEDHOLE
                         lblParameter3.Text = "Radius R (mm)"
                         lblParameter4.Text = "Ligament b (mm)"
                 End Select
 			Case 1
 				Select Case G_OptGeometry
-                    Case 2
+                    Case SEN
                         InputOptionGeometry1.Text = "a and w"
                         lblParameter3.Text = "Notch a (mm)"
                         lblParameter4.Text = "Full width w (mm)"
-                    Case 1
+                    Case CEN
                         lblParameter3.Text = "Semi-notch a (mm)"
                         lblParameter4.Text = "Semi-width w (mm)"
-                    Case 3 To 5
+                    Case HOLE To FILLEDHOLE
                         lblParameter3.Text = "Radius R (mm)"
                         lblParameter4.Text = "Semi-width w (mm)"
                 End Select
 			Case 2
 				'ap/w enter a/w; rw/wp enter w
 				Select Case G_OptGeometry
-                    Case 2
+                    Case SEN
                         lblParameter3.Text = "a/w"
                         lblParameter4.Text = "Full width w (mm)"
-                    Case 1
+                    Case CEN
                         lblParameter3.Text = "a/w"
                         lblParameter4.Text = "Semi-width w (mm)"
-                    Case 3 To 5
+                    Case HOLE To FILLEDHOLE
                         lblParameter3.Text = "R/w"
                         lblParameter4.Text = "Semi-width w (mm)"
                 End Select

@@ -344,41 +344,41 @@ UserInputDataError:
 			' Only G_OptGeometry values 1 to 5 relabel the inputs. Other values leave the previous
 			' labels.
 			Select Case G_OptGeometry
-				Case 2 'Infinite plate
+				Case SEN 'Infinite plate
 					lblParameter3.Text = "Notch a (mm)"
 					lblParameter4.Text = "Ligament b (mm)"
-				Case 1 'Semi-infinite plate
+				Case CEN 'Semi-infinite plate
 					lblParameter3.Text = "Semi-notch a (mm)"
 					lblParameter4.Text = "Ligament b (mm)"
-				Case 3, 4, 5 'In all finite plates
+				Case HOLE, COUNTERSUNKHOLE, FILLEDHOLE 'In all finite plates
 					lblParameter3.Text = "Radius R (mm)"
 					lblParameter4.Text = "Ligament b (mm)"
 			End Select
 		ElseIf InputOptionGeometry1.Checked Then
 			G_OptAorBorW = 1
 			Select Case G_OptGeometry
-				Case 2 'Infinite plate
+				Case SEN 'Infinite plate
 					'Experimental data are given in many forms - a, and w inputs are simpler
 					InputOptionGeometry0.Text = "a and w" 'see above !
 					lblParameter3.Text = "Notch a (mm)"
 					lblParameter4.Text = "Full width w (mm)"
-				Case 1 'Semi-infinite plate
+				Case CEN 'Semi-infinite plate
 					lblParameter3.Text = "Semi-notch a (mm)"
 					lblParameter4.Text = "Semi-width w (mm)"
-				Case 3, 4, 5 'In all finite plates
+				Case HOLE, COUNTERSUNKHOLE, FILLEDHOLE 'In all finite plates
 					lblParameter3.Text = "Radius R (mm)"
 					lblParameter4.Text = "Semi-width w (mm)"
 			End Select
 		ElseIf InputOptionGeometry2.Checked Then
 			G_OptAorBorW = 2
 			Select Case G_OptGeometry
-				Case 2 'Infinite plate
+				Case SEN 'Infinite plate
 					lblParameter3.Text = "a/w"
 					lblParameter4.Text = "Full width w (mm)"
-				Case 1 'Semi-infinite plate
+				Case CEN 'Semi-infinite plate
 					lblParameter3.Text = "a/w"
 					lblParameter4.Text = "Semi-width w (mm)"
-				Case 3, 4, 5 'In all finite plates
+				Case HOLE, COUNTERSUNKHOLE, FILLEDHOLE 'In all finite plates
 					lblParameter3.Text = "R/w"
 					lblParameter4.Text = "Semi-width w (mm)"
 			End Select
