@@ -331,7 +331,7 @@ Partial Friend Class frmFailure
         End If
 		
 		Select Case L_OptAorBorW
-			Case 0
+			Case A_AND_B
 				' A and B.
                 a = L_BFInputData(2)
                 b = L_BFInputData(3)
@@ -339,7 +339,7 @@ Partial Friend Class frmFailure
                 borp = b / rp
 
             ' Slot 3 is the total width W. For example, 3 and 10 give a = 3, b = 7.
-            Case 1
+            Case A_AND_W
                 ' A and W
                 a = L_BFInputData(2)
                 b = L_BFInputData(3) - a
@@ -348,7 +348,7 @@ Partial Friend Class frmFailure
 
             ' Slot 2 is a fraction of W. For example, 0.3 and 10 give a = 3, b = 7. Any other
             ' L_OptAorBorW leaves a and b at 0, and aorp and borp unset.
-            Case 2
+            Case AOW_AND_W
                 ' C and W
                 a = L_BFInputData(2) * L_BFInputData(3)
                 b = L_BFInputData(3) - a

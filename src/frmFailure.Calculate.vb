@@ -53,10 +53,10 @@ Partial Friend Class frmFailure
         ReDim FailedPlyNumber(G_NumberOfPlies)
         For I = 1 To G_NumberOfPlies
             ' Strength data are required for every ply except in the Bazant-Fleck case (option 4),
-            ' where a ply may skip them when the unnotched strength is typed in (G_OptUnNotch = 1)
-            ' or when its |angle| exceeds F_MaxAngle. And binds tighter than Or here, so both
+            ' where a ply may skip them when the unnotched strength is typed in (UNNOTCH_INPUTTED) or
+            ' when its |angle| exceeds F_MaxAngle. And binds tighter than Or here, so both
             ' exemptions apply only with option 4.
-            If G_StatusPlyStrength(I) = 0 And Not (G_OptUnNotch = 1 And G_OptLaminaFailure = BF_COMPRESSIVE Or (Not G_OptUnNotch = 1 And G_OptLaminaFailure = BF_COMPRESSIVE And Math.Abs(G_PlyAngle(I)) > F_MaxAngle)) Then
+            If G_StatusPlyStrength(I) = 0 And Not (G_OptUnNotch = UNNOTCH_INPUTTED And G_OptLaminaFailure = BF_COMPRESSIVE Or (Not G_OptUnNotch = UNNOTCH_INPUTTED And G_OptLaminaFailure = BF_COMPRESSIVE And Math.Abs(G_PlyAngle(I)) > F_MaxAngle)) Then
                 MsgBox(" Strength data for ply number " & CStr(I) & " are not complete. Please re-enter.")
                 Exit Sub
             End If
@@ -70,14 +70,14 @@ Partial Friend Class frmFailure
             grdPly.Rows(0).Selected = True
         End If
 
-        ' With G_OptUnNotch = 1 the user types the unnotched strength into txtBFOutput0, so that
+        ' With UNNOTCH_INPUTTED the user types the unnotched strength into txtBFOutput0, so that
         ' box is cleared only for options 0 and 2, where the analysis writes it.
-        If G_OptUnNotch = 1 Then
+        If G_OptUnNotch = UNNOTCH_INPUTTED Then
             StrUnNotch = ""
-        ElseIf G_OptUnNotch = 0 Then
+        ElseIf G_OptUnNotch = UNNOTCH_PREDICTED Then
             txtBFOutput0.Text = ""
             StrUnNotch = " Only the unnotched strength will be calculated."
-        ElseIf G_OptUnNotch = 2 Then
+        ElseIf G_OptUnNotch = PLYSTRENGTHS_INPUT Then
             txtBFOutput0.Text = ""
             StrUnNotch = " Only the unnotched strength will be calculated."
         End If
@@ -110,16 +110,16 @@ Partial Friend Class frmFailure
         ' Bridging concept is only implemented for Bazant-Fleck fracture mechanics analysis
         If G_OptLaminaFailure = BF_COMPRESSIVE Then
 
-            If G_OptToughGivenOrPred = 0 Or G_OptToughGivenOrPred = 1 Then
+            If G_OptToughGivenOrPred = KC_GIVEN Or G_OptToughGivenOrPred = G_GIVEN Then
                 If txtParameter3.Text = "" Or txtParameter4.Text = "" Or txtParameter5.Text = "" Then
                     G_StatusBFS = 0
                     MsgBox("Data for the bridging analysis is incomplete." & StrUnNotch)
 
                 Else
-                    ' With G_OptAorBorW = 2 the first parameter is the ratio a/w, which the checks
+                    ' With AOW_AND_W the first parameter is the ratio a/w, which the checks
                     ' below keep between 0 and 1, so it is not divided by 1000. Lengths are
                     ' divided, e.g. 5 becomes 0.005.
-                    If G_OptAorBorW = 2 Then
+                    If G_OptAorBorW = AOW_AND_W Then
                         G_BFInputData(2) = Val(txtParameter3.Text)
                     Else
                         G_BFInputData(2) = Val(txtParameter3.Text) / 1000.0#
@@ -131,7 +131,7 @@ Partial Friend Class frmFailure
             End If
             If G_StatusBFS <> 0 Then
                 Select Case G_OptAorBorW '----SELECT GEOMETRY
-                    Case 0
+                    Case A_AND_B
                         If Val(txtParameter3.Text) <= 0.0# Then
                             MsgBox(" a<=0; please check input. No bridging analysis will be performed." & StrUnNotch)
                             G_StatusBFS = 0
@@ -139,7 +139,7 @@ Partial Friend Class frmFailure
                             MsgBox(" b<=0; please check input. No bridging analysis will be performed." & StrUnNotch)
                             G_StatusBFS = 0
                         End If
-                    Case 1
+                    Case A_AND_W
                         If Val(txtParameter3.Text) <= 0.0# Then
                             MsgBox(" a<=0; please check input. No bridging analysis will be performed." & StrUnNotch)
                             G_StatusBFS = 0
@@ -147,7 +147,7 @@ Partial Friend Class frmFailure
                             MsgBox(" w<=a; please check input. No bridging analysis will be performed." & StrUnNotch)
                             G_StatusBFS = 0
                         End If
-                    Case 2
+                    Case AOW_AND_W
                         If Val(txtParameter3.Text) <= 0.0# Then
                             MsgBox(" a/w <= 0. No bridging analysis will be performed. Please check the inputs.")
                             G_StatusBFS = 0
@@ -164,9 +164,9 @@ Partial Friend Class frmFailure
 
             If G_StatusBFS = -1 Then
 
-                If G_OptToughGivenOrPred = 0 Then
+                If G_OptToughGivenOrPred = KC_GIVEN Then
                     FailStrainEstimated = G_BFInputData(4) 'Kc
-                ElseIf G_OptToughGivenOrPred = 1 Then
+                ElseIf G_OptToughGivenOrPred = G_GIVEN Then
                     If G_EngngConstant(6) <= 0.0# Then
                         G_BFInputData(4) = 0.0#
                         MsgBFAppliedScalor = "The calculated laminate equivalent stiffness (for calculating Kc from Gc) is zero or negative. " & Chr(13) & "This may arise with an unsymmetric laminate, where an equivalent stiffness is inappropriate. " & Chr(13) & "In this case please input a fracture toughness Kc instead. " & Chr(13) & "No bridging analysis will be performed."
@@ -292,7 +292,7 @@ Partial Friend Class frmFailure
                     Call FailureTsaiWu(G_NumberOfPlies, G_LaminaFailStrength, G_PlyStress, G_PlyAngle, TempForce, NumberOfFailedPlies, FailedPlyNumber, F_FailForce)
                 ElseIf G_OptLaminaFailure = BF_COMPRESSIVE Then
                     '   BFS criterion only accepts homogeneous axial load. The following case also avoids apparently inconsistent results when Nxy=0.
-                    If G_OptOutputStress = 0 Then 'time-averaged stress in matrix
+                    If G_OptOutputStress = OutputStress Then 'time-averaged stress in matrix
                         ' Option 0 keeps the BF outputs as stresses. Otherwise the factor below
                         ' turns a stress into microstrain, and every BF output is multiplied by
                         ' it.
@@ -308,7 +308,7 @@ Partial Friend Class frmFailure
                             Exit Sub
                         End If
                     End If
-                    If G_OptUnNotch <> 1 Then
+                    If G_OptUnNotch <> UNNOTCH_INPUTTED Then
 
                         G_PlotMsgs1 = -1
                         G_PlotMsgs2 = -1
@@ -345,7 +345,7 @@ Partial Friend Class frmFailure
                             G_StatusDirty = -1
                             Exit Sub
                         End If
-                    ElseIf G_OptUnNotch = 1 Then
+                    ElseIf G_OptUnNotch = UNNOTCH_INPUTTED Then
                         ' The typed unnotched value is converted back to a stress by dividing by
                         ' the same factor used for output. No ply-failure analysis runs on this
                         ' path.

@@ -357,11 +357,11 @@ Partial Friend Class frmFailure
         TempX1 = MATHS.My_Log10(X1)
         TempX2 = MATHS.My_Log10(X2)
 
-        OLine = 1  'wanted to interpolate backlength (Y1) data set
+        OLine = BUCKLE_LENGTH  'wanted to interpolate backlength (Y1) data set
         Call BcInt_ReadTableFormC(L_OptGeometry, OLine, TempX1, TempX2, TempC, MGrda0, MGrdb0, MGrdSizea, MGrdSizeb, X1L, X1U, X2L, X2U2)
         Call BcInt_CToWantedY(X1L, X1U, X2L, X2U2, TempX1, TempX2, TempC, interp_bklength)
 
-        OLine = 2  'wanted to interpolate stresses (Y2) data set
+        OLine = LIGAMENT_STRESS  'wanted to interpolate stresses (Y2) data set
         Call BcInt_ReadTableFormC(L_OptGeometry, OLine, TempX1, TempX2, TempC, MGrda0, MGrdb0, MGrdSizea, MGrdSizeb, X1L, X1U, X2L, X2U2)
         Call BcInt_CToWantedY(X1L, X1U, X2L, X2U2, TempX1, TempX2, TempC, interp_stress)
 
@@ -456,7 +456,7 @@ Partial Friend Class frmFailure
         DataFile = ""
 
 
-        If CalculateWhat = 2 Then
+        If CalculateWhat = LIGAMENT_STRESS Then
 
             Select Case L_OptGeometry
 
@@ -476,7 +476,7 @@ Partial Friend Class frmFailure
 
             End Select
 
-        ElseIf CalculateWhat = 1 Then
+        ElseIf CalculateWhat = BUCKLE_LENGTH Then
             Select Case L_OptGeometry
 
                 Case Is = CEN

@@ -40,7 +40,7 @@ Partial Friend Class frmFailure
         End Select
 		' The labels also depend on G_OptAorBorW, which this handler reads but never sets.
 		Select Case G_OptAorBorW
-			Case 0
+			Case A_AND_B
 				Select Case G_OptGeometry
                     Case SEN
                         lblParameter3.Text = "Notch a (mm)"
@@ -52,7 +52,7 @@ Partial Friend Class frmFailure
                         lblParameter3.Text = "Radius R (mm)"
                         lblParameter4.Text = "Ligament b (mm)"
                 End Select
-			Case 1
+			Case A_AND_W
 				Select Case G_OptGeometry
                     Case SEN
                         InputOptionGeometry1.Text = "a and w"
@@ -65,7 +65,7 @@ Partial Friend Class frmFailure
                         lblParameter3.Text = "Radius R (mm)"
                         lblParameter4.Text = "Semi-width w (mm)"
                 End Select
-			Case 2
+			Case AOW_AND_W
 				'ap/w enter a/w; rw/wp enter w
 				Select Case G_OptGeometry
                     Case SEN
@@ -88,11 +88,11 @@ Partial Friend Class frmFailure
 		If Initialising = True Then Exit Sub
 		If Not eventSender.Checked Then Exit Sub
 		If optOutputStress0.Checked = True Then
-			G_OptOutputStress = 0
+			G_OptOutputStress = OutputStress
 			lblBFOutput0.Text = "Sigma_L (MPa)"
 			lblBFOutput2.Text = "Remote stress_L (MPa)"
 		ElseIf optOutputStress1.Checked = True Then 
-			G_OptOutputStress = 1
+			G_OptOutputStress = OutputStrain
 			lblBFOutput0.Text = "Strain_L (microstrain)"
 			lblBFOutput2.Text = "Remote strain_L (u-strain)"
 		End If
@@ -113,7 +113,7 @@ Partial Friend Class frmFailure
 		' Moving straight between modes 0 and 2 changes what the stored ply strengths mean (k,
 		' phi, kink against SL-, SLT), so every ply strength and its status are zeroed. A move
 		' into or out of mode 1 keeps them.
-		If (G_OptUnNotch = 0 And optUnnotch1.Checked = True) Or (G_OptUnNotch = 2 And optUnnotch0.Checked = True) Then
+		If (G_OptUnNotch = UNNOTCH_PREDICTED And optUnnotch1.Checked = True) Or (G_OptUnNotch = PLYSTRENGTHS_INPUT And optUnnotch0.Checked = True) Then
 			For i = 1 To G_NumberOfPlies 'When MDI form activated (before showing this form) has set G_MaxNumberOfPlies=G_NumberOfPlies
 				G_StatusPlyStrength(i) = 0
 				For j = 1 To 5
@@ -142,7 +142,7 @@ Partial Friend Class frmFailure
 		grdOutputStresses4.Text = ""
 		grdOutputStresses5.Text = ""
 		If optUnnotch0.Checked = True Then
-			G_OptUnNotch = 0 'Enter all from database -> primary data.
+			G_OptUnNotch = UNNOTCH_PREDICTED 'Enter all from database -> primary data.
 			lblParameter0.Text = "Matrix shear strength k (MPa)"
 			lblParameter1.Text = "Fibre waviness phi (deg.)"
 			lblParameter0.Visible = True
@@ -160,7 +160,7 @@ Partial Friend Class frmFailure
 			hlpFibreWaviness.Visible = True
 			hlpKinkAngle.Visible = True
 		ElseIf optUnnotch2.Checked = True Then 
-			G_OptUnNotch = 1 'Enter the remote strain then there is no kinking
+			G_OptUnNotch = UNNOTCH_INPUTTED 'Enter the remote strain then there is no kinking
 			lblParameter0.Visible = False
 			lblParameter1.Visible = False
 			lblParameter2.Visible = False
@@ -176,7 +176,7 @@ Partial Friend Class frmFailure
 			hlpFibreWaviness.Visible = False
 			hlpKinkAngle.Visible = False
 		ElseIf optUnnotch1.Checked = True Then 
-			G_OptUnNotch = 2 'Enter the microbuckling values and there is no database
+			G_OptUnNotch = PLYSTRENGTHS_INPUT 'Enter the microbuckling values and there is no database
 			lblParameter0.Text = "Longitudinal compressive strength SL- (MPa)"
 			lblParameter1.Text = "In-plane shear strength SLT (MPa)"
 			lblParameter0.Visible = True
@@ -202,7 +202,7 @@ Partial Friend Class frmFailure
 	''' </summary>
 	Private Sub Fill_PlyProps_Nozeros(ByRef K As Short)
 		If K > G_NumberOfPlies Or K < 1 Then Exit Sub
-		If G_OptUnNotch <> 1 And G_LaminaFailStrength(1, K) = 0 Then Exit Sub
+		If G_OptUnNotch <> UNNOTCH_INPUTTED And G_LaminaFailStrength(1, K) = 0 Then Exit Sub
 		' Failure option 4 shows the first three values in the parameter boxes, and the other
 		' options show all five in the strength boxes.
 		If G_OptLaminaFailure <> BF_COMPRESSIVE Then
@@ -241,20 +241,20 @@ Partial Friend Class frmFailure
 		If G_OptLaminaFailure <> BF_COMPRESSIVE Then Exit Sub
 		' A first value of 0 means nothing is stored, and the boxes are left unchanged.
 		If G_BFInputData(1) = 0 Then Exit Sub
-		If G_OptUnNotch = 1 Then
+		If G_OptUnNotch = UNNOTCH_INPUTTED Then
 			txtBFOutput0.Text = my_Format(G_BFInputData(1), G_DataFormat)
-		ElseIf G_OptUnNotch <> 1 Then
+		ElseIf G_OptUnNotch <> UNNOTCH_INPUTTED Then
 			txtBFOutput0.Text = ""
 		End If
 		' Lengths are stored in metres and shown in mm, for example 0.005 shows as 5. With
-		' G_OptAorBorW = 2, parameter 3 is the ratio a/w or R/w and is shown unscaled.
-		If G_OptAorBorW = 2 Then
+		' AOW_AND_W, parameter 3 is the ratio a/w or R/w and is shown unscaled.
+		If G_OptAorBorW = AOW_AND_W Then
 			txtParameter3.Text = my_Format(G_BFInputData(2), G_DataFormat)
 		Else 
 			txtParameter3.Text = my_Format(G_BFInputData(2) * 1000, G_DataFormat)
 		End If
 		txtParameter4.Text = my_Format(G_BFInputData(3) * 1000, G_DataFormat)
-		If G_OptToughGivenOrPred = 2 Then
+		If G_OptToughGivenOrPred = TOUGH_PREDICTED Then
 			txtParameter5.Text = ""
 		Else
 			txtParameter5.Text = my_Format(G_BFInputData(4), G_DataFormat)
@@ -325,7 +325,7 @@ Partial Friend Class frmFailure
                 Beta(j) = 1E+20
             Else
                 CountBF_0_compare_0 = j
-                If L_OptUnNotch = 0 Then
+                If L_OptUnNotch = UNNOTCH_PREDICTED Then
                     'Notch Filled version of code
                     L_xyBendingStress = -L_Force(1) / L_TotalThickness
                     L_Sigma_L = -L_PlyStress(1, 6, CountBF_0_compare_0) / L_xyBendingStress
@@ -386,7 +386,7 @@ Partial Friend Class frmFailure
                     ' Remote stress at microbuckling. For example a first strength value of 75 and
                     ' BetaUnnotch 0.0519 give 1445.
                     Beta(j) = L_SigmaLc / BetaUnnotch
-                ElseIf L_OptUnNotch = 2 Then 
+                ElseIf L_OptUnNotch = PLYSTRENGTHS_INPUT Then 
                     'Unnotched compressive strength is entered directly
                     L_Sigma_L = L_PlyStress(1, 6, j)
                     L_Beta2 = L_PlyStress(3, 6, j)

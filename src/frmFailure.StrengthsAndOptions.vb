@@ -43,12 +43,12 @@ Partial Friend Class frmFailure
 			Exit Sub
 		End If
 
-		' The status is cleared before validation. Every error exit, and the G_OptUnNotch = 1
+		' The status is cleared before validation. Every error exit, and the UNNOTCH_INPUTTED
 		' exit, therefore leaves this ply marked as not entered.
 		G_StatusPlyStrength(Pll) = False
 
 		'If delaminating, kill off previous calculations
-		If G_OptLaminaFailure = BF_COMPRESSIVE And G_OptUnNotch <> 1 Then txtBFOutput0.Text = ""
+		If G_OptLaminaFailure = BF_COMPRESSIVE And G_OptUnNotch <> UNNOTCH_INPUTTED Then txtBFOutput0.Text = ""
 		'txtBFOutput1 can stay unchanged (does not affect local ply strength).
 		'Special: Geometry data can stay unchanged (laminate geometry not affected by ply strength data).
 
@@ -83,10 +83,10 @@ Partial Friend Class frmFailure
 		' of the five strengths used by the other criteria.
 		If G_OptLaminaFailure = BF_COMPRESSIVE Then
 			'First establish delamination parameters
-			If G_OptUnNotch = 1 Then
+			If G_OptUnNotch = UNNOTCH_INPUTTED Then
 				'if opt for direct input to delam (no notch), do not enter data into this datagrid
 				Exit Sub
-			ElseIf G_OptUnNotch = 2 Then
+			ElseIf G_OptUnNotch = PLYSTRENGTHS_INPUT Then
 				'Perform an option to input data directly into this datagrid
 				'We want a1 and a2 for general laminated plate
 				If Val(txtParameter0.Text) <= 0 Or Val(txtParameter1.Text) <= 0 Then
@@ -98,7 +98,7 @@ Partial Friend Class frmFailure
 					G_LaminaFailStrength(1, Pll) = Val(txtParameter0.Text)
 					G_LaminaFailStrength(2, Pll) = Val(txtParameter1.Text)
 				End If
-			ElseIf G_OptUnNotch = 0 Then
+			ElseIf G_OptUnNotch = UNNOTCH_PREDICTED Then
 				'criterion is to assume opt 0, 1 or 2 specified above, and try to calculate
 				If txtParameter0.Text = "" Or txtParameter1.Text = "" Or txtParameter2.Text = "" Then
 					' Only empty fields are caught here. Non-numeric text reaches the range checks
@@ -340,7 +340,7 @@ UserInputDataError:
 		'This routine ensures that the input labels are correctly located according to the
 		'type of input that is selected. It only affects the Gfrac/BFS form.
 		If InputOptionGeometry0.Checked Then
-			G_OptAorBorW = 0
+			G_OptAorBorW = A_AND_B
 			' Only G_OptGeometry values 1 to 5 relabel the inputs. Other values leave the previous
 			' labels.
 			Select Case G_OptGeometry
@@ -355,7 +355,7 @@ UserInputDataError:
 					lblParameter4.Text = "Ligament b (mm)"
 			End Select
 		ElseIf InputOptionGeometry1.Checked Then
-			G_OptAorBorW = 1
+			G_OptAorBorW = A_AND_W
 			Select Case G_OptGeometry
 				Case SEN 'Infinite plate
 					'Experimental data are given in many forms - a, and w inputs are simpler
@@ -370,7 +370,7 @@ UserInputDataError:
 					lblParameter4.Text = "Semi-width w (mm)"
 			End Select
 		ElseIf InputOptionGeometry2.Checked Then
-			G_OptAorBorW = 2
+			G_OptAorBorW = AOW_AND_W
 			Select Case G_OptGeometry
 				Case SEN 'Infinite plate
 					lblParameter3.Text = "a/w"
@@ -396,10 +396,10 @@ UserInputDataError:
 		txtBFOutput2.Text = ""
 		txtBFOutput3.Text = ""
 		If InputOptionToughness0.Checked Then
-			G_OptToughGivenOrPred = 0
+			G_OptToughGivenOrPred = KC_GIVEN
 			lblParameter5.Text = "Kc (MPa m^1/2)"
 		ElseIf InputOptionToughness1.Checked Then
-			G_OptToughGivenOrPred = 1
+			G_OptToughGivenOrPred = G_GIVEN
 			lblParameter5.Text = "Gc (kJ/m^2)"
 		End If
 	End Sub
@@ -473,7 +473,7 @@ UserInputDataError:
 			cmdDatabase.enabled = False
 			' The entry buttons disabled here are enabled again only when a criterion other than 4
 			' is chosen.
-			If G_OptUnNotch = 1 Then
+			If G_OptUnNotch = UNNOTCH_INPUTTED Then
 				'Further inhibit any strength input
 				cmdEnterHighlightedPlyStrength.Enabled = False
 				cmdEnterAllPlyStrengths.Enabled = False
