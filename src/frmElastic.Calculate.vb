@@ -23,7 +23,7 @@ Partial Friend Class frmElastic
 
 		Dim M As Short
 
-		Dim G_StatusMatrix As Short
+		Dim L_StatusMatrix As Short
 
 		
 		L_StatusCompliance = 0 'Status not OK at the start
@@ -34,8 +34,8 @@ Partial Friend Class frmElastic
 		'Calculates the inverse of laminate stiffness
 		M = 6
 		
-		Call MATHS.MatrxInverse(M, L_Stiffness, L_Compliance, G_StatusMatrix)
-		If (G_StatusMatrix <> 0) Then
+		Call MATHS.MatrxInverse(M, L_Stiffness, L_Compliance, L_StatusMatrix)
+		If (L_StatusMatrix <> 0) Then
 			L_StatusCompliance = -1
 			Exit Sub 'This statement actually is not needed.
 		End If
@@ -50,8 +50,8 @@ Partial Friend Class frmElastic
 		'++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
 
 		
-		Dim G_Ex, G_Ey, G_Gxy As Double
-		Dim G_nyx, G_nxy, G_EFC, G_Eeff As Double
+		Dim L_Ex, L_Ey, L_Gxy As Double
+		Dim L_nyx, L_nxy, L_EFC, L_Eeff As Double
 		
 		If (L_TotalThickness = 0) Then
 			MsgBox(" TotalThickness=0! Please check.")
@@ -61,35 +61,35 @@ Partial Friend Class frmElastic
 		' Unless both statuses are -1, all G_ values stay 0 and the formulas below run on zeros.
 		If (L_StatusStiffness = -1 And L_StatusCompliance = -1) Then
 			'This part calculates from L_Compliance
-			G_Ex = 1 / L_Compliance(1, 1) / L_TotalThickness
-			G_Ey = 1 / L_Compliance(2, 2) / L_TotalThickness
-			G_Gxy = 1 / L_Compliance(3, 3) / L_TotalThickness
+			L_Ex = 1 / L_Compliance(1, 1) / L_TotalThickness
+			L_Ey = 1 / L_Compliance(2, 2) / L_TotalThickness
+			L_Gxy = 1 / L_Compliance(3, 3) / L_TotalThickness
 			' Poisson's ratios are ratios of compliance terms, so the thickness cancels out and is
 			' not divided here.
-			G_nyx = -L_Compliance(1, 2) / L_Compliance(1, 1)
-			G_nxy = -L_Compliance(2, 1) / L_Compliance(2, 2)
+			L_nyx = -L_Compliance(1, 2) / L_Compliance(1, 1)
+			L_nxy = -L_Compliance(2, 1) / L_Compliance(2, 2)
 		End If
 		' Calculates extensional stiffness coefficient
-		G_EFC = System.Math.Sqrt(System.Math.Sqrt(G_Ey / G_Ex) - G_nxy + G_Ey / (2 * G_Gxy))
-		' A zero G_EFC would make the division below infinite, so E' is set to 0 instead and the
+		L_EFC = System.Math.Sqrt(System.Math.Sqrt(L_Ey / L_Ex) - L_nxy + L_Ey / (2 * L_Gxy))
+		' A zero L_EFC would make the division below infinite, so E' is set to 0 instead and the
 		' other constants are still stored.
-		If (MATHS.My_IsEqual(G_EFC, 0, 1.0E-12) = -1) Then
+		If (MATHS.My_IsEqual(L_EFC, 0, 1.0E-12) = -1) Then
 			MsgBox(" Divided by 0 in E'! Physically impossible. Please check the input data. Set E'=0.")
-			G_Eeff = 0
+			L_Eeff = 0
 		Else
-			' Example: Ex = Ey = 100e9, nxy = 0.3, Gxy = 5e9 gives G_EFC = Sqrt(1 - 0.3 + 10) =
-			' 3.271, so G_Eeff = Sqrt(2e22) / 3.271 = 4.32e10.
-			G_Eeff = System.Math.Sqrt(2 * G_Ey * G_Ex) / G_EFC
+			' Example: Ex = Ey = 100e9, nxy = 0.3, Gxy = 5e9 gives L_EFC = Sqrt(1 - 0.3 + 10) =
+			' 3.271, so L_Eeff = Sqrt(2e22) / 3.271 = 4.32e10.
+			L_Eeff = System.Math.Sqrt(2 * L_Ey * L_Ex) / L_EFC
 		End If
 		
 		
 		'Store all engineering constants
-		L_EngngConstant(1) = G_Ex 'E_1 (Pa)
-		L_EngngConstant(2) = G_Ey 'E_2
-		L_EngngConstant(3) = G_Gxy 'G_12
-		L_EngngConstant(4) = G_nyx 'minor Poisson's ratio
-		L_EngngConstant(5) = G_nxy 'major Poisson's ratio
-		L_EngngConstant(6) = G_Eeff 'Effective stiffness modulus
+		L_EngngConstant(1) = L_Ex 'E_1 (Pa)
+		L_EngngConstant(2) = L_Ey 'E_2
+		L_EngngConstant(3) = L_Gxy 'G_12
+		L_EngngConstant(4) = L_nyx 'minor Poisson's ratio
+		L_EngngConstant(5) = L_nxy 'major Poisson's ratio
+		L_EngngConstant(6) = L_Eeff 'Effective stiffness modulus
 		
 	End Sub
 	
@@ -115,7 +115,7 @@ Partial Friend Class frmElastic
 		
 		L_StatusStiffness = 0 'Status not OK at the start
 		' Indexed 0 to L_NumberOfPlies so that Z(0) has a slot before ply 1.
-		Dim G_SumPlyThickness(L_NumberOfPlies) As Double
+		Dim L_SumPlyThickness(L_NumberOfPlies) As Double
 		
 		If (L_NumberOfPlies = 0) Then
 			MsgBox("No data for total number of plies. Please check.")
@@ -137,16 +137,16 @@ Partial Friend Class frmElastic
 		'Calculate the absolute ply joint coordinates Z_0...Z_n
 		' with the laminate mid-plane z=0, so that Z(0)=-0.5*TotalThickness
 		For z = 0 To L_NumberOfPlies
-			G_SumPlyThickness(z) = 0
+			L_SumPlyThickness(z) = 0
 			If (z > 0) Then
-				G_SumPlyThickness(z) = 0
+				L_SumPlyThickness(z) = 0
 				For q = 1 To z
-					G_SumPlyThickness(z) = G_SumPlyThickness(z) + L_PlyThickness(q)
+					L_SumPlyThickness(z) = L_SumPlyThickness(z) + L_PlyThickness(q)
 				Next q
 			End If
 			' Z runs from -h/2 to +h/2. Example: plies of 1, 2 and 1 mm give h = 4, so Z(0..3) =
 			' -2, -1, 1, 2 mm.
-			L_JointZCoor(z) = G_SumPlyThickness(z) - 0.5 * L_TotalThickness
+			L_JointZCoor(z) = L_SumPlyThickness(z) - 0.5 * L_TotalThickness
 		Next z
 		
 		' Z(0) must already be set before this call, since FormMatrix receives the joint
@@ -233,12 +233,10 @@ Partial Friend Class frmElastic
 	
 	Private Sub cmdChangeThicknesses_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdChangeThicknesses.Click
 		'=========================================================================================================
-		Static G_PlyThicknessTemp(5) As Double
-		
 		Dim MaxPlyNumberTemp As Short
 		Dim q As Short
 		Dim Response As String
-		Dim G_ThicknessTemp As Double
+		Dim L_ThicknessTemp As Double
 		
 		
 		If (G_NumberOfPlies <= 0) Then Exit Sub
@@ -267,7 +265,7 @@ Partial Friend Class frmElastic
 			Exit Sub
 		End If
 		' Read once before the loop, because the loop rewrites txtplyinfo2 for each ply.
-		G_ThicknessTemp = VB.Val(txtplyinfo2.Text) / 1000 'in m
+		L_ThicknessTemp = VB.Val(txtplyinfo2.Text) / 1000 'in m
 		For q = 1 To MaxPlyNumberTemp
 			' For each ply, its stored angle and the new thickness are put into the input boxes.
 			' They are then saved through cmdEnter_Click, just as a manual entry would be.
@@ -275,7 +273,7 @@ Partial Friend Class frmElastic
 			txtplyinfo0.Text = CStr(q)
 			txtplyinfo1.Text = CStr(G_PlyAngle(q))
 			'Change only the thicknesses of Plies_1 to n unless G_OptSymmerty=-1
-			txtplyinfo2.Text = CStr(G_ThicknessTemp * 1000)
+			txtplyinfo2.Text = CStr(L_ThicknessTemp * 1000)
 			cmdEnter_Click(cmdEnter, New System.EventArgs())
 		Next q
 		
@@ -283,7 +281,7 @@ Partial Friend Class frmElastic
 		Call Fill_PlyProps(1)
 		txtplyinfo0.Text = CStr(1)
 		txtplyinfo1.Text = CStr(G_PlyAngle(1))
-		txtplyinfo2.Text = CStr(G_ThicknessTemp * 1000)
+		txtplyinfo2.Text = CStr(L_ThicknessTemp * 1000)
 		' Row 0 is selected so that the grid matches the ply 1 data now in the input boxes.
 		grdPly.ClearSelection()
 		grdPly.Rows(0).Selected = True

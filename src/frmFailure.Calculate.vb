@@ -23,10 +23,10 @@ Partial Friend Class frmFailure
         Dim I, J As Short
         Dim TempForce(6) As Double
         Dim NumberOfFailedPlies As Short
-        ' This is a local that starts at 0 on every click. If G_OptToughGivenOrPred is neither 0
+        ' L_StatusBFS starts at 0 on every click. If G_OptToughGivenOrPred is neither 0
         ' nor 1 it stays 0 and the bridging analysis is skipped.
-        Dim G_StatusBFS As Short
-        Dim G_StatusBridging As Boolean
+        Dim L_StatusBFS As Short
+        Dim L_StatusBridging As Boolean
         Dim MaxForceComponent As Double
         Dim VFailForce As Double
         Dim FailedPlyNumber() As Short
@@ -112,7 +112,7 @@ Partial Friend Class frmFailure
 
             If G_OptToughGivenOrPred = KC_GIVEN Or G_OptToughGivenOrPred = G_GIVEN Then
                 If txtParameter3.Text = "" Or txtParameter4.Text = "" Or txtParameter5.Text = "" Then
-                    G_StatusBFS = 0
+                    L_StatusBFS = 0
                     MsgBox("Data for the bridging analysis is incomplete." & StrUnNotch)
 
                 Else
@@ -126,43 +126,43 @@ Partial Friend Class frmFailure
                     End If
                     G_BFInputData(3) = Val(txtParameter4.Text) / 1000.0#
                     G_BFInputData(4) = Val(txtParameter5.Text)
-                    G_StatusBFS = -1
+                    L_StatusBFS = -1
                 End If
             End If
-            If G_StatusBFS <> 0 Then
+            If L_StatusBFS <> 0 Then
                 Select Case G_OptAorBorW '----SELECT GEOMETRY
                     Case A_AND_B
                         If Val(txtParameter3.Text) <= 0.0# Then
                             MsgBox(" a<=0; please check input. No bridging analysis will be performed." & StrUnNotch)
-                            G_StatusBFS = 0
+                            L_StatusBFS = 0
                         ElseIf Val(txtParameter4.Text) <= 0.0# Then
                             MsgBox(" b<=0; please check input. No bridging analysis will be performed." & StrUnNotch)
-                            G_StatusBFS = 0
+                            L_StatusBFS = 0
                         End If
                     Case A_AND_W
                         If Val(txtParameter3.Text) <= 0.0# Then
                             MsgBox(" a<=0; please check input. No bridging analysis will be performed." & StrUnNotch)
-                            G_StatusBFS = 0
+                            L_StatusBFS = 0
                         ElseIf Val(txtParameter4.Text) <= Val(txtParameter3.Text) Then
                             MsgBox(" w<=a; please check input. No bridging analysis will be performed." & StrUnNotch)
-                            G_StatusBFS = 0
+                            L_StatusBFS = 0
                         End If
                     Case AOW_AND_W
                         If Val(txtParameter3.Text) <= 0.0# Then
                             MsgBox(" a/w <= 0. No bridging analysis will be performed. Please check the inputs.")
-                            G_StatusBFS = 0
+                            L_StatusBFS = 0
                         ElseIf Val(txtParameter3.Text) >= 1.0# Then
                             MsgBox(" a/w >= 1. No bridging analysis will be performed. Please check the inputs.")
-                            G_StatusBFS = 0
+                            L_StatusBFS = 0
                         ElseIf Val(txtParameter4.Text) <= 0.0# Then
                             MsgBox(" w <= 0. No bridging analysis will be performed. Please check the inputs.")
-                            G_StatusBFS = 0
+                            L_StatusBFS = 0
                         End If
                     Case Else
                 End Select
             End If
 
-            If G_StatusBFS = -1 Then
+            If L_StatusBFS = -1 Then
 
                 If G_OptToughGivenOrPred = KC_GIVEN Then
                     FailStrainEstimated = G_BFInputData(4) 'Kc
@@ -171,7 +171,7 @@ Partial Friend Class frmFailure
                         G_BFInputData(4) = 0.0#
                         MsgBFAppliedScalor = "The calculated laminate equivalent stiffness (for calculating Kc from Gc) is zero or negative. " & Chr(13) & "This may arise with an unsymmetric laminate, where an equivalent stiffness is inappropriate. " & Chr(13) & "In this case please input a fracture toughness Kc instead. " & Chr(13) & "No bridging analysis will be performed."
                         MsgBox(MsgBFAppliedScalor)
-                        G_StatusBFS = 0
+                        L_StatusBFS = 0
                     End If
                     ' FailStrainEstimated holds Kc here despite its name: Kc = Sqrt(Gc / 1000 *
                     ' E). For example Gc = 40 and E = 50000 give Sqrt(2000), about 44.7.
@@ -182,10 +182,10 @@ Partial Friend Class frmFailure
                 ' This catches a non-positive Kc typed in (option 0) as well as a zero Kc derived
                 ' from Gc.
                 If FailStrainEstimated <= 0.0# Then
-                    G_StatusBFS = 0 '-----do not perform BFS analysis
+                    L_StatusBFS = 0 '-----do not perform BFS analysis
                     G_StatusDirty = -1
                     MsgBox(" Kc is less than or equal to zero. No bridging analysis will be performed." & StrUnNotch)
-                    G_StatusBFS = 0 '-----do not perform BFS analysis
+                    L_StatusBFS = 0 '-----do not perform BFS analysis
                 End If
             End If
 
@@ -313,10 +313,10 @@ Partial Friend Class frmFailure
                         G_PlotMsgs1 = -1
                         G_PlotMsgs2 = -1
                         G_PlotMsgs3 = -1
-                        ' FailureBF sets G_StatusBridging and fills G_BFInputData(1), the
+                        ' FailureBF sets L_StatusBridging and fills G_BFInputData(1), the
                         ' unnotched strength, which the next steps use.
-                        Call FailureBF(G_NumberOfPlies, G_LaminaFailStrength, G_LaminaEngProperty, G_PlyStress, G_PlyAngle, TempForce, NumberOfFailedPlies, FailedPlyNumber, F_FailForce, G_StatusBridging, G_PlyQbar, G_TotalThickness, G_BFInputData(1), G_OptUnNotch)
-                        If G_StatusBridging = False Then Exit Sub '-----EXIT SUB
+                        Call FailureBF(G_NumberOfPlies, G_LaminaFailStrength, G_LaminaEngProperty, G_PlyStress, G_PlyAngle, TempForce, NumberOfFailedPlies, FailedPlyNumber, F_FailForce, L_StatusBridging, G_PlyQbar, G_TotalThickness, G_BFInputData(1), G_OptUnNotch)
+                        If L_StatusBridging = False Then Exit Sub '-----EXIT SUB
 
                         If TempForce(1) <> 0.0# Then '------------- G_Force(1) changed 29/10/12 (to slenderness chart paper).
                             ' TempForce(1) is negative here, so the multiplier is positive and
@@ -339,9 +339,9 @@ Partial Friend Class frmFailure
                         grdPly.Rows(0).Selected = True
                         grdPly.CurrentCell = grdPly.Rows(0).Cells(0)
                         Call Fill_PlyProps(1)
-                        ' Reaching here with G_StatusBFS = 0 means the unnotched results are
+                        ' Reaching here with L_StatusBFS = 0 means the unnotched results are
                         ' already shown and only the bridging step is skipped.
-                        If G_StatusBFS = 0 Then
+                        If L_StatusBFS = 0 Then
                             G_StatusDirty = -1
                             Exit Sub
                         End If
@@ -354,7 +354,7 @@ Partial Friend Class frmFailure
                             MsgBox("Please put in a positive value for the unnotched strength")
                             Exit Sub '-----EXIT SUB
                         End If
-                        If G_StatusBFS = 0 Then Exit Sub '-----EXIT SUB
+                        If L_StatusBFS = 0 Then Exit Sub '-----EXIT SUB
                     End If
                     Call Bridging(G_OptGeometry, G_OptAorBorW, FailStrainEstimated, G_BFInputData, Ratio, BridgingEstimated, ErrorEstimated, BFTensionUnNotchedStrainEstimated_loc, BFTensionUnNotchedStrengthEstimated_loc, BFTensionStrain2Pt0DisplacementEstimated_loc)
                     ' Bridging returns values normalised by the unnotched strength, so the notched
