@@ -31,18 +31,17 @@ Partial Friend Class frmFailure
         Dim VFailForce As Double
         Dim FailedPlyNumber() As Short
         Dim FailForceEstimated As Double
-        Dim FailStrainEstimated As Double
+        Dim KcEstimated As Double
         Dim MsgBFAppliedScalor As String
         Dim StrUnNotch As String
         Dim BFMidPlaneStrainEstimated As Double
-        Dim BridgingEstimated As Double
-        Dim ErrorEstimated As Double
-        Dim Ratio As Double
+        Dim aorp As Double
+        Dim borp As Double
+        Dim rp As Double
         Dim BridgingLengthEstimated As Double
-        Dim BFTensionNotchedStrengthEstimated As Double
-        Dim BFTensionNotchedStrainEstimated As Double
-        Dim BFTensionUnNotchedStrainEstimated_loc, BFTensionUnNotchedStrengthEstimated_loc As Double
-        Dim BFTensionStrain2Pt0DisplacementEstimated_loc As Double
+        Dim RemoteStressEstimated As Double
+        Dim lcorp, Lgmnt_SoSun As Double
+        Dim Remote_SroSun As Double
 
         NumberOfFailedPlies = 0
         If G_NumberOfPlies <= 0 Then
@@ -165,7 +164,7 @@ Partial Friend Class frmFailure
             If L_StatusBFS = -1 Then
 
                 If G_OptToughGivenOrPred = KC_GIVEN Then
-                    FailStrainEstimated = G_BFInputData(4) 'Kc
+                    KcEstimated = G_BFInputData(4) 'Kc
                 ElseIf G_OptToughGivenOrPred = G_GIVEN Then
                     If G_EngngConstant(6) <= 0.0# Then
                         G_BFInputData(4) = 0.0#
@@ -173,15 +172,14 @@ Partial Friend Class frmFailure
                         MsgBox(MsgBFAppliedScalor)
                         L_StatusBFS = 0
                     End If
-                    ' FailStrainEstimated holds Kc here despite its name: Kc = Sqrt(Gc / 1000 *
-                    ' E). For example Gc = 40 and E = 50000 give Sqrt(2000), about 44.7.
-                    ' G_BFInputData(4) keeps the Gc the user typed, not Kc.
-                    FailStrainEstimated = System.Math.Sqrt(Val(txtParameter5.Text) / 1000.0# * G_EngngConstant(6)) 'Gc to Kc
+                    ' Kc = Sqrt(Gc / 1000 * E). For example Gc = 40 and E = 50000 give Sqrt(2000), about
+                    ' 44.7. G_BFInputData(4) keeps the Gc the user typed, not Kc.
+                    KcEstimated = System.Math.Sqrt(Val(txtParameter5.Text) / 1000.0# * G_EngngConstant(6)) 'Gc to Kc
                     G_BFInputData(4) = Val(txtParameter5.Text) 'store the original value of Gc input by the user into G_BFInputData
                 End If
                 ' This catches a non-positive Kc typed in (option 0) as well as a zero Kc derived
                 ' from Gc.
-                If FailStrainEstimated <= 0.0# Then
+                If KcEstimated <= 0.0# Then
                     L_StatusBFS = 0 '-----do not perform BFS analysis
                     G_StatusDirty = -1
                     MsgBox(" Kc is less than or equal to zero. No bridging analysis will be performed." & StrUnNotch)
@@ -356,20 +354,18 @@ Partial Friend Class frmFailure
                         End If
                         If L_StatusBFS = 0 Then Exit Sub '-----EXIT SUB
                     End If
-                    Call Bridging(G_OptGeometry, G_OptAorBorW, FailStrainEstimated, G_BFInputData, Ratio, BridgingEstimated, ErrorEstimated, BFTensionUnNotchedStrainEstimated_loc, BFTensionUnNotchedStrengthEstimated_loc, BFTensionStrain2Pt0DisplacementEstimated_loc)
+                    Call Bridging(G_OptGeometry, G_OptAorBorW, KcEstimated, G_BFInputData, rp, aorp, borp, lcorp, Lgmnt_SoSun, Remote_SroSun)
                     ' Bridging returns values normalised by the unnotched strength, so the notched
                     ' strength and strain are scaled by G_BFInputData(1).
-                    BridgingLengthEstimated = BFTensionUnNotchedStrainEstimated_loc * Ratio
-                    BFTensionNotchedStrengthEstimated = G_BFInputData(1) * BFTensionUnNotchedStrengthEstimated_loc
-                    BFTensionNotchedStrainEstimated = G_BFInputData(1) * BFTensionStrain2Pt0DisplacementEstimated_loc
+                    BridgingLengthEstimated = lcorp * rp
+                    RemoteStressEstimated = G_BFInputData(1) * Remote_SroSun
 
-                    If Not (BridgingEstimated + ErrorEstimated > 0.0#) Then
+                    If Not (aorp + borp > 0.0#) Then
                         MsgBox("Error in the calculations: a+b are less than 0.")
                     ElseIf G_OptGeometry >= HOLE Then
-                        ' For geometries 3 and above, Bridging + Error is taken as the width in
-                        ' the R/w < 0.25 and (R + lc)/w < 0.75 reliability test. Failing the test
-                        ' only warns and still shows the results.
-                        If Not (BridgingEstimated / (BridgingEstimated + ErrorEstimated) < 0.25# And (BridgingEstimated + BFTensionUnNotchedStrainEstimated_loc) / (BridgingEstimated + ErrorEstimated) < 0.75#) Then
+                        ' For the holes, R = aorp and w = aorp + borp in the R/w < 0.25 and (R + lc)/w < 0.75
+                        ' reliability test. Failing the test only warns and still shows the results.
+                        If Not (aorp / (aorp + borp) < 0.25# And (aorp + lcorp) / (aorp + borp) < 0.75#) Then
                             MsgBFAppliedScalor = " Reliable bridging data for a laminate with a hole are only available for R/w<0.25 and (R+lc)/w<0.75. "
                             MsgBFAppliedScalor = MsgBFAppliedScalor & " For the current input data, results have been estimated by comparison with asymptotic values and the centre-notch case."
                             MsgBox(MsgBFAppliedScalor)
@@ -406,13 +402,13 @@ Partial Friend Class frmFailure
                     ' that box is blanked.
                     Select Case G_OptGeometry
                         Case CEN, SEN, HOLE
-                            txtBFOutput2.Text = my_Format(BFTensionNotchedStrainEstimated * BFMidPlaneStrainEstimated, G_DataFormat)
+                            txtBFOutput2.Text = my_Format(RemoteStressEstimated * BFMidPlaneStrainEstimated, G_DataFormat)
                             txtBFOutput3.Text = my_Format(1000.0# * BridgingLengthEstimated, G_DataFormat)
                         Case COUNTERSUNKHOLE
-                            txtBFOutput2.Text = my_Format(BFTensionNotchedStrainEstimated * BFMidPlaneStrainEstimated, G_DataFormat)
+                            txtBFOutput2.Text = my_Format(RemoteStressEstimated * BFMidPlaneStrainEstimated, G_DataFormat)
                             txtBFOutput3.Text = ""
                         Case FILLEDHOLE
-                            txtBFOutput2.Text = my_Format(BFTensionNotchedStrainEstimated * BFMidPlaneStrainEstimated, G_DataFormat)
+                            txtBFOutput2.Text = my_Format(RemoteStressEstimated * BFMidPlaneStrainEstimated, G_DataFormat)
                             txtBFOutput3.Text = ""
                     End Select
                 End If
