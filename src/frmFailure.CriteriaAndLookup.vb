@@ -240,12 +240,12 @@ Partial Friend Class frmFailure
             ttc = L_LaminaFailureStrength(4, i)
             ts = L_LaminaFailureStrength(5, i)
 
-            F1 = 1 / (ltb * ttb)
-            F11 = 1 / ltb - 1 / ttb
+            F11 = 1 / (ltb * ttb)
+            F1 = 1 / ltb - 1 / ttb
             F22 = 1 / (ltc * ttc)
             F2 = 1 / ltc - 1 / ttc
             F66 = 1 / Math.Pow(ts, 2)
-            SqF12F11F22 = -Math.Sqrt(F1 * F22) / 2
+            SqF12F11F22 = -Math.Sqrt(F11 * F22) / 2
             TempCos = Math.Cos((L_PlyAngle(i)) * Pi / 180)
             TempSin = Math.Sin((L_PlyAngle(i)) * Pi / 180)
             exx = L_PlyStress(1, 1, i)
@@ -255,8 +255,8 @@ Partial Friend Class frmFailure
             sval = exx * Math.Pow(TempCos, 2) + eyy * Math.Pow(TempSin, 2) + 2 * szz * TempCos * TempSin
             scval = exx * Math.Pow(TempSin, 2) + eyy * Math.Pow(TempCos, 2) - 2 * szz * TempSin * TempCos
             tval = (-exx * TempSin * TempCos) + (eyy * TempSin * TempCos) + (szz * (Math.Pow(TempCos, 2) - Math.Pow(TempSin, 2)))
-            val1 = F1 * Math.Pow(sval, 2) + F22 * Math.Pow(scval, 2) + F66 * Math.Pow(tval, 2) + 2 * SqF12F11F22 * sval * scval
-            vall1 = F11 * sval + F2 * scval
+            val1 = F11 * Math.Pow(sval, 2) + F22 * Math.Pow(scval, 2) + F66 * Math.Pow(tval, 2) + 2 * SqF12F11F22 * sval * scval
+            vall1 = F1 * sval + F2 * scval
             valq1 = val1 + vall1
             '***************************************************
             'Get second loading for (-) compressive loading assumed
@@ -268,24 +268,24 @@ Partial Friend Class frmFailure
             sval = exx * Math.Pow(TempCos, 2) + eyy * Math.Pow(TempSin, 2) + 2 * szz * TempCos * TempSin
             scval = exx * Math.Pow(TempSin, 2) + eyy * Math.Pow(TempCos, 2) - 2 * szz * TempSin * TempCos
             tval = (-exx * TempSin * TempCos) + (eyy * TempSin * TempCos) + (szz * (Math.Pow(TempCos, 2) - Math.Pow(TempSin, 2)))
-            val2 = F1 * Math.Pow(sval, 2) + F22 * Math.Pow(scval, 2) + F66 * Math.Pow(tval, 2) + 2 * SqF12F11F22 * sval * scval
-            vall2 = F11 * sval + F2 * scval
+            val2 = F11 * Math.Pow(sval, 2) + F22 * Math.Pow(scval, 2) + F66 * Math.Pow(tval, 2) + 2 * SqF12F11F22 * sval * scval
+            vall2 = F1 * sval + F2 * scval
             valq2 = val2 + vall2
             '************************************************************************
             If valq1 >= valq2 Then
                 CurrentPlySF(i) = valq1
-                vall(i) = val1
-                valq(i) = vall1
+                valq(i) = val1
+                vall(i) = vall1
             Else
                 CurrentPlySF(i) = valq2
-                vall(i) = val2
-                valq(i) = vall2
+                valq(i) = val2
+                vall(i) = vall2
             End If
         Next
 
         Call MATHS.FindMaxCompInArray(L_NumberOfPlies, CurrentPlySF, i, ff2)
-        ff2q = vall(i)
-        ff1l = valq(i)
+        ff2q = valq(i)
+        ff1l = vall(i)
 
         '*******************************************************
         'Get the list of plies that have the worst-life
