@@ -4,7 +4,7 @@ Partial Friend Class frmFailure
 
     Private Sub FailureMaxStress(ByRef L_NumberOfPlies As Short, ByRef L_LaminaFailureStrength(,) As Double, ByRef L_PlyStress(,,) As Double, _
                                  ByRef L_PlyAngle() As Double, ByRef L_Force() As Double, ByRef L_NumberOfFailedPlies As Short, _
-                                 ByRef L_FailedPlyNo() As Short, ByRef F_FailForce() As Double)
+                                 ByRef L_FailedPlyNo() As Short, ByRef L_FailForce() As Double)
 
         Dim i, j As Short
         Dim val1 As Double
@@ -98,7 +98,7 @@ Partial Friend Class frmFailure
         OnePerSafetyFactor = 1 / OneC
 
         For j = 1 To 6
-            F_FailForce(j) = L_Force(j) * OnePerSafetyFactor
+            L_FailForce(j) = L_Force(j) * OnePerSafetyFactor
         Next
 
 
@@ -107,7 +107,7 @@ Partial Friend Class frmFailure
 
     Private Sub FailureTsaiHill(ByRef L_NumberOfPlies As Short, ByRef L_LaminaFailureStrength(,) As Double, ByRef L_PlyStress(,,) As Double, _
                                 ByRef L_PlyAngle() As Double, ByRef L_Force() As Double, ByRef L_NumberOfFailedPlies As Short, _
-                                ByRef L_FailedPlyNo() As Short, ByRef F_FailForce() As Double)
+                                ByRef L_FailedPlyNo() As Short, ByRef L_FailForce() As Double)
 
         Dim i, k As Short
         Dim val1, val2 As Double
@@ -200,7 +200,7 @@ Partial Friend Class frmFailure
         SafetyFactor = Math.Sqrt(1 / ff1)
 
         For k = 1 To 6
-            F_FailForce(k) = L_Force(k) * SafetyFactor
+            L_FailForce(k) = L_Force(k) * SafetyFactor
         Next
 
     End Sub
@@ -208,7 +208,7 @@ Partial Friend Class frmFailure
 
     Private Sub FailureTsaiWu(ByRef L_NumberOfPlies As Short, ByRef L_LaminaFailureStrength(,) As Double, ByRef L_PlyStress(,,) As Double, _
                               ByRef L_PlyAngle() As Double, ByRef L_Force() As Double, ByRef L_NumberOfFailedPlies As Short, _
-                              ByRef L_FailedPlyNo() As Short, ByRef F_FailForce() As Double)
+                              ByRef L_FailedPlyNo() As Short, ByRef L_FailForce() As Double)
 
         Dim i, k As Short
         Dim F1, F2, F11, F22, F66, SqF12F11F22 As Double
@@ -308,7 +308,7 @@ Partial Friend Class frmFailure
 
 
         For k = 1 To 6
-            F_FailForce(k) = L_Force(k) * SafetyFactor
+            L_FailForce(k) = L_Force(k) * SafetyFactor
         Next
 
     End Sub

@@ -284,7 +284,7 @@ Partial Friend Class frmFailure
 	''' Any check that jumps to WrongNumberOfAxialPlies returns with L_FailureBFStatus False,
 	''' MinSigmaUnnotch left at 0 and the failed-ply list unwritten.
 	''' </summary>
-	Public Sub FailureBF(ByRef L_NumberOfPlies As Short, ByRef L_LaminaFailureStrength(,) As Double, ByRef L_LaminaEngProperty(,) As Double, ByRef L_PlyStress(,,) As Double, ByRef L_PlyAngle() As Double, ByRef L_Force() As Double, ByRef L_NumberOfFailedPlies As Short, ByRef L_FailedPlyNo() As Short, ByRef F_FailForce() As Double, ByRef L_FailureBFStatus As Boolean, ByRef L_PlyQbar(,,) As Double, ByRef L_TotalThickness As Double, ByRef MinSigmaUnnotch As Double, ByRef L_OptUnNotch As Short)
+	Public Sub FailureBF(ByRef L_NumberOfPlies As Short, ByRef L_LaminaFailureStrength(,) As Double, ByRef L_LaminaEngProperty(,) As Double, ByRef L_PlyStress(,,) As Double, ByRef L_PlyAngle() As Double, ByRef L_Force() As Double, ByRef L_NumberOfFailedPlies As Short, ByRef L_FailedPlyNo() As Short, ByRef L_FailForce() As Double, ByRef L_FailureBFStatus As Boolean, ByRef L_PlyQbar(,,) As Double, ByRef L_TotalThickness As Double, ByRef MinSigmaUnnotch As Double, ByRef L_OptUnNotch As Short)
 		'L_ implies a local variable for failure using the B-F analysis
 		'F_ implies a local variable in formFailure (form level, all sub routines).
 		'G_ implies a global variable.
@@ -451,7 +451,7 @@ WrongNumberOfAxialPlies:
 	''' divides them by the failure strains, keeping the larger ratio per ply. The ply or plies with
 	''' the largest ratio fail first, and the forces are scaled by its inverse.
 	''' </summary>
-	Private Sub FailureMaxStrain(ByRef L_NumberOfPlies As Short, ByRef L_LaminaFailureStrength(,) As Double, ByRef L_LaminaEngProperty(,) As Double, ByRef L_PlyStrain(,,) As Double, ByRef L_PlyAngle() As Double, ByRef L_Force() As Double, ByRef L_NumberOfFailedPlies As Short, ByRef L_FailedPlyNo() As Short, ByRef F_FailForce() As Double)
+	Private Sub FailureMaxStrain(ByRef L_NumberOfPlies As Short, ByRef L_LaminaFailureStrength(,) As Double, ByRef L_LaminaEngProperty(,) As Double, ByRef L_PlyStrain(,,) As Double, ByRef L_PlyAngle() As Double, ByRef L_Force() As Double, ByRef L_NumberOfFailedPlies As Short, ByRef L_FailedPlyNo() As Short, ByRef L_FailForce() As Double)
 		'This routine determines  the laminate failure in a given ply using the max strain failure criterion
 		'Dimensioning of local variables
 		Dim L_Strain_Fibre_Compression_ZP10() As Double
@@ -530,7 +530,7 @@ WrongNumberOfAxialPlies:
 		' makes the Double division return infinity.
 		ScaleFactor = 1 / MaxStrain_AllPlies
 		For K = 1 To 6
-			F_FailForce(K) = L_Force(K) * ScaleFactor
+			L_FailForce(K) = L_Force(K) * ScaleFactor
 		Next
 	End Sub
 End Class
