@@ -429,8 +429,8 @@ Partial Friend Class frmFailure
 
         Dim DataFile As String
         Dim FileIndex As Short
-        Dim JunkStr As String
-        Dim GuardRail As Short
+        Dim OneLine As String
+        Dim DataLineCount As Short
         Dim FFlag As Short
         Dim XDim1() As Double
         Dim XDim2() As Double
@@ -438,14 +438,14 @@ Partial Friend Class frmFailure
         Dim C_XY_Y2(4) As Double
         Dim C_XY_Sigm(4) As Double
         Dim C_XY_Tau(4) As Double
-        Dim realJunk() As Double
+        Dim DataFromText() As Double
         Dim LineSkip, MaxLine As Short
         Dim k As Short
         Dim MGrda, MGrdb As Double
         Dim nline1, nline2 As Short
         Dim totalgrid As Short
         Dim igrid As Short
-        Dim MaybeBack As Short
+        Dim GridFound As Short
         Dim MGriDX1, MGriDX2, Cutoff As Double
 
 
@@ -500,19 +500,19 @@ Partial Friend Class frmFailure
         FileIndex = FreeFile()
         FileOpen(FileIndex, DataFile, OpenMode.Input, OpenAccess.Default, OpenShare.Default, 20000)
 
-        GuardRail = 0
+        DataLineCount = 0
         While Not EOF(FileIndex)
             'Input current line
-            JunkStr = LineInput(FileIndex)
+            OneLine = LineInput(FileIndex)
 
-            Call ConvertTextToData(JunkStr, MaxLine, realJunk, FFlag)
+            Call ConvertTextToData(OneLine, MaxLine, DataFromText, FFlag)
 
             If FFlag = -1 Then
-                GuardRail = GuardRail + 1
+                DataLineCount = DataLineCount + 1
             End If
         End While
 
-        LineSkip = GuardRail
+        LineSkip = DataLineCount
 
         If LineSkip <= 0 Then
             MsgBox("Number of data in input text file is 0. No data obtained.")
@@ -525,25 +525,25 @@ Partial Friend Class frmFailure
         FileIndex = FreeFile()
         FileOpen(FileIndex, DataFile, OpenMode.Input, OpenAccess.Default, OpenShare.Default, 20000)
 
-        GuardRail = 0
-        While GuardRail <> 2
+        DataLineCount = 0
+        While DataLineCount <> 2
             'Input current line
-            JunkStr = LineInput(FileIndex)
+            OneLine = LineInput(FileIndex)
 
-            If GuardRail = 0 Then MaxLine = 3
+            If DataLineCount = 0 Then MaxLine = 3
 
-            If GuardRail = 1 Then MaxLine = 4
+            If DataLineCount = 1 Then MaxLine = 4
 
-            Call ConvertTextToData(JunkStr, MaxLine, realJunk, FFlag)
+            Call ConvertTextToData(OneLine, MaxLine, DataFromText, FFlag)
 
             If FFlag = -1 Then
-                GuardRail = GuardRail + 1
+                DataLineCount = DataLineCount + 1
 
-                If GuardRail = 1 Then
+                If DataLineCount = 1 Then
 
-                    totalgrid = CShort(realJunk(1))
-                    nline1 = CShort(realJunk(2))
-                    nline2 = CShort(realJunk(3))
+                    totalgrid = CShort(DataFromText(1))
+                    nline1 = CShort(DataFromText(2))
+                    nline2 = CShort(DataFromText(3))
 
                     If nline1 < 2 Or nline2 < 2 Then
                         MsgBox("nline1 < 2 or nline2 < 2. Not enough data.")
@@ -551,11 +551,11 @@ Partial Friend Class frmFailure
                         MsgBox("numgrid, nline1, and nline2 are not consistent.")
                     End If
 
-                ElseIf GuardRail = 2 Then
-                    MGrda0 = realJunk(1)
-                    MGrdb0 = realJunk(2)
-                    MGriDX1 = realJunk(3)
-                    MGriDX2 = realJunk(4)
+                ElseIf DataLineCount = 2 Then
+                    MGrda0 = DataFromText(1)
+                    MGrdb0 = DataFromText(2)
+                    MGriDX1 = DataFromText(3)
+                    MGriDX2 = DataFromText(4)
                 End If
             End If
         End While
@@ -569,32 +569,32 @@ Partial Friend Class frmFailure
         '-----------------------------------------------------------------
 
         For k = 1 To totalgrid
-            MaybeBack = 0
-            GuardRail = 0
+            GridFound = 0
+            DataLineCount = 0
 
-            While (GuardRail <> 4)
-                JunkStr = LineInput(FileIndex)
+            While (DataLineCount <> 4)
+                OneLine = LineInput(FileIndex)
                 MaxLine = 6
-                Call ConvertTextToData(JunkStr, MaxLine, realJunk, FFlag)
+                Call ConvertTextToData(OneLine, MaxLine, DataFromText, FFlag)
 
                 If (FFlag = -1) Then
-                    GuardRail = GuardRail + 1
+                    DataLineCount = DataLineCount + 1
 
-                    XDim1(GuardRail) = realJunk(1)
-                    XDim2(GuardRail) = realJunk(2)
-                    C_XY_Y1(GuardRail) = realJunk(3)
-                    C_XY_Y2(GuardRail) = realJunk(4)
-                    C_XY_Sigm(GuardRail) = realJunk(5)
-                    C_XY_Tau(GuardRail) = realJunk(6)
+                    XDim1(DataLineCount) = DataFromText(1)
+                    XDim2(DataLineCount) = DataFromText(2)
+                    C_XY_Y1(DataLineCount) = DataFromText(3)
+                    C_XY_Y2(DataLineCount) = DataFromText(4)
+                    C_XY_Sigm(DataLineCount) = DataFromText(5)
+                    C_XY_Tau(DataLineCount) = DataFromText(6)
 
-                    If (Math.Abs(XDim1(GuardRail) - MGrda0) < Cutoff) Then
-                        XDim1(GuardRail) = MGrda0
+                    If (Math.Abs(XDim1(DataLineCount) - MGrda0) < Cutoff) Then
+                        XDim1(DataLineCount) = MGrda0
                     End If
-                    If (Math.Abs(XDim2(GuardRail) - MGrdb0) < Cutoff) Then
-                        XDim2(GuardRail) = MGrdb0
+                    If (Math.Abs(XDim2(DataLineCount) - MGrdb0) < Cutoff) Then
+                        XDim2(DataLineCount) = MGrdb0
                     End If
 
-                    If ((XDim1(GuardRail) < MGrda0) Or (XDim2(GuardRail) < MGrdb0)) Then
+                    If ((XDim1(DataLineCount) < MGrda0) Or (XDim2(DataLineCount) < MGrdb0)) Then
                         MsgBox("a/rp < MGrda0 or b/rp <MGrdb0. Data error. Please check.")
                     End If
 
@@ -614,7 +614,7 @@ Partial Friend Class frmFailure
             If (k = igrid) Then
                 'we have obtained the grid square around the input point; build the coefficients
                 Call BcInt_YY1Y2Y12ToC(C_XY_Y1, C_XY_Y2, C_XY_Sigm, C_XY_Tau, MGriDX1, MGriDX1, C)
-                MaybeBack = -1
+                GridFound = -1
 
             End If
 
@@ -622,7 +622,7 @@ Partial Friend Class frmFailure
 
         FileClose(FileIndex)
 
-        If Not MaybeBack Then
+        If Not GridFound Then
             If igrid < totalgrid And k = totalgrid Then
                 MsgBox("Cannot find the data grid square to interpolate.")
             End If
