@@ -19,10 +19,10 @@ Partial Friend Class frmElastic
         ' While it may be possible for the laminate to have zero plies, to empty the array it
         ' is not necessary to think like this.
         '===================================================================================================
-        Dim ModuliStart, DeleteEnd, DeleteStart, NewTotal As Short
+        Dim MovedPly, DeleteEnd, DeleteStart, NewTotal As Short
         Dim MinLowDeleteEnd As Short
         Dim Inform As String
-        Dim DeleteEndRow, DeleteStartRow, DeleteCount As Integer
+        Dim DeleteEndRow, DeleteStartRow, SelectedRow As Integer
         Dim SelectedRowCount As Integer
         Dim i As Short
 
@@ -47,9 +47,9 @@ Partial Friend Class frmElastic
         ' deleted too. Selecting rows 6, 2 and 9 in any order deletes plies 3 to 10.
         If (SelectedRowCount > 0) Then
             For i = 0 To SelectedRowCount - 1
-                DeleteCount = grdPly.SelectedRows(i).Index
-                DeleteStartRow = Math.Min(DeleteStartRow, DeleteCount)
-                DeleteEndRow = Math.Max(DeleteEndRow, DeleteCount)
+                SelectedRow = grdPly.SelectedRows(i).Index
+                DeleteStartRow = Math.Min(DeleteStartRow, SelectedRow)
+                DeleteEndRow = Math.Max(DeleteEndRow, SelectedRow)
             Next
         Else
             Exit Sub
@@ -137,41 +137,41 @@ Partial Friend Class frmElastic
 
         ' NumberOfPliesDeleted holds the difference between the number of plies cut and above the
         ' range. This determines the number of plies to move up.
-        For ModuliStart = DeleteEnd + 1 To TotalPlies
+        For MovedPly = DeleteEnd + 1 To TotalPlies
             ' This is the number of plies cut from every ply that becomes duplicated
             ' as plies are moved up to the higher number of plies.
             ' Example [90|-45|80] to [90|80|80], then [90|80] as blanks fill above.
-            G_PlyAngle(ModuliStart - NumberOfPliesDeleted) = G_PlyAngle(ModuliStart)
-            G_PlyThickness(ModuliStart - NumberOfPliesDeleted) = G_PlyThickness(ModuliStart)
+            G_PlyAngle(MovedPly - NumberOfPliesDeleted) = G_PlyAngle(MovedPly)
+            G_PlyThickness(MovedPly - NumberOfPliesDeleted) = G_PlyThickness(MovedPly)
 
             For i = 1 To 5
                 ' This loop is for the individual elastic properties.
-                G_LaminaElasticProperty(i, (ModuliStart - NumberOfPliesDeleted)) = G_LaminaElasticProperty(i, ModuliStart)
+                G_LaminaElasticProperty(i, (MovedPly - NumberOfPliesDeleted)) = G_LaminaElasticProperty(i, MovedPly)
             Next
             For i = 1 To 6
                 ' This loop is over the strengths.
-                G_LaminaFailStrength(i, (ModuliStart - NumberOfPliesDeleted)) = G_LaminaFailStrength(i, ModuliStart)
+                G_LaminaFailStrength(i, (MovedPly - NumberOfPliesDeleted)) = G_LaminaFailStrength(i, MovedPly)
             Next
 
-            ' The target index is always below ModuliStart, so clearing it here cannot change the
-            ' status read from ModuliStart further down.
-            G_StatusPlyQbar(ModuliStart - NumberOfPliesDeleted) = 0
-            G_StatusPlyStrength(ModuliStart - NumberOfPliesDeleted) = G_StatusPlyStrength(ModuliStart)
+            ' The target index is always below MovedPly, so clearing it here cannot change the
+            ' status read from MovedPly further down.
+            G_StatusPlyQbar(MovedPly - NumberOfPliesDeleted) = 0
+            G_StatusPlyStrength(MovedPly - NumberOfPliesDeleted) = G_StatusPlyStrength(MovedPly)
 
             ' When less than the total number of plies in an asymmetric laminate are
             ' deleted, the displaying of blanks is different from the case when the
             ' total number of plies is deleted, and for the symmetric case.
             ' Draw a blank row in these cases.
-            grdPly.Rows(ModuliStart - NumberOfPliesDeleted - 1).Cells(1).Value = ""
-            grdPly.Rows(ModuliStart - NumberOfPliesDeleted - 1).Cells(2).Value = ""
+            grdPly.Rows(MovedPly - NumberOfPliesDeleted - 1).Cells(1).Value = ""
+            grdPly.Rows(MovedPly - NumberOfPliesDeleted - 1).Cells(2).Value = ""
 
             ' Update the display of the ply property if it is open.
-            If G_StatusPlyQbar(ModuliStart) = -1 Then
-                txtplyinfo0.Text = (ModuliStart - NumberOfPliesDeleted)
-                txtplyinfo1.Text = G_PlyAngle(ModuliStart)
+            If G_StatusPlyQbar(MovedPly) = -1 Then
+                txtplyinfo0.Text = (MovedPly - NumberOfPliesDeleted)
+                txtplyinfo1.Text = G_PlyAngle(MovedPly)
                 ' The text box shows the stored thickness times 1000.
-                txtplyinfo2.Text = G_PlyThickness(ModuliStart) * 1000
-                Fill_PlyProps((ModuliStart))
+                txtplyinfo2.Text = G_PlyThickness(MovedPly) * 1000
+                Fill_PlyProps((MovedPly))
                 cmdEnter_Click(cmdEnter, New System.EventArgs())
             End If
         Next
@@ -191,21 +191,21 @@ Partial Friend Class frmElastic
         End If
 
         ' Make Current screen show lamina after cut to list box screen.
-        Dim PlyCount As Short
+        Dim ShownPly As Short
         ' If the deleted range ran to the end, the last remaining ply is shown instead. With 5
         ' unsymmetric plies and 4 to 5 deleted, ply 3 is selected.
         If DeleteStart > NewTotal Then
-            PlyCount = NewTotal
-        Else : PlyCount = DeleteStart
+            ShownPly = NewTotal
+        Else : ShownPly = DeleteStart
         End If
 
         grdPly.ClearSelection()
-        grdPly.Rows(PlyCount - 1).Selected = True
-        grdPly.CurrentCell = grdPly.Rows(PlyCount - 1).Cells(0)
-        txtplyinfo0.Text = PlyCount
-        txtplyinfo1.Text = G_PlyAngle(PlyCount)
-        txtplyinfo2.Text = G_PlyThickness(PlyCount) * 1000
-        Fill_PlyProps((PlyCount))
+        grdPly.Rows(ShownPly - 1).Selected = True
+        grdPly.CurrentCell = grdPly.Rows(ShownPly - 1).Cells(0)
+        txtplyinfo0.Text = ShownPly
+        txtplyinfo1.Text = G_PlyAngle(ShownPly)
+        txtplyinfo2.Text = G_PlyThickness(ShownPly) * 1000
+        Fill_PlyProps((ShownPly))
 
         Fill_TotalThickness()
         ' Re-enables the messages.
@@ -220,16 +220,16 @@ Partial Friend Class frmElastic
             Exit Sub
         End If
         ' This is to show the current ply with the known angle.
-        Dim ProviCurrent As Short = CInt(Math.Min(Val(txtplyinfo0.Text), Short.MaxValue))          ' Current Ply value
-        If ProviCurrent >= G_NumberOfPlies + 1 Or (ProviCurrent < 1 And txtplyinfo0.Text <> "") Then  _
+        Dim PlyNo As Short = CShort(Math.Min(Val(txtplyinfo0.Text), Short.MaxValue))        ' Current Ply value
+        If PlyNo >= G_NumberOfPlies + 1 Or (PlyNo < 1 And txtplyinfo0.Text <> "") Then  _
             MsgBox("Ply number is less than 1 or greater than the total number of plies") : Exit Sub
 
 
         If txtplyinfo0.Text = "" Then
             txtplyinfo0.Text = 1
-            ProviCurrent = 1
+            PlyNo = 1
         Else
-            txtplyinfo0.Text = ProviCurrent
+            txtplyinfo0.Text = PlyNo
         End If
 
         ' Display the angle for the current ply, if it is 0, 45, -45 or 90 degrees.
@@ -246,8 +246,8 @@ Partial Friend Class frmElastic
 
         ' Highlight this row in the list box.
         grdPly.ClearSelection()
-        grdPly.Rows(ProviCurrent - 1).Selected = True
-        grdPly.CurrentCell = grdPly.Rows(ProviCurrent - 1).Cells(0)
+        grdPly.Rows(PlyNo - 1).Selected = True
+        grdPly.CurrentCell = grdPly.Rows(PlyNo - 1).Cells(0)
 
         cmdEnter.Focus()
         Exit Sub
@@ -263,12 +263,12 @@ Partial Friend Class frmElastic
         End If
 
         ' This is to show the next ply with the known angle.
-        Dim ProviCurrent As Short = CInt(Math.Min(Val(txtplyinfo0.Text) + 1, Short.MaxValue)) ' Current Ply value
+        Dim PlyNo As Short = CShort(Math.Min(Val(txtplyinfo0.Text) + 1, Short.MaxValue)) ' Next Ply value
         ' At the last ply Next does nothing and shows no message.
-        If ProviCurrent >= G_NumberOfPlies + 1 Then Exit Sub
+        If PlyNo >= G_NumberOfPlies + 1 Then Exit Sub
 
         ' It increases the 'txtplyinfo0.Text' number to display the next ply.
-        txtplyinfo0.Text = ProviCurrent
+        txtplyinfo0.Text = PlyNo
         ' Display the angle for the next ply, if it is 0, 45, -45 or 90 degrees.
 
         Select Case sender.name
@@ -284,10 +284,10 @@ Partial Friend Class frmElastic
         If txtplyinfo1.Text = "" Then txtplyinfo1.Text = 1
         ' Highlight this row in the list box.
         grdPly.ClearSelection()
-        grdPly.Rows(ProviCurrent - 1).Selected = True
-        grdPly.CurrentCell = grdPly.Rows(ProviCurrent - 1).Cells(0)
+        grdPly.Rows(PlyNo - 1).Selected = True
+        grdPly.CurrentCell = grdPly.Rows(PlyNo - 1).Cells(0)
 
-        Fill_PlyProps_Nozeros((ProviCurrent))
+        Fill_PlyProps_Nozeros((PlyNo))
 
         cmdEnter.Focus()
         Exit Sub
@@ -302,12 +302,12 @@ Partial Friend Class frmElastic
         End If
 
         ' This is to show the previous ply with the known angle.
-        Dim ProviCurrent As Short = CInt(Math.Min(Val(txtplyinfo0.Text) - 1, Short.MaxValue)) ' Current Ply value
+        Dim PlyNo As Short = CShort(Math.Min(Val(txtplyinfo0.Text) - 1, Short.MaxValue)) ' Previous Ply value
         ' At ply 1, with an empty box or past the last ply, Prev does nothing and shows no message.
-        If ProviCurrent <= 0 Or ProviCurrent > G_NumberOfPlies Then Exit Sub
+        If PlyNo <= 0 Or PlyNo > G_NumberOfPlies Then Exit Sub
 
         ' It decreases the 'txtplyinfo0.Text' number to display the previous ply.
-        txtplyinfo0.Text = ProviCurrent
+        txtplyinfo0.Text = PlyNo
         ' Display the angle for the previous ply, if it is 0, 45, -45 or 90 degrees.
         Select Case sender.name
             Case "Prev0"
@@ -322,12 +322,12 @@ Partial Friend Class frmElastic
         If txtplyinfo1.Text = "" Then txtplyinfo1.Text = 1
         ' Highlight this row in the list box.
         grdPly.ClearSelection()
-        grdPly.Rows(ProviCurrent - 1).Selected = True
-        grdPly.CurrentCell = grdPly.Rows(ProviCurrent - 1).Cells(0)
+        grdPly.Rows(PlyNo - 1).Selected = True
+        grdPly.CurrentCell = grdPly.Rows(PlyNo - 1).Cells(0)
 
 
         ' Write the elastic properties for the known laminae in the text boxes.
-        Fill_PlyProps_Nozeros(ProviCurrent)
+        Fill_PlyProps_Nozeros(PlyNo)
 
         cmdEnter.Focus()
         Exit Sub

@@ -360,7 +360,7 @@ EventExitSub:
         Dim LastRow As Integer
         Dim NumberSelected As Integer
         Dim NumberPlies As Short
-        Dim RemainingPlies As Short
+        Dim NumberOfPliesClipped As Short
         Dim I2 As Integer
         Dim LNumberPlies As Short
         Dim DepositAtPly As Short
@@ -418,8 +418,8 @@ EventExitSub:
 
         'No laminae numbered below the cells LNumberPlies can be selected.
 
-        RemainingPlies = EndSelect - StartSelect + 1
-        F_NumberClipPlies = RemainingPlies
+        NumberOfPliesClipped = EndSelect - StartSelect + 1
+        F_NumberClipPlies = NumberOfPliesClipped
         ' The clip arrays are 1-based with index 0 unused. They hold 5 elastic-property rows and 6
         ' strength rows, matching the G_ arrays. Each ReDim discards the previous clip.
         ReDim F_CutPlyAngle(F_NumberClipPlies)
@@ -452,7 +452,7 @@ EventExitSub:
             ' In a symmetric layup each cut ply also removes its mirror below the mid-line, so the
             ' count drops by twice the clip size. Example: 8 plies, cutting 2..3 leaves 8 - 2*2 =
             ' 4.
-            I = NumberPlies - 2 * RemainingPlies
+            I = NumberPlies - 2 * NumberOfPliesClipped
             ' An odd layup's mid-ply has no mirror, so when the cut reaches it, it is subtracted
             ' only once. Example: 7 plies, cutting 3..4 leaves 7 - 4 + 1 = 4.
             If EndSelect = LNumberPlies And Not (NumberPlies Mod 2 = 0) Then
@@ -460,7 +460,7 @@ EventExitSub:
                 'mid-ply is retained
             End If
         Else
-            I = NumberPlies - RemainingPlies
+            I = NumberPlies - NumberOfPliesClipped
         End If
         For J = I + 1 To NumberPlies
             grdPly.Rows(J - 1).Cells(0).Value = ""
@@ -486,27 +486,27 @@ EventExitSub:
         ' cmdEnter_Click. Both are restored further down.
         G_OptSymmetric = UNSYMMETRIC
         F_Msgs = False
-        ' Ascending order is required. Each ply moves to a lower index, RemainingPlies up, so
-        ' every source is read before a later step could overwrite it. A symmetric layup shifts
+        ' Ascending order is required. Each ply moves NumberOfPliesClipped up, to a lower index,
+        ' so every source is read before a later step could overwrite it. A symmetric layup shifts
         ' only its upper half, and the lower half is rebuilt by the mirror below.
         For K = EndSelect + 1 To DepositAtPly
-            G_PlyAngle(K - RemainingPlies) = G_PlyAngle(K)
-            G_PlyThickness(K - RemainingPlies) = G_PlyThickness(K)
+            G_PlyAngle(K - NumberOfPliesClipped) = G_PlyAngle(K)
+            G_PlyThickness(K - NumberOfPliesClipped) = G_PlyThickness(K)
             For J = 1 To 5
-                G_LaminaElasticProperty(J, K - RemainingPlies) = G_LaminaElasticProperty(J, K)
+                G_LaminaElasticProperty(J, K - NumberOfPliesClipped) = G_LaminaElasticProperty(J, K)
             Next J
             For J = 1 To 6
-                G_LaminaFailStrength(J, K - RemainingPlies) = G_LaminaFailStrength(J, K)
+                G_LaminaFailStrength(J, K - NumberOfPliesClipped) = G_LaminaFailStrength(J, K)
             Next J
             ' The target loses its Qbar status and its grid cells are blanked. Only plies whose
             ' source had Qbar status are re-entered through cmdEnter_Click, under their new ply
             ' number.
-            G_StatusPlyQbar(K - RemainingPlies) = False
-            G_StatusPlyStrength(K - RemainingPlies) = G_StatusPlyStrength(K)
-            grdPly.Rows(K - RemainingPlies - 1).Cells(1).Value = ""
-            grdPly.Rows(K - RemainingPlies - 1).Cells(2).Value = ""
+            G_StatusPlyQbar(K - NumberOfPliesClipped) = False
+            G_StatusPlyStrength(K - NumberOfPliesClipped) = G_StatusPlyStrength(K)
+            grdPly.Rows(K - NumberOfPliesClipped - 1).Cells(1).Value = ""
+            grdPly.Rows(K - NumberOfPliesClipped - 1).Cells(2).Value = ""
             If G_StatusPlyQbar(K) = True Then
-                txtplyinfo0.Text = CStr(K - RemainingPlies)
+                txtplyinfo0.Text = CStr(K - NumberOfPliesClipped)
                 txtplyinfo1.Text = CStr(G_PlyAngle(K))
                 txtplyinfo2.Text = CStr(G_PlyThickness(K) * 1000)
                 Fill_PlyProps((K))
@@ -564,7 +564,7 @@ EventExitSub:
         Dim I2 As Integer
         Dim LNumberPlies As Short
         Dim K As Short
-        Dim RemainingPlies As Short
+        Dim NumberOfPliesClipped As Short
         Dim J As Short
 
         If G_NumberOfPlies = 0 Then Exit Sub
@@ -611,9 +611,9 @@ EventExitSub:
 
         'No laminae numbered below the cells LNumberPlies can be selected.
 
-        RemainingPlies = EndSelect - StartSelect + 1
+        NumberOfPliesClipped = EndSelect - StartSelect + 1
         ' The clip layout is the same as in cmdCut_Click, and the previous clip is discarded.
-        F_NumberClipPlies = RemainingPlies
+        F_NumberClipPlies = NumberOfPliesClipped
         ReDim F_CutPlyAngle(F_NumberClipPlies)
         ReDim F_CutPlyThickness(F_NumberClipPlies)
         ReDim F_CutLaminaProps(5, F_NumberClipPlies)
