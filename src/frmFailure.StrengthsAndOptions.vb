@@ -9,20 +9,20 @@ Partial Friend Class frmFailure
 	''' </summary>
 	Private Sub cmdEnterHighlightedPlyStrength_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdEnterHighlightedPlyStrength.Click, cmdEnterHighlightedPlyStrength1.Click
 		Dim errormessage As String
-		Dim Pll, J, dumbi As Short
+		Dim IPly, J, IPlyx As Short
 		Dim MatrixShearStrength, Phibar, Beta As Double
 		Dim Z As Short
 
 		'The following macro enters all the default strengths into the SELECTED ply of the laminate
 
-		Pll = CShort((grdPly.CurrentRow.Index + 1))
+		IPly = CShort((grdPly.CurrentRow.Index + 1))
 		' A selected row below the last real ply is not entered. The selection moves back to ply 1
 		' and nothing is stored.
-		If Pll > G_NumberOfPlies Then
+		If IPly > G_NumberOfPlies Then
 			grdPly.ClearSelection()
-			Pll = 1
-			grdPly.Rows.Item(Pll - 1).Selected = True
-			grdPly.CurrentCell = grdPly.Rows.Item(Pll - 1).Cells(0)
+			IPly = 1
+			grdPly.Rows.Item(IPly - 1).Selected = True
+			grdPly.CurrentCell = grdPly.Rows.Item(IPly - 1).Cells(0)
 			Exit Sub
 		End If
 
@@ -35,8 +35,8 @@ Partial Friend Class frmFailure
 			Z = (G_NumberOfPlies + 1) / 2
 		End If
 		' In a symmetric layup, plies below Z are only written through their mirrored upper ply.
-		If G_OptSymmetric = SYMMETRIC And Pll > Z Then
-			errormessage = "You are trying to enter lamina strength property data for a ply (" & CStr(Pll) & ") below the centre-line in a symmetric laminate. "
+		If G_OptSymmetric = SYMMETRIC And IPly > Z Then
+			errormessage = "You are trying to enter lamina strength property data for a ply (" & CStr(IPly) & ") below the centre-line in a symmetric laminate. "
 			errormessage = errormessage & vbCr & "To change upper and lower plies together in a symmetric layup, change the lamina data for the appropriate upper ply."
 			errormessage = errormessage & vbCr & "For an unsymmetric laminate you must go back to the laminate elastic properties form and use the unsymmetric option."
 			If F_Msgs Then MsgBox(errormessage)
@@ -45,7 +45,7 @@ Partial Friend Class frmFailure
 
 		' The status is cleared before validation. Every error exit, and the UNNOTCH_INPUTTED
 		' exit, therefore leaves this ply marked as not entered.
-		G_StatusPlyStrength(Pll) = False
+		G_StatusPlyStrength(IPly) = False
 
 		'If delaminating, kill off previous calculations
 		If G_OptLaminaFailure = BF_COMPRESSIVE And G_OptUnNotch <> UNNOTCH_INPUTTED Then txtBFOutput0.Text = ""
@@ -54,11 +54,11 @@ Partial Friend Class frmFailure
 
 		If G_OptSymmetric = SYMMETRIC Then
 			'Set the strength flag for the reflected ply
-			dumbi = 1 + (G_NumberOfPlies - Pll)
-			' dumbi is the mirror ply, 1 + (N - Pll). With N=8, ply 2 mirrors to 7. With N=7, ply
-			' 4 mirrors to itself. dumbi is only set in the symmetric case, and is only read
+			IPlyx = 1 + (G_NumberOfPlies - IPly)
+			' IPlyx is the mirror ply, 1 + (N - IPly). With N=8, ply 2 mirrors to 7. With N=7, ply
+			' 4 mirrors to itself. IPlyx is only set in the symmetric case, and is only read
 			' there.
-			G_StatusPlyStrength(dumbi) = False
+			G_StatusPlyStrength(IPlyx) = False
 		End If
 
 		Dim It As Short
@@ -68,8 +68,8 @@ Partial Friend Class frmFailure
 			grdPly.Rows.Item(It - 1).Cells(3).Value = ""
 		Next It
 		grdPly.ClearSelection()
-		grdPly.Rows.Item(Pll - 1).Selected = True
-		grdPly.CurrentCell = grdPly.Rows.Item(Pll - 1).Cells(0)
+		grdPly.Rows.Item(IPly - 1).Selected = True
+		grdPly.CurrentCell = grdPly.Rows.Item(IPly - 1).Cells(0)
 
 		'Clear the previous output on the same line as the 'Enter data' datagrid button
 		grdOutputStresses0.Text = ""
@@ -95,8 +95,8 @@ Partial Friend Class frmFailure
 					MsgBox("Input strength data are zero or negative. Please check input.")
 					GoTo UserInputDataError
 				Else
-					G_LaminaFailStrength(1, Pll) = Val(txtParameter0.Text)
-					G_LaminaFailStrength(2, Pll) = Val(txtParameter1.Text)
+					G_LaminaFailStrength(1, IPly) = Val(txtParameter0.Text)
+					G_LaminaFailStrength(2, IPly) = Val(txtParameter1.Text)
 				End If
 			ElseIf G_OptUnNotch = UNNOTCH_PREDICTED Then
 				'criterion is to assume opt 0, 1 or 2 specified above, and try to calculate
@@ -151,9 +151,9 @@ Partial Friend Class frmFailure
 					If F_Msgs Then MsgBox(errormessage)
 				End If
 				'Now put data into the main data structure
-				G_LaminaFailStrength(1, Pll) = Val(txtParameter0.Text)
-				G_LaminaFailStrength(2, Pll) = Val(txtParameter1.Text)
-				G_LaminaFailStrength(3, Pll) = Val(txtParameter2.Text)
+				G_LaminaFailStrength(1, IPly) = Val(txtParameter0.Text)
+				G_LaminaFailStrength(2, IPly) = Val(txtParameter1.Text)
+				G_LaminaFailStrength(3, IPly) = Val(txtParameter2.Text)
 			End If
 		End If
 
@@ -173,23 +173,23 @@ Partial Friend Class frmFailure
 				MsgBox("A strength input is negative. Please input positive values.")
 				GoTo UserInputDataError
 			End If
-			G_LaminaFailStrength(1, Pll) = Val(txtStrength0.Text)
-			G_LaminaFailStrength(2, Pll) = Val(txtStrength1.Text)
-			G_LaminaFailStrength(3, Pll) = Val(txtStrength2.Text)
-			G_LaminaFailStrength(4, Pll) = Val(txtStrength3.Text)
-			G_LaminaFailStrength(5, Pll) = Val(txtStrength4.Text)
+			G_LaminaFailStrength(1, IPly) = Val(txtStrength0.Text)
+			G_LaminaFailStrength(2, IPly) = Val(txtStrength1.Text)
+			G_LaminaFailStrength(3, IPly) = Val(txtStrength2.Text)
+			G_LaminaFailStrength(4, IPly) = Val(txtStrength3.Text)
+			G_LaminaFailStrength(5, IPly) = Val(txtStrength4.Text)
 		End If
 		'Flag that the strength data have been entered
-		G_StatusPlyStrength(Pll) = True
+		G_StatusPlyStrength(IPly) = True
 
 		'Duplicate the data onto the reflected ply if symmetrical layup
 		If G_OptSymmetric = SYMMETRIC Then
 			' All six slots are copied, so the mirror ply always matches this ply exactly,
 			' whatever the criterion wrote.
 			For J = 1 To 6
-				G_LaminaFailStrength(J, dumbi) = G_LaminaFailStrength(J, Pll)
+				G_LaminaFailStrength(J, IPlyx) = G_LaminaFailStrength(J, IPly)
 			Next J
-			G_StatusPlyStrength(dumbi) = G_StatusPlyStrength(Pll)
+			G_StatusPlyStrength(IPlyx) = G_StatusPlyStrength(IPly)
 		End If
 
 		'Location of the focus is only important if there is no error message
@@ -202,13 +202,13 @@ Partial Friend Class frmFailure
 UserInputDataError:
 		'Clear the invalid data
 		For J = 1 To 6
-			G_LaminaFailStrength(J, Pll) = 0
+			G_LaminaFailStrength(J, IPly) = 0
 		Next J
 		'Duplicate the data onto the reflected ply if symmetrical layup
 		If G_OptSymmetric = SYMMETRIC Then
-			dumbi = 1 + (G_NumberOfPlies - Pll)
+			IPlyx = 1 + (G_NumberOfPlies - IPly)
 			For J = 1 To 6
-				G_LaminaFailStrength(J, dumbi) = 0
+				G_LaminaFailStrength(J, IPlyx) = 0
 			Next J
 		End If
 
@@ -226,9 +226,9 @@ UserInputDataError:
 			grdPly.Rows.Item(G_NumberOfPlies - 1).Selected = True
 			grdPly.CurrentCell = grdPly.Rows.Item(G_NumberOfPlies - 1).Cells(0)
 		End If
-		Dim Pll As Short
-		Pll = CShort((grdPly.CurrentRow.Index + 1))
-		Fill_PlyProps(Pll)
+		Dim IPly As Short
+		IPly = CShort((grdPly.CurrentRow.Index + 1))
+		Fill_PlyProps(IPly)
 		grdPly.Focus()
 	End Sub
 
@@ -406,7 +406,7 @@ UserInputDataError:
 
 	Private Sub optCriterion_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optCriterion4.CheckedChanged, optCriterion3.CheckedChanged, optCriterion2.CheckedChanged, optCriterion1.CheckedChanged, optCriterion0.CheckedChanged
 
-		Dim It, J, Pll As Short
+		Dim It, J, IPly As Short
 		If Initialising Then Exit Sub
 		If Not eventSender.Checked Then Exit Sub
 
@@ -415,10 +415,10 @@ UserInputDataError:
 		' option 4, because the slot meanings differ between the two.
 		If (G_OptLaminaFailure = BF_COMPRESSIVE And optCriterion4.Checked = False) Or (Not G_OptLaminaFailure = BF_COMPRESSIVE And optCriterion4.Checked = True) Then
 			'Need to clear previous input/output results
-			For Pll = 1 To G_NumberOfPlies
-				G_StatusPlyStrength(Pll) = False
+			For IPly = 1 To G_NumberOfPlies
+				G_StatusPlyStrength(IPly) = False
 				For J = 1 To 5
-					G_LaminaFailStrength(J, Pll) = 0
+					G_LaminaFailStrength(J, IPly) = 0
 				Next
 			Next
 		End If
