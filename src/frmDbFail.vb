@@ -84,13 +84,10 @@ Friend Class frmDbFail
     'taking data row back to properties text boxes in main form
     Private Sub cmdTake_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTake.Click
 
-        Dim i As Short
         ' CurrentRow is Nothing when the grid has no rows.
         If Me.EngConstDataGridView.CurrentRow Is Nothing Then
             Exit Sub
         End If
-        'setting data transfer row, i, as row of current cell
-        i = Me.EngConstDataGridView.CurrentRow.Index
 
         'here we put the data in the relevant text boxes (cells 1 to 5) on the failure form
         frmFailure.txtStrength0.Text = Me.EngConstDataGridView.Rows(EngConstDataGridView.CurrentRow.Index).Cells(1).Value.ToString
@@ -117,8 +114,7 @@ Friend Class frmDbFail
     ''' until it passes. And evaluates both sides, so TryParse runs for every column.
     ''' </summary>
     Private Sub EngConstDataGridView_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles EngConstDataGridView.CellValidating
-        Dim strName As String
-        Dim strStrength As Double
+        Dim Strength As Double
         Dim colindex As Short = e.ColumnIndex
 
         'validating content of name cell (column 0) in datagridview
@@ -129,7 +125,7 @@ Friend Class frmDbFail
         End If
 
         'validating content of all other cells (column >0) in datagridview
-        If colindex <> 0 And (Not Double.TryParse(e.FormattedValue.ToString(), strStrength) OrElse strStrength < 0) Then
+        If colindex <> 0 And (Not Double.TryParse(e.FormattedValue.ToString(), Strength) OrElse Strength < 0) Then
             MsgBox("Material property must be a non-negative  number. Please fill in the relevant cell.")
             e.Cancel = True
         End If

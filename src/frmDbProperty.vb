@@ -93,8 +93,6 @@ Friend Class frmDbProperty
         If EngConstDataGridView.CurrentRow Is Nothing Then
             Exit Sub
         End If
-        Dim theRow As Int16
-        theRow = EngConstDataGridView.CurrentRow.Index
         ' Cells 1 to 4 follow the designer column order E11, E22, Nu12, G12. Reordering the
         ' columns changes which ply property each text box receives.
         frmElastic.txtPlyProperty0.Text = EngConstDataGridView.Rows(EngConstDataGridView.CurrentRow.Index).Cells(1).Value.ToString

@@ -301,7 +301,7 @@ Friend Class frmDeform
                         ' Mid-plane strains are typed in microstrain and stored as plain strain.
                         ' For example, 1500 is stored as 0.0015. Curvatures in entries 4 to 6 are
                         ' stored as typed, in 1/m.
-                        G_MidPlaneStrain(Count) = CDbl(Val(DisplayedValue)) / 1000000
+                        G_MidPlaneStrain(Count) = Val(DisplayedValue) / 1000000
                     End If
                 Next Count
 

@@ -168,7 +168,6 @@ Partial Friend Class frmElastic
 		
 		
 		Dim p As Short
-		Dim q As Short
 		Dim tempCurRowIndex As Short
 		
 		tempCurRowIndex = grdPly.CurrentRow.Index

@@ -171,7 +171,7 @@ Partial Friend Class frmElastic
                 txtplyinfo1.Text = G_PlyAngle(MovedPly)
                 ' The text box shows the stored thickness times 1000.
                 txtplyinfo2.Text = G_PlyThickness(MovedPly) * 1000
-                Fill_PlyProps((MovedPly))
+                Fill_PlyProps(MovedPly)
                 cmdEnter_Click(cmdEnter, New System.EventArgs())
             End If
         Next
@@ -205,7 +205,7 @@ Partial Friend Class frmElastic
         txtplyinfo0.Text = ShownPly
         txtplyinfo1.Text = G_PlyAngle(ShownPly)
         txtplyinfo2.Text = G_PlyThickness(ShownPly) * 1000
-        Fill_PlyProps((ShownPly))
+        Fill_PlyProps(ShownPly)
 
         Fill_TotalThickness()
         ' Re-enables the messages.
@@ -287,7 +287,7 @@ Partial Friend Class frmElastic
         grdPly.Rows(PlyNo - 1).Selected = True
         grdPly.CurrentCell = grdPly.Rows(PlyNo - 1).Cells(0)
 
-        Fill_PlyProps_Nozeros((PlyNo))
+        Fill_PlyProps_Nozeros(PlyNo)
 
         cmdEnter.Focus()
         Exit Sub

@@ -25,7 +25,6 @@ Partial Friend Class frmElastic
         ' Val returns 0 for non-numeric text, so such input is rejected by the range check below.
         ' CShort rounds, so "2.6" selects ply 3.
         IPly = CShort(Math.Min(Val(txtplyinfo0.Text), Short.MaxValue))
-        IPly = Fix(IPly)
         If (IPly > G_NumberOfPlies Or IPly <= 0) Then
             MsgBox(" ply No." & IPly & " is less than 1 or greater than the total number of plies")
             Exit Sub

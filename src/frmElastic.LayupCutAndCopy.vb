@@ -199,8 +199,6 @@ EventExitSub:
                 LNumberPlies = (G_NumberOfPlies + 1) / 2
             End If
 
-            CopyFromPly = Val(txtplyinfo0.Text)
-
             ' F_Msgs is False while a cut rebuilds the layup, so the warning and the dirty flag
             ' are skipped then.
             If F_Msgs Then
@@ -230,7 +228,7 @@ EventExitSub:
                     txtplyinfo0.Text = CStr(I)
                     txtplyinfo1.Text = CStr(G_PlyAngle(CopyFromPly))
                     txtplyinfo2.Text = CStr(G_PlyThickness(CopyFromPly) * 1000)
-                    Fill_PlyProps((CopyFromPly))
+                    Fill_PlyProps(CopyFromPly)
                     cmdEnter_Click(cmdEnter, New System.EventArgs())
                 End If
             Next I
@@ -509,7 +507,7 @@ EventExitSub:
                 txtplyinfo0.Text = CStr(K - NumberOfPliesClipped)
                 txtplyinfo1.Text = CStr(G_PlyAngle(K))
                 txtplyinfo2.Text = CStr(G_PlyThickness(K) * 1000)
-                Fill_PlyProps((K))
+                Fill_PlyProps(K)
                 cmdEnter_Click(cmdEnter, New System.EventArgs())
             End If
         Next K
@@ -544,7 +542,7 @@ EventExitSub:
         txtplyinfo1.Text = CStr(G_PlyAngle(K))
         txtplyinfo2.Text = CStr(G_PlyThickness(K) * 1000)
 
-        Fill_PlyProps((K))
+        Fill_PlyProps(K)
         Fill_TotalThickness()
 
         ' Re-enables the mirroring warning once the layup is rebuilt.
@@ -648,7 +646,7 @@ EventExitSub:
         txtplyinfo1.Text = CStr(G_PlyAngle(StartSelect))
         txtplyinfo2.Text = CStr(G_PlyThickness(StartSelect) * 1000)
 
-        Fill_PlyProps((StartSelect))
+        Fill_PlyProps(StartSelect)
 
 
         F_Msgs = True

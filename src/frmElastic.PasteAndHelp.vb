@@ -338,7 +338,7 @@ Partial Friend Class frmElastic
     ''' beyond it. PlyStart begins at G_NumberOfPlies so that Min finds the first selected row.
     ''' </summary>
     Private Sub grdPly_ClickKeyup()
-        Dim I, PlyXstart As Short
+        Dim I As Short
         Dim J, K, PlyStart, PlyEnd As Integer 'number selected in the grid
         If G_NumberOfPlies < 1 Then
             Exit Sub
@@ -364,7 +364,6 @@ Partial Friend Class frmElastic
                 For J = G_NumberOfPlies To PlyEnd
                     .Rows(J).Selected = False
                 Next J
-                PlyXstart = G_NumberOfPlies - 1
             End If
         End With
         I = grdPly.CurrentRow.Index + 1

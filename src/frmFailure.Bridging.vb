@@ -17,7 +17,7 @@ Partial Friend Class frmFailure
         Static wt(16, 16) As Double
 		Dim xx(), cl() As Double
 		Dim d1d2 As Double
-		Dim i, j, k, l, m As Short
+		Dim i, j, k, l As Short
         Dim xx1 As Double
 		' C is re-dimensioned here, so anything the caller had in it is discarded. Index 0 of
 		' every array is left unused.
@@ -393,7 +393,7 @@ Partial Friend Class frmFailure
 	''' partly covered edge.
 	''' </summary>
 	Private Function My_TransfmLeng(ByRef a As Double, ByRef b As Double, ByRef MGrda0 As Double, ByRef MGrdb0 As Double, ByRef MGrdSizea As Double, ByRef MGrdSizeb As Double, ByRef st As Double, ByRef L_OptGeometry As Short) As Double
-        Dim wa0, wb0, uu, Wa, Wb, dikl, dikc As Double
+        Dim wa0, wb0, uu, Wa, Wb, dikc As Double
         wa0 = My_Log10(a)
         wb0 = My_Log10(b)
         ' determine which lookup table section
@@ -417,7 +417,7 @@ Partial Friend Class frmFailure
         End If
         ' And make sure uu and dikc are in the [0,1] interval.
 
-        Dim MaxWa, MaxWb, WbBound, WaWbmin As Double
+        Dim MaxWa, MaxWb, WbBound As Double
         If (L_OptGeometry = CEN) Then
             MaxWa = 0.75
             MaxWb = 0.45
@@ -481,7 +481,7 @@ Partial Friend Class frmFailure
 	''' values come from shape formulas in the ratio of a to a + b.
 	''' </summary>
 	Private Function My_TransfmStre(ByRef a As Double, ByRef b As Double, ByRef MGrda0 As Double, ByRef MGrdb0 As Double, ByRef MGrdSizea As Double, ByRef MGrdSizeb As Double, ByRef st As Double, ByRef L_OptGeometry As Short) As Double
-        Dim wa0, wb0, uu, dikl, Wa, Wb, dikc As Double
+        Dim wa0, wb0, uu, Wa, Wb, dikc As Double
 
         wa0 = My_Log10(a)
         wb0 = My_Log10(b)

@@ -292,9 +292,9 @@ Partial Friend Class frmFailure
         Dim BetaUnnotch As Double
         'Local dimensions
         Dim L_xyBendingStress As Double
-        Dim i, j, K As Short
+        Dim i, j As Short
         Dim Beta(L_NumberOfPlies) As Double
-        Dim CountBF_0_compare_0, CountBF_0_compare_max As Short
+        Dim CountBF_0_compare_0 As Short
         Dim FlagBF_0_compare_0, FlagBF_0_compare_max, FlagBF_0_kinkangle As Boolean 'These handle the pop-up messages
         Dim L_Sigma_L, L_Beta2PlusBeta3, L_Beta2, L_Phi, L_Kink, L_epsilon_SLc, L_SigmaLc As Double
         MinSigmaUnnotch = 0

@@ -15,7 +15,7 @@ Partial Friend Class frmFailure
 
 		'The following macro enters all the default strengths into the SELECTED ply of the laminate
 
-		IPly = CShort((grdPly.CurrentRow.Index + 1))
+		IPly = CShort(grdPly.CurrentRow.Index + 1)
 		' A selected row below the last real ply is not entered. The selection moves back to ply 1
 		' and nothing is stored.
 		If IPly > G_NumberOfPlies Then
@@ -227,7 +227,7 @@ UserInputDataError:
 			grdPly.CurrentCell = grdPly.Rows.Item(G_NumberOfPlies - 1).Cells(0)
 		End If
 		Dim IPly As Short
-		IPly = CShort((grdPly.CurrentRow.Index + 1))
+		IPly = CShort(grdPly.CurrentRow.Index + 1)
 		Fill_PlyProps(IPly)
 		grdPly.Focus()
 	End Sub
