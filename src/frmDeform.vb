@@ -566,19 +566,19 @@ Friend Class frmDeform
     ''' </summary>
     Private Sub grdPly_ClickKeyup()
 
-        Dim temp As Short
+        Dim currentRow As Short
 
         If G_NumberOfPlies < 1 Then Exit Sub
 
-        temp = grdPly.CurrentRow.Index
+        currentRow = grdPly.CurrentRow.Index
 
-        If temp + 1 > G_NumberOfPlies Then
-            temp = G_NumberOfPlies - 1
+        If currentRow + 1 > G_NumberOfPlies Then
+            currentRow = G_NumberOfPlies - 1
         End If
 
         grdPly.ClearSelection()
-        grdPly.Rows(temp).Selected = True
-        grdPly.CurrentCell = grdPly.Rows(temp).Cells(0)
+        grdPly.Rows(currentRow).Selected = True
+        grdPly.CurrentCell = grdPly.Rows(currentRow).Cells(0)
 
         grdPly_Click()
 

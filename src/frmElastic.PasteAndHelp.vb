@@ -18,7 +18,7 @@ Partial Friend Class frmElastic
         ' ... and renumber
         Dim I, J, K, PasteIndex, NewPlyInd, UpperHalfPly, L_NewNumberOfPlies, L_OldNumberOfPlies As Short
         Dim AllPasteIndex As Short
-        Dim Dummy As String
+        Dim mess As String
         Dim OldOptSymmetric As Short
         ' When nothing has been cut, this returns before any state or button changes.
         If F_NumberClipPlies = 0 Then
@@ -43,8 +43,8 @@ Partial Friend Class frmElastic
             ' The limit is checked before any global changes, so a rejected paste leaves the ply
             ' data untouched.
             If L_NewNumberOfPlies > G_MaxNumberOfPlies Then
-                Dummy = "Total number of plies > the maximum limit (=" & CStr(G_MaxNumberOfPlies) & ")"
-                MsgBox(Dummy)
+                mess = "Total number of plies > the maximum limit (=" & CStr(G_MaxNumberOfPlies) & ")"
+                MsgBox(mess)
                 Exit Sub
                 'in the ind. material case, number of plies on top half must be the same as those on the 
                 'bottom half.
@@ -68,9 +68,9 @@ Partial Friend Class frmElastic
                 AllPasteIndex = 1
             End If
             If G_OptSymmetric = SYMMETRIC And AllPasteIndex > UpperHalfPly + 1 * NewPlyInd Then
-                Dummy = "You are trying to paste laminae below the centre-line in a symmetric laminate. "
-                Dummy = Dummy & Chr(13) & "To paste upper and lower plies together in a symmetric layup, paste the ply in the upper half of the laminate."
-                MsgBox(Dummy)
+                mess = "You are trying to paste laminae below the centre-line in a symmetric laminate. "
+                mess = mess & Chr(13) & "To paste upper and lower plies together in a symmetric layup, paste the ply in the upper half of the laminate."
+                MsgBox(mess)
             Else
                 '(in dynamic and ind. Mat.(both visual bases and outputs are considered together)) find the number of the 1st ply to be pasted ("pasteindex")
                 'decide how many plies one can use from the library starting from i+1
@@ -395,9 +395,9 @@ Partial Friend Class frmElastic
     End Sub
 
     Private Sub hlpGoTo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hlpGoTo.Click
-        Dim Dummy As String
-        Dummy = "Go to further analyses once all ply data has been Saved and elastic properties have been Calculated."
-        MsgBox(Dummy)
+        Dim mess As String
+        mess = "Go to further analyses once all ply data has been Saved and elastic properties have been Calculated."
+        MsgBox(mess)
         grdPly.Focus()
     End Sub
 

@@ -18,10 +18,10 @@ Partial Friend Class frmFailure
         Dim CurrentPlySF_m() As Double
         Dim CurrentPlySF_p() As Double
 
-        Dim DummyArray(5) As Double
+        Dim Stress(5) As Double
 
         Dim TempCos, TempSin As Double
-        Dim exx, eyy, szz, sval, scval, tval As Double
+        Dim Sigmax, Sigmay, Tauxy, sval, scval, tval As Double
         Dim ltb, ttb, ltc, ttc, ls As Double
 
         ReDim CurrentPlySF(L_NumberOfPlies)
@@ -40,33 +40,33 @@ Partial Friend Class frmFailure
             ls = L_LaminaFailureStrength(5, i)
             TempCos = Math.Cos((L_PlyAngle(i)) * Pi / 180)
             TempSin = Math.Sin((L_PlyAngle(i)) * Pi / 180)
-            exx = L_PlyStress(1, 1, i)
-            eyy = L_PlyStress(2, 1, i)
-            szz = L_PlyStress(3, 1, i)
-            sval = exx * Math.Pow(TempCos, 2) + eyy * Math.Pow(TempSin, 2) + 2 * szz * TempCos * TempSin
-            scval = exx * Math.Pow(TempSin, 2) + eyy * Math.Pow(TempCos, 2) - 2 * szz * TempSin * TempCos
-            tval = (-exx * TempSin * TempCos) + (eyy * TempSin * TempCos) + (szz * (Math.Pow(TempCos, 2) - Math.Pow(TempSin, 2)))
-            DummyArray(1) = -(sval / ttb)
-            DummyArray(2) = sval / ltb
-            DummyArray(3) = -(scval / ttc)
-            DummyArray(4) = scval / ltc
-            DummyArray(5) = Math.Abs(tval / ls)
-            Call MATHS.FindMaxCompInArray(5, DummyArray, locof1, val1)
+            Sigmax = L_PlyStress(1, 1, i)
+            Sigmay = L_PlyStress(2, 1, i)
+            Tauxy = L_PlyStress(3, 1, i)
+            sval = Sigmax * Math.Pow(TempCos, 2) + Sigmay * Math.Pow(TempSin, 2) + 2 * Tauxy * TempCos * TempSin
+            scval = Sigmax * Math.Pow(TempSin, 2) + Sigmay * Math.Pow(TempCos, 2) - 2 * Tauxy * TempSin * TempCos
+            tval = (-Sigmax * TempSin * TempCos) + (Sigmay * TempSin * TempCos) + (Tauxy * (Math.Pow(TempCos, 2) - Math.Pow(TempSin, 2)))
+            Stress(1) = -(sval / ttb)
+            Stress(2) = sval / ltb
+            Stress(3) = -(scval / ttc)
+            Stress(4) = scval / ltc
+            Stress(5) = Math.Abs(tval / ls)
+            Call MATHS.FindMaxCompInArray(5, Stress, locof1, val1)
             '*****************************************************
             'Get the second PlySF (-) that is assumed to occur too
             '*****************************************************
-            exx = L_PlyStress(1, 11, i)
-            eyy = L_PlyStress(2, 11, i)
-            szz = L_PlyStress(3, 11, i)
-            sval = exx * Math.Pow(TempCos, 2) + eyy * Math.Pow(TempSin, 2) + 2 * szz * TempCos * TempSin
-            scval = exx * Math.Pow(TempSin, 2) + eyy * Math.Pow(TempCos, 2) - 2 * szz * TempSin * TempCos
-            tval = (-exx * TempSin * TempCos) + (eyy * TempSin * TempCos) + (szz * (Math.Pow(TempCos, 2) - Math.Pow(TempSin, 2)))
-            DummyArray(1) = -(sval / ttb)
-            DummyArray(2) = sval / ltb
-            DummyArray(3) = -(scval / ttc)
-            DummyArray(4) = scval / ltc
-            DummyArray(5) = Math.Abs(tval / ls)
-            Call MATHS.FindMaxCompInArray(5, DummyArray, locof1, val2)
+            Sigmax = L_PlyStress(1, 11, i)
+            Sigmay = L_PlyStress(2, 11, i)
+            Tauxy = L_PlyStress(3, 11, i)
+            sval = Sigmax * Math.Pow(TempCos, 2) + Sigmay * Math.Pow(TempSin, 2) + 2 * Tauxy * TempCos * TempSin
+            scval = Sigmax * Math.Pow(TempSin, 2) + Sigmay * Math.Pow(TempCos, 2) - 2 * Tauxy * TempSin * TempCos
+            tval = (-Sigmax * TempSin * TempCos) + (Sigmay * TempSin * TempCos) + (Tauxy * (Math.Pow(TempCos, 2) - Math.Pow(TempSin, 2)))
+            Stress(1) = -(sval / ttb)
+            Stress(2) = sval / ltb
+            Stress(3) = -(scval / ttc)
+            Stress(4) = scval / ltc
+            Stress(5) = Math.Abs(tval / ls)
+            Call MATHS.FindMaxCompInArray(5, Stress, locof1, val2)
             '******************************************************
             If val1 >= val2 Then
                 CurrentPlySF(i) = val1
@@ -118,7 +118,7 @@ Partial Friend Class frmFailure
         Dim CurrentPlySF() As Double
 
         Dim TempCos, TempSin As Double
-        Dim exx, eyy, szz, sval, scval, tval As Double
+        Dim Sigmax, Sigmay, Tauxy, sval, scval, tval As Double
         Dim ltb, ts As Double
         Dim ltc As Double
 
@@ -132,12 +132,12 @@ Partial Friend Class frmFailure
             ts = L_LaminaFailureStrength(5, i)
             TempCos = Math.Cos((L_PlyAngle(i)) * Pi / 180)
             TempSin = Math.Sin((L_PlyAngle(i)) * Pi / 180)
-            exx = L_PlyStress(1, 1, i)
-            eyy = L_PlyStress(2, 1, i)
-            szz = L_PlyStress(3, 1, i)
-            sval = exx * Math.Pow(TempCos, 2) + eyy * Math.Pow(TempSin, 2) + 2 * szz * TempCos * TempSin
-            scval = exx * Math.Pow(TempSin, 2) + eyy * Math.Pow(TempCos, 2) - 2 * szz * TempSin * TempCos
-            tval = (-exx * TempSin * TempCos) + (eyy * TempSin * TempCos) + (szz * (Math.Pow(TempCos, 2) - Math.Pow(TempSin, 2)))
+            Sigmax = L_PlyStress(1, 1, i)
+            Sigmay = L_PlyStress(2, 1, i)
+            Tauxy = L_PlyStress(3, 1, i)
+            sval = Sigmax * Math.Pow(TempCos, 2) + Sigmay * Math.Pow(TempSin, 2) + 2 * Tauxy * TempCos * TempSin
+            scval = Sigmax * Math.Pow(TempSin, 2) + Sigmay * Math.Pow(TempCos, 2) - 2 * Tauxy * TempSin * TempCos
+            tval = (-Sigmax * TempSin * TempCos) + (Sigmay * TempSin * TempCos) + (Tauxy * (Math.Pow(TempCos, 2) - Math.Pow(TempSin, 2)))
             If sval >= 0 Then
                 ltb = L_LaminaFailureStrength(1, i)
             Else
@@ -152,12 +152,12 @@ Partial Friend Class frmFailure
             '***************************************************
             'Get second loading for (-) compressive loading assumed
             '***************************************************
-            exx = L_PlyStress(1, 11, i)
-            eyy = L_PlyStress(2, 11, i)
-            szz = L_PlyStress(3, 11, i)
-            sval = exx * Math.Pow(TempCos, 2) + eyy * Math.Pow(TempSin, 2) + 2 * szz * TempCos * TempSin
-            scval = exx * Math.Pow(TempSin, 2) + eyy * Math.Pow(TempCos, 2) - 2 * szz * TempSin * TempCos
-            tval = (-exx * TempSin * TempCos) + (eyy * TempSin * TempCos) + (szz * (Math.Pow(TempCos, 2) - Math.Pow(TempSin, 2)))
+            Sigmax = L_PlyStress(1, 11, i)
+            Sigmay = L_PlyStress(2, 11, i)
+            Tauxy = L_PlyStress(3, 11, i)
+            sval = Sigmax * Math.Pow(TempCos, 2) + Sigmay * Math.Pow(TempSin, 2) + 2 * Tauxy * TempCos * TempSin
+            scval = Sigmax * Math.Pow(TempSin, 2) + Sigmay * Math.Pow(TempCos, 2) - 2 * Tauxy * TempSin * TempCos
+            tval = (-Sigmax * TempSin * TempCos) + (Sigmay * TempSin * TempCos) + (Tauxy * (Math.Pow(TempCos, 2) - Math.Pow(TempSin, 2)))
             If sval >= 0 Then
                 ltb = L_LaminaFailureStrength(1, i)
             Else
@@ -223,7 +223,7 @@ Partial Friend Class frmFailure
         Dim vall(), valq() As Double
 
         Dim TempCos, TempSin As Double
-        Dim exx, eyy, szz, sval, scval, tval As Double
+        Dim Sigmax, Sigmay, Tauxy, sval, scval, tval As Double
         Dim ltb, ttb, ts, ltc, ttc As Double
 
         ReDim CurrentPlySF(L_NumberOfPlies)
@@ -248,13 +248,13 @@ Partial Friend Class frmFailure
             SqF12F11F22 = -Math.Sqrt(F11 * F22) / 2
             TempCos = Math.Cos((L_PlyAngle(i)) * Pi / 180)
             TempSin = Math.Sin((L_PlyAngle(i)) * Pi / 180)
-            exx = L_PlyStress(1, 1, i)
-            eyy = L_PlyStress(2, 1, i)
-            szz = L_PlyStress(3, 1, i)
+            Sigmax = L_PlyStress(1, 1, i)
+            Sigmay = L_PlyStress(2, 1, i)
+            Tauxy = L_PlyStress(3, 1, i)
 
-            sval = exx * Math.Pow(TempCos, 2) + eyy * Math.Pow(TempSin, 2) + 2 * szz * TempCos * TempSin
-            scval = exx * Math.Pow(TempSin, 2) + eyy * Math.Pow(TempCos, 2) - 2 * szz * TempSin * TempCos
-            tval = (-exx * TempSin * TempCos) + (eyy * TempSin * TempCos) + (szz * (Math.Pow(TempCos, 2) - Math.Pow(TempSin, 2)))
+            sval = Sigmax * Math.Pow(TempCos, 2) + Sigmay * Math.Pow(TempSin, 2) + 2 * Tauxy * TempCos * TempSin
+            scval = Sigmax * Math.Pow(TempSin, 2) + Sigmay * Math.Pow(TempCos, 2) - 2 * Tauxy * TempSin * TempCos
+            tval = (-Sigmax * TempSin * TempCos) + (Sigmay * TempSin * TempCos) + (Tauxy * (Math.Pow(TempCos, 2) - Math.Pow(TempSin, 2)))
             val1 = F11 * Math.Pow(sval, 2) + F22 * Math.Pow(scval, 2) + F66 * Math.Pow(tval, 2) + 2 * SqF12F11F22 * sval * scval
             vall1 = F1 * sval + F2 * scval
             valq1 = val1 + vall1
@@ -262,12 +262,12 @@ Partial Friend Class frmFailure
             'Get second loading for (-) compressive loading assumed
             'to occur too
             '***************************************************
-            exx = L_PlyStress(1, 11, i)
-            eyy = L_PlyStress(2, 11, i)
-            szz = L_PlyStress(3, 11, i)
-            sval = exx * Math.Pow(TempCos, 2) + eyy * Math.Pow(TempSin, 2) + 2 * szz * TempCos * TempSin
-            scval = exx * Math.Pow(TempSin, 2) + eyy * Math.Pow(TempCos, 2) - 2 * szz * TempSin * TempCos
-            tval = (-exx * TempSin * TempCos) + (eyy * TempSin * TempCos) + (szz * (Math.Pow(TempCos, 2) - Math.Pow(TempSin, 2)))
+            Sigmax = L_PlyStress(1, 11, i)
+            Sigmay = L_PlyStress(2, 11, i)
+            Tauxy = L_PlyStress(3, 11, i)
+            sval = Sigmax * Math.Pow(TempCos, 2) + Sigmay * Math.Pow(TempSin, 2) + 2 * Tauxy * TempCos * TempSin
+            scval = Sigmax * Math.Pow(TempSin, 2) + Sigmay * Math.Pow(TempCos, 2) - 2 * Tauxy * TempSin * TempCos
+            tval = (-Sigmax * TempSin * TempCos) + (Sigmay * TempSin * TempCos) + (Tauxy * (Math.Pow(TempCos, 2) - Math.Pow(TempSin, 2)))
             val2 = F11 * Math.Pow(sval, 2) + F22 * Math.Pow(scval, 2) + F66 * Math.Pow(tval, 2) + 2 * SqF12F11F22 * sval * scval
             vall2 = F1 * sval + F2 * scval
             valq2 = val2 + vall2

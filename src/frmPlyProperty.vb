@@ -164,20 +164,20 @@ Friend Class frmPlyProperty
     ''' click can run this more than once.
     ''' </summary>
     Private Sub grdPly_ClickKeyup() Handles grdPly.MouseUp, grdPly.CellClick, grdPly.KeyUp
-        Dim PlyNumber As Short
-        PlyNumber = grdPly.CurrentRow.Index
+        Dim currentRow As Short
+        currentRow = grdPly.CurrentRow.Index
 
         If G_NumberOfPlies < 1 Then Exit Sub
 
 
         '---invalid click in the right upper of the data---
-        If PlyNumber + 1 > G_NumberOfPlies Then
-            PlyNumber = G_NumberOfPlies - 1
+        If currentRow + 1 > G_NumberOfPlies Then
+            currentRow = G_NumberOfPlies - 1
         End If
 
         grdPly.ClearSelection()
-        grdPly.Rows(PlyNumber).Selected = True
-        grdPly.CurrentCell = grdPly.Rows.Item(PlyNumber).Cells(0)
+        grdPly.Rows(currentRow).Selected = True
+        grdPly.CurrentCell = grdPly.Rows.Item(currentRow).Cells(0)
 
         Call grdPly_Click()
     End Sub
