@@ -352,7 +352,6 @@ SkipTo2:
     End Sub
 
     Private Sub cmdEnterAllPlies_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdEnterAllPlies.Click
-        Static IDaT(5) As Double
         Dim II, NumAnalysedPlies As Short
         Dim Str1 As String
         If G_NumberOfPlies <= 0 Then

@@ -15,8 +15,6 @@ Partial Friend Class frmFailure
         Dim OnePerSafetyFactor As Double
 
         Dim CurrentPlySF() As Double
-        Dim CurrentPlySF_m() As Double
-        Dim CurrentPlySF_p() As Double
 
         Dim Stress(5) As Double
 
@@ -25,8 +23,6 @@ Partial Friend Class frmFailure
         Dim ltb, ttb, ltc, ttc, ls As Double
 
         ReDim CurrentPlySF(L_NumberOfPlies)
-        ReDim CurrentPlySF_m(L_NumberOfPlies)
-        ReDim CurrentPlySF_p(L_NumberOfPlies)
 
         '*************************************************************************
         'Loop to get normalised failure strength in each ply for each load condition
@@ -341,13 +337,7 @@ Partial Friend Class frmFailure
 
     Private Sub BcInt_GetBoth(ByRef X1 As Double, ByRef X2 As Double, ByRef MGrda0 As Double, ByRef MGrdb0 As Double, ByRef MGrdSizea As Double, ByRef MGrdSizeb As Double, ByRef interp_bklength As Double, ByRef interp_stress As Double, ByRef L_OptGeometry As Short)
 
-        Dim ValArray1(4) As Double
-        Dim ValArray2(4) As Double
         Dim TempX1, TempX2 As Double
-        Dim C_XY_Y1(4) As Double
-        Dim C_XY_Y2(4) As Double
-        Dim C_XY_Sigm(4) As Double
-        Dim C_XY_Tau(4) As Double
         Dim OLine As Short
 
         Dim X1L, X1U, X2L, X2U2 As Double
